@@ -1,0 +1,56 @@
+Partial Class frmJoje_Main
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents pnlTop As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents btnStock As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnYangSu As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnYangsuBogo As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnYangDo As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnYangDoBogo As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnStorage As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnStorageBogo As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnDis As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnDsNewBogo As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnJoje As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBuy As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnNewBogo As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnOriginal As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnExit As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Splitter2 As System.Windows.Forms.Splitter
+    Friend WithEvents sprBogoList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprBogoList_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents LabelX8 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ctmsDC As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents DC건완료처리 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sprInfo As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprInfo_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents DC건미처리 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pnlSub As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents sprList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprList_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents optNotImportant As System.Windows.Forms.RadioButton
+    Friend WithEvents optImportant As System.Windows.Forms.RadioButton
+    Friend WithEvents optAll As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents btnListSearch As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents dtpSymd As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents dtpEymd As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents tabList As DevComponents.DotNetBar.SuperTabStrip
+    Friend WithEvents txtUserSeq As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents stabiNot As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents stabiOk As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ControlContainerItem1 As DevComponents.DotNetBar.ControlContainerItem
+    Friend WithEvents LabelX14 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents sprDCList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprDCList_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents pnlDC As System.Windows.Forms.Panel
+    Friend WithEvents sprDCJojeList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprDCJojeList_Sheet1 As FarPoint.Win.Spread.SheetView
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmJoje_Main
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents btnAutoLineAdd As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents splitter As System.Windows.Forms.Splitter
+    Friend WithEvents pnlCompare As System.Windows.Forms.Panel
+    Friend WithEvents sprCompare As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprCompare_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents btnLineAdd As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents pnlJegoList As System.Windows.Forms.Panel
+    Friend WithEvents sprJegoList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprJegoList_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents lblJego As DevComponents.DotNetBar.LabelX
+    Friend WithEvents btnCompare As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnDC As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnBogo As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnCancelBogo As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnReportDtl As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnMatchingYs As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnDaysCompare As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnStockIoInfo_ft As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ctmsJojelist As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 체크해제 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 폐기보고하기 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents btnMemoSave As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnClear As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents sprJojeList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprJojeList_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Splitter3 As System.Windows.Forms.Splitter
+    Friend WithEvents PanelEx2 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents rtxtMemo As DevComponents.DotNetBar.Controls.RichTextBoxEx
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents btnMemoDelete As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents sep폐기 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents sepDC구분변경 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DC구분변경폐기 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DC구분변경반납 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnDaysDCList As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents txtGyobuSearch As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents ControlContainerItem2 As DevComponents.DotNetBar.ControlContainerItem
+    Friend WithEvents ctmsList As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents 선택건조제보고 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents chkSendNims As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents btnCorrection As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnWjForeignNum As DevExpress.XtraEditors.SimpleButton
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmStorageBogo
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+End Class

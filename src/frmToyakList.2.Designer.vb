@@ -1,0 +1,55 @@
+Partial Class frmToyakList
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents pnlTop As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents btnExit As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents EndDatePicker As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents StartDatePicker As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbSaup As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX8 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents optIb As System.Windows.Forms.RadioButton
+    Friend WithEvents optWe As System.Windows.Forms.RadioButton
+    Friend WithEvents txtYoyangkiho As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtHospital As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents optNot As System.Windows.Forms.RadioButton
+    Friend WithEvents optOK As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnBuy As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnNewBogo As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnOriginal As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents txtUserSeq As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents btnToyak As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnDis As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnDsNewBogo As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents Bar As DevComponents.DotNetBar.Controls.ProgressBarX
+    Friend WithEvents sprList As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprList_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents btnStorage As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnStorageBogo As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnYangDo As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnYangDoBogo As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnYangSu As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnYangsuBogo As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnMatchingYs As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnStock As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmbWard As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmbJinchal As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtChart As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX9 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtYCode As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX10 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents btnBatch As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnSearch As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnPrint As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnExcel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnReportDtl As DevComponents.DotNetBar.ButtonItem
+End Class

@@ -1,0 +1,4 @@
+Namespace RSALib
+    Public Class Dispatch : End Class
+    Public Class WebUtil : End Class
+End Namespace

@@ -2,8 +2,29 @@ Module modCommon
 
     Friend Connection As Object
 
-    Friend Declare Auto Function GetPrivateProfileString Lib "kernel32" (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As System.Text.StringBuilder, ByVal nSize As Int32, ByVal lpFileName As String) As Int32
-    Friend Declare Function GetInputState Lib "user32" () As Int32
+    ' kernel32's GetPrivateProfileString is not to be had here: the first matching key of the section, else the
+    ' default with its trailing blanks dropped, cut to nSize - 1 characters.
+    Friend Function GetPrivateProfileString(ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As System.Text.StringBuilder, ByVal nSize As Int32, ByVal lpFileName As String) As Int32
+        Dim Value As String = RTrim(lpDefault), Section As String = ""
+        If IO.File.Exists(lpFileName) Then
+            For Each Line As String In IO.File.ReadAllLines(lpFileName)
+                Line = Trim(Line)
+                If Line.StartsWith("[") AndAlso Line.EndsWith("]") Then
+                    Section = Trim(Mid(Line, 2, Len(Line) - 2))
+                ElseIf StrComp(Section, lpAppName, CompareMethod.Text) = 0 AndAlso InStr(Line, "=") > 1 AndAlso StrComp(Trim(Left(Line, InStr(Line, "=") - 1)), lpKeyName, CompareMethod.Text) = 0 Then
+                    Value = Trim(Mid(Line, InStr(Line, "=") + 1)) : Exit For
+                End If
+            Next
+        End If
+        If Len(Value) > nSize - 1 Then Value = Left(Value, nSize - 1)
+        lpReturnedString.Length = 0 : lpReturnedString.Append(Value)
+        Return Len(Value)
+    End Function
+
+    ' user32's GetInputState is not to be had here: input counts as waiting while a mouse button or modifier key is down.
+    Friend Function GetInputState() As Int32
+        Return IIf(Control.MouseButtons <> MouseButtons.None OrElse Control.ModifierKeys <> Keys.None, 1, 0)
+    End Function
 
     Friend Function SuClientReadToString(ByVal KeyName As String, ByVal iniPath As String) As String
 

@@ -118,7 +118,7 @@ Partial Public Class frmDisposalBogo
 
     Private Sub btnSearchProduct_Click(sender As Object, e As EventArgs) Handles btnSearchProduct.Click
         Dim dpR As New DrugProductListRecord
-        StockLoad(LogR, dpR)
+        clsDrugManagement.StockLoad(LogR, dpR)
         If dpR.Code <> "" Then
             ProductDataSetting(dpR.Code, dpR.Myung, dpR.JejoNO, dpR.ilNO, dpR.Storage, dpR.Special, dpR.PrdUSu, dpR.PrdUDanwi, dpR.PrdNSu, dpR.PrdNDanwi, dpR.Validity)
         End If

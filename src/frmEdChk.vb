@@ -64,7 +64,7 @@ Public Class frmEdChk
         If Batch = True Then
             ' One prescription number, from the first row, is spanned over every row, e.g.
             ' "ABCDEFGH123" shows as "ABCDEFGH-123".
-            spr.Cells(0, spr.Columns.Item("처방전번호").Index).Value = Left(EdList(0).Gyobu, 8) & "-" & Mid(EdList(0).Gyobu, 9)
+            spr.Cells(0, spr.Columns.Item("처방전번호").Index).Value = Strings.Left(EdList(0).Gyobu, 8) & "-" & Mid(EdList(0).Gyobu, 9)
             spr.AddSpanCell(0, 0, spr.RowCount, 1)
         End If
 
@@ -74,7 +74,7 @@ Public Class frmEdChk
             spr.Cells(i, spr.Columns.Item("일련번호").Index).Value = EdList(i).ilNo
             spr.Cells(i, spr.Columns.Item("제품명").Index).Value = EdList(i).Name
             ' EdYmd is read as YYYYMMDD and shown as YYYY-MM-DD.
-            spr.Cells(i, spr.Columns.Item("유통기한").Index).Value = Left(EdList(i).EdYmd, 4) & "-" & Mid(EdList(i).EdYmd, 5, 2) & "-" & Mid(EdList(i).EdYmd, 7, 2)
+            spr.Cells(i, spr.Columns.Item("유통기한").Index).Value = Strings.Left(EdList(i).EdYmd, 4) & "-" & Mid(EdList(i).EdYmd, 5, 2) & "-" & Mid(EdList(i).EdYmd, 7, 2)
         Next
 
         spr = Nothing

@@ -126,7 +126,7 @@ Partial Public Class frmJoje_Main
         FormLoadChk = True
 
     End Sub
-    Private Property InfoSet(Tag As String, Optional ForeColor As Color = Nothing) As String
+    Default Friend Property InfoSet(Tag As String, Optional ForeColor As Color = Nothing) As String
         Get
             Dim sv As SheetView = sprInfo.Sheets(0)
             Return Trim(sv.GetCellFromTag(Nothing, Tag).Value)

@@ -564,7 +564,7 @@ Partial Public Class frmJoje_Main
         ' number.
         If Gyobu.Length <> 13 Then Return
 
-        Dim vJojeymd As String = Left(Gyobu, 8)
+        Dim vJojeymd As String = Strings.Left(Gyobu, 8)
         ' Format(Val(...), "0000-00-00") turns the 8 digits into a dashed date for IsDate. A
         ' non-numeric prefix fails this check and the search stops silently.
         If IsDate(Format(Val(vJojeymd), "0000-00-00")) = False Then Return

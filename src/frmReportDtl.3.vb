@@ -152,7 +152,7 @@ Partial Public Class frmReportDtl
                     Query &= " WHERE dm_saup = '" & EscapeSqlText(LogR.Saup) & "' "
                     ' This is the same extra condition text that Select_ChartSuname appends, so
                     ' both queries look at the same set of records.
-                    Query &= Me.Item(fg, fg2, fg3) '//220922
+                    Query &= Me(fg, fg2, fg3) '//220922
 
                     Dim dtDM As DataTable = My_SELECT(Connection, Query, WSREC.DBDir)
                     If dtDM.Rows.Count > 0 Then
@@ -442,7 +442,7 @@ Partial Public Class frmReportDtl
         Dim Query As String = " SELECT dm_toyaksuname, dm_toyakuserno FROM drugmanagement "
         Query = Query & " WHERE dm_saup = '" & EscapeSqlText(LogR.Saup) & "' "
         Query = Query & " AND dm_userno = '" & EscapeSqlText(Userno) & "' "
-        Query = Query & Me.Item(fg, fg2, fg3) '//220922
+        Query = Query & Me(fg, fg2, fg3) '//220922
         ' Grouping by dm_userno returns one row per ID. When the ID has several rows, the name and
         ' chart come from one of them.
         Query = Query & " GROUP BY dm_userno "

@@ -70,7 +70,7 @@ Partial Public Class frmReportDtl
     ''' Returns only extra conditions, each starting with AND, so the caller must append it after an
     ''' existing WHERE clause. Both date bounds are inclusive.
     ''' </summary>
-    Private ReadOnly Property dmQuery(ByVal fg As String, ByVal fg2 As String, ByVal fg3 As String) As String
+    Default Friend ReadOnly Property dmQuery(ByVal fg As String, ByVal fg2 As String, ByVal fg3 As String) As String
 
         Get
             Dim sql As String

@@ -42,7 +42,7 @@ Public Class frmSearchCompany
         Dim strYmd As String = Replace(dtiYmd.Text, "-", "")
 
         Dim IntS As Integer
-        Dim dt As DataTable = modOpenAPI.Get_BsshInfo_st(LogR.NimsKey, get_OptIndex(optAll, optMy), dmR.SaupKiho, dmR.YoyangKiho, dmR.OpDrugCompany, dmR.OpDrugNo, strYmd)
+        Dim dt As DataTable = modOpenAPI.Get_BsshInfo_st(LogR.NimsKey, OptIndex(optAll, optMy), dmR.SaupKiho, dmR.YoyangKiho, dmR.OpDrugCompany, dmR.OpDrugNo, strYmd)
 
         ' When no table comes back, the grid stays empty and lblCount keeps its previous text.
         If dt Is Nothing = False Then

@@ -66,9 +66,9 @@ Public Class frmSearchPurchase
 
         Select Case SearchIndex
             Case 3
-                dt = Get_PurchaseInfo_pd_v1(LogR.NimsKey, get_OptIndex(optAll, optMy), drugNo, drugName, strBarcode, Ymd)
+                dt = Get_PurchaseInfo_pd_v1(LogR.NimsKey, OptIndex(optAll, optMy), drugNo, drugName, strBarcode, Ymd)
             Case 4
-                dt = Get_acceptinfo_pd_v1(LogR.NimsKey, get_OptIndex(optAll, optMy), drugNo, drugName, strBarcode, Ymd)
+                dt = Get_acceptinfo_pd_v1(LogR.NimsKey, OptIndex(optAll, optMy), drugNo, drugName, strBarcode, Ymd)
         End Select
 
         If dt Is Nothing = False Then

@@ -28,7 +28,7 @@ Public Class frmSearchSeqinfo
 
         Dim strCode As String = Trim(txtCode.Text)
         Dim strYmd As String = Replace(dtiYmd.Text, "-", "")
-        Dim dt As DataTable = Get_SeqInfo(LogR.NimsKey, CStr(get_OptIndex({optNo, optIlno, optRFID})), strCode, str검색번호, strYmd)
+        Dim dt As DataTable = Get_SeqInfo(LogR.NimsKey, CStr(OptIndex({optNo, optIlno, optRFID})), strCode, str검색번호, strYmd)
         If dt IsNot Nothing Then
             pnlTop.Enabled = False
 

@@ -299,7 +299,7 @@ ExitChk:
 
         ' One table per month: the first 6 characters of a yyyyMMdd date select jyyyyyMM. Records
         ' from other months are not looked up.
-        SQL = " SELECT 1 FROM jy" & Left(JyYmd, 6) & vbCrLf &
+        SQL = " SELECT 1 FROM jy" & Strings.Left(JyYmd, 6) & vbCrLf &
               " WHERE jy_auto IN (" & Join(tAutos, ",") & ") " & vbCrLf &
               " AND jy_etc18 = '1' "
 

@@ -211,7 +211,7 @@ Public Class frmToyakChangeBogo
                     Dim PName As String = .Cells(e.Row, .Columns("제품명").Index).Value
                     If ValidityChk(PName, dpR.Code, jNo, ilNo, dpR.Storage, validity) Then
                         ' The stored yyyyMMdd value is shown as yyyy-MM-dd.
-                        .Cells(e.Row, .Columns("유효기간").Index).Value = Left(validity, 4) & "-" & Mid(validity, 5, 2) & "-" & Mid(validity, 7, 2)
+                        .Cells(e.Row, .Columns("유효기간").Index).Value = Strings.Left(validity, 4) & "-" & Mid(validity, 5, 2) & "-" & Mid(validity, 7, 2)
                     End If
                 End If
 

@@ -197,7 +197,7 @@ Public Class frmYangSuBogo
 
         ' Items are built as "NN text", so the first two characters are the transfer code, for
         ' example "03". With nothing selected this is empty and the check below rejects it.
-        dmR.Transfer = Left(cmbYangdoGubun.Text, 2)
+        dmR.Transfer = Strings.Left(cmbYangdoGubun.Text, 2)
 
         dmR.InDate = Format(Now, "yyyyMMddHHmmss")
         ' A ticked box yields "0", the value that skips electronic submission at the save step.

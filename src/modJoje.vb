@@ -90,7 +90,7 @@ Module modJoje
         SQL += " OR ( doctor_jungji <> '' AND doctor_ymd <= '" & SqlValue(Ymd) & "' AND doctor_jungji >= '" & SqlValue(Ymd) & "' )) "
         ' The most recent registration wins, because only the first row is read.
         SQL += " ORDER BY doctor_ymd DESC "
-        Dim dt As DataTable = My_SELECT(Con, SQL, WSREC.DBDir)
+        Dim dt As DataTable = My_SELECT(Connection, SQL, WSREC.DBDir)
 
         If dt.Rows.Count = 0 Then
             JinchalSeek = ""
@@ -118,7 +118,7 @@ Module modJoje
         ' Code '1' is what this function writes as a cancel report, so earlier cancel reports are
         ' never picked up again.
         SQL += " AND dm_bogocode <> '1' "
-        Dim dt As DataTable = My_SELECT(Con, SQL, WSREC.DBDir)
+        Dim dt As DataTable = My_SELECT(Connection, SQL, WSREC.DBDir)
         If dt.Rows.Count = 0 Then
             Msg("취소보고할 정보가 없습니다.", MessageBoxButtons.OK, 1, "")
             dt = Nothing
@@ -160,7 +160,7 @@ Module modJoje
         SQL = " SELECT wj_birthday, wj_sex, " & Decryptsql("wj_jumin", "wjjumin") & " FROM wj "
         SQL += " WHERE wj_chart = '" & SqlValue(Chart) & "' "
 
-        Dim dt As DataTable = My_SELECT(Con, SQL, WSREC.DBDir)
+        Dim dt As DataTable = My_SELECT(Connection, SQL, WSREC.DBDir)
 
         If dt.Rows.Count > 0 Then
             Birthday = Trim(dt.Rows(0).Item("wj_birthday") & "")
@@ -195,7 +195,7 @@ Module modJoje
         SQL += " AND djl_jojeymd = '" & SqlValue(JojeYmd) & "' "
         SQL += " AND djl_jojeno = '" & SqlValue(JojeNo) & "' "
 
-        My_EXECUTE(Con, SQL, WSREC.DBDir)
+        My_EXECUTE(Connection, SQL, WSREC.DBDir)
     End Sub
 
     Friend Function Get_SumInamount(ByVal UserNo As String, ByVal Codes As String) As Decimal
@@ -209,7 +209,7 @@ Module modJoje
         SQL += " AND dpl_code IN (" & Codes & ") "
         SQL += " AND dpl_dc <> '1' "
 
-        Dim dt As DataTable = My_SELECT(Con, SQL, WSREC.DBDir)
+        Dim dt As DataTable = My_SELECT(Connection, SQL, WSREC.DBDir)
         If dt.Rows.Count > 0 Then
             inamount = dt.Rows(0).Item("inamount")
         End If
@@ -232,7 +232,7 @@ Module modJoje
         SQL = " SELECT ys_hmcode, ys_amp FROM ys "
         SQL += " WHERE ys_code = '" & SqlValue(ysCode) & "' "
 
-        Dim dt As DataTable = My_SELECT(Con, SQL, WSREC.DBDir)
+        Dim dt As DataTable = My_SELECT(Connection, SQL, WSREC.DBDir)
         If dt.Rows.Count > 0 Then
             hmCode = Microsoft.VisualBasic.Left(dt.Rows(0).Item("ys_hmcode") & "", 2)
             amp = Trim(dt.Rows(0).Item("ys_amp") & "")
@@ -270,7 +270,7 @@ Module modJoje
         SQL += " AND djl_dc <> '1' "
         SQL += " AND djl_userno <> '' "
 
-        Dim dt As DataTable = My_SELECT(Con, SQL, WSREC.DBDir)
+        Dim dt As DataTable = My_SELECT(Connection, SQL, WSREC.DBDir)
         If dt.Rows.Count > 0 Then
             JojeUserno = Trim(dt.Rows(0).Item("djl_userno") & "")
         End If

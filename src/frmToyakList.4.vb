@@ -347,11 +347,19 @@ Partial Public Class frmToyakList
                             View.Cells(Row, 15).Value = jyRec.Chongto
 
                             ' SetRowHeader repeats the 식별번호 "X" check and runs when a prescription
-                            ' group ends.
+                            ' group ends. It merges the group's rows in the check and 신규 columns
+                            ' and puts the check box and the report button on the group's first row.
                             Dim SetRowHeader = Sub()
                                                    If jyRec.wjEtc15 <> "" AndAlso jyRec.wjEtc15 <> "01" AndAlso jyRec.wjEtc15 <> "1" AndAlso jyRec.wjEtc15 <> "0" AndAlso jyRec.wjEtc15 <> "04" AndAlso jyRec.wjEtc22 = "" Then
                                                        View.Cells(Row, View.Columns("식별번호").Index).Value = "X"
                                                    End If
+                                                   Dim FirstRow As Integer = Row - SpanCount
+                                                   If SpanCount > 0 Then
+                                                       View.AddSpanCell(FirstRow, 0, SpanCount + 1, 1)
+                                                       View.AddSpanCell(FirstRow, View.Columns("신규").Index, SpanCount + 1, 1)
+                                                   End If
+                                                   SpreadChkCell(View.Cells(FirstRow, 0), CheckTrueImg, CheckFalseImg)
+                                                   SpreadImageCell(View.Cells(FirstRow, View.Columns("신규").Index), BogoOkImg)
                                                End Sub
 
                             ' 청보참조 통합 - 코드정리

@@ -310,8 +310,8 @@ Public Class frmInjukSearch
         End With
     End Function
     Private Sub cmbChoice_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbChoice.SelectedIndexChanged
-
-
+        ' The chosen item sets the search key; "통합검색" leaves it to the typed text.
+        comboIndexSeek(cmbChoice.Text)
     End Sub
     Private Function listLoad(Optional ByVal subCode As String = "", Optional ByVal nextSeek As Boolean = False) As Boolean
         Dim nCol As Integer
@@ -368,7 +368,7 @@ Public Class frmInjukSearch
         RECODE = ""
         Me.Close()
     End Sub
-    Private Sub frm인적사항조회New_Activated(sender As Object, e As EventArgs)
+    Private Sub frm인적사항조회New_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         If firstLoad = True Then
             With sprWj
                 .ActiveSheet.SetActiveCell(0, 0)
@@ -377,10 +377,10 @@ Public Class frmInjukSearch
             End With
         End If
     End Sub
-    Private Sub frm인적사항조회New_FormClosed(sender As Object, e As FormClosedEventArgs)
+    Private Sub frm인적사항조회New_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Me.Dispose()
     End Sub
-    Private Sub frm인적사항조회New_Shown(sender As Object, e As EventArgs)
+    Private Sub frm인적사항조회New_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         txtSeek.Focus()
     End Sub
     Private Sub txtSeek_KeyDown(sender As Object, e As KeyEventArgs) Handles txtSeek.KeyDown

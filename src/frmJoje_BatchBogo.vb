@@ -12,6 +12,27 @@ Public Class frmJoje_BatchBogo
     End Sub
 
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
+        ' ListLoad writes over the rows from the top, so the last search's rows go first.
+        sprJojeList.Sheets(0).RowCount = 0
+        ListLoad()
+    End Sub
+
+    Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnExcel_Click(sender As Object, e As EventArgs) Handles btnExcel.Click
+        SaveExcel("조제 일자별 일괄보고(" & Format(dtpYmd.Value, "yyyy-MM-dd") & ")", sprJojeList, True)
+    End Sub
+
+    Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
+        Dim f1 As String = "/fn""돋움""/fz""20""/fb0/fi0/fu0/fk0/fs1"
+        Dim f2 As String = "/fn""돋움""/fz""10""/fb0/fi0/fu0/fk0/fs2"
+
+        Dim head As String = "/c" & f1 & "조제 일자별 일괄보고/n /n "
+        Dim foot As String = "/l" & f2 & "조제일자 : " & Format(dtpYmd.Value, "yyyy-MM-dd") & "/r#Page : /p/n "
+
+        SpreadPrint(sprJojeList, 0, head, foot, True, FarPoint.Win.Spread.PrintHeader.Show, FarPoint.Win.Spread.PrintHeader.Show)
     End Sub
 
     Private Sub ListLoad()

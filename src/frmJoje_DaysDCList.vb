@@ -15,7 +15,7 @@ Public Class frmJoje_DaysDCList
     End Sub
 
     Private Sub frmJoje_DaysDCList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-
+        ListLoad()
     End Sub
 
     Private Sub ListLoad()

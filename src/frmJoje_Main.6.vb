@@ -9,13 +9,15 @@ Partial Public Class frmJoje_Main
         Dim dmUserno As String
 
         dmUserno = modDrugManagement.Check_UserNo(Trim(txtUserSeq.Text), "PMM", LogR.Saup)
-        ' Cancelling the input box gives an empty reason and does not stop the report. Single
-        ' quotes are swapped for backticks before the text is passed on.
-        Dim Jeyu As String = InputBox("`취소보고` 사유를 입력해주세요.", "사유입력")
-        Jeyu = Trim(Replace(Jeyu, "'", "`"))
+        ' frmJoje_Cancel asks the reason and whether to send to Nims; its 종료 button stops the
+        ' report. Single quotes are swapped for backticks before the text is passed on.
+        Dim dlgCancel As New frmJoje_Cancel
+        dlgCancel.ShowDialog()
+        If dlgCancel.Cancel Then Return
+        Dim Jeyu As String = Trim(Replace(dlgCancel.Bigo & "", "'", "`"))
 
-        ' A ticked chkSendNims passes "0" and an unticked one passes "1".
-        If modJoje.CancelBogo(LogR, dmUserno, JojeList.Userno, "PMM", Jeyu, Trim(sprInfo.Tag), IIf(chkSendNims.Checked, "0", "1")) = True Then
+        ' A ticked 'Nims미전송' box passes "0" and an unticked one passes "1".
+        If modJoje.CancelBogo(LogR, dmUserno, JojeList.Userno, "PMM", Jeyu, Trim(sprInfo.Tag), dlgCancel.Send) = True Then
             ' The list record is flagged only after CancelBogo returns True. MemoSave needs
             ' txtUserSeq.Tag, so it runs before Clear.
             modJoje.Update_DrugJojeList(dmUserno, JojeList.Userno, JojeList.JojeYmd, JojeList.JojeNo, "1")

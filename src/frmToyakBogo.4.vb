@@ -120,7 +120,7 @@ ext:
     End Sub
 
 
-    Private Sub optEtc_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optJumin.CheckedChanged, optWeJumin.CheckedChanged, optAirno.CheckedChanged, optSocialno.CheckedChanged, optEtc.CheckedChanged
+    Private Sub optEtc_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles optJumin.CheckedChanged, optWeJumin.CheckedChanged, optAirno.CheckedChanged, optSocialno.CheckedChanged, optEtc.CheckedChanged, optBokji.CheckedChanged
         ' Changes made while the form is still loading are ignored.
         If Formloadchk = False Then
             Return
@@ -136,11 +136,11 @@ ext:
     End Sub
 
     Private Sub optMoomyungnam_CheckedChanged(sender As Object, e As EventArgs) Handles optMoomyungnam.CheckedChanged
-
+        optEtc_CheckedChanged(sender, e)
     End Sub
 
     Private Sub optMoomyungnyeo_CheckedChanged(sender As Object, e As EventArgs) Handles optMoomyungnyeo.CheckedChanged
-
+        optEtc_CheckedChanged(sender, e)
     End Sub
 
 End Class

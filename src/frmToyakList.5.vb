@@ -212,13 +212,13 @@ Partial Public Class frmToyakList
         clsDrugManagement.ReportDtlLoad(LogR, "MCM")
     End Sub
 
-    Private Sub btnStockIoInfo_ft_Click(sender As Object, e As EventArgs)
+    Private Sub btnStockIoInfo_ft_Click(sender As Object, e As EventArgs) Handles btnStockIoInfo_ft.Click
         Dim newDlg As New frmStockIoInfo_ft
         newDlg.LogR = LogR
         newDlg.Show()
     End Sub
 
-    Private Sub btnHomePage_Click(sender As Object, e As EventArgs)
+    Private Sub btnHomePage_Click(sender As Object, e As EventArgs) Handles btnHomePage.Click
         Dim proc As Integer
         proc = Shell("Explorer http://www.nims.or.kr", AppWinStyle.MinimizedFocus, False, -1)
     End Sub

@@ -535,7 +535,7 @@ Public Class frmYangSuBogo
         Me.Close()
     End Sub
 
-    Private Sub txtUSu_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtUSu_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtUSu.KeyPress, txtNSu.KeyPress
 
         If Char.IsDigit(e.KeyChar) = False And e.KeyChar <> Convert.ToChar(Keys.Back) And e.KeyChar <> Convert.ToChar("-") And e.KeyChar <> Convert.ToChar(".") Then
             e.Handled = True
@@ -556,7 +556,7 @@ Public Class frmYangSuBogo
         End If
     End Sub
 
-    Private Sub txtUSu_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtUSu_TextChanged(sender As Object, e As EventArgs) Handles txtUSu.TextChanged, txtNSu.TextChanged
         If IsNumeric(txtUSu.Text) And IsNumeric(txtNSu.Text) Then
             Dim uru As Decimal = CDec(txtUSu.Text)
             Dim nsu As Decimal = CDec(txtNSu.Text)
@@ -611,6 +611,28 @@ Public Class frmYangSuBogo
             pnlPrd.Enabled = False
         Else
             pnlPrd.Enabled = True
+        End If
+    End Sub
+
+    '제조번호/일련번호 조회: 구입보고와 같이 NIMS의 일련번호 정보에서 선택
+    Private Sub btnSearchNo_Click(sender As Object, e As EventArgs) Handles btnJejoNo.Click, btnIlNo.Click
+        If Trim(txtProductCode.Text) = "" Then
+            Msg("제품코드를 먼저 입력해 주세요.", MessageBoxButtons.OK, 1, "")
+            Exit Sub
+        End If
+
+        Dim dlg As New frmSearchSeqinfo
+        If sender.Name = btnIlNo.Name Then dlg.optIlno.Checked = True
+        dlg.LogR = LogR
+        dlg.txtCode.Text = txtProductCode.Text
+        dlg.txtName.Text = txtProductMyung.Text
+        dlg.ShowDialog()
+
+        ' A blank Code means nothing was picked, and the lot fields keep their values.
+        If Trim(dlg.dpR.Code) <> "" Then
+            txtJejoNo.Text = dlg.dpR.JejoNo
+            txtIlNo.Text = dlg.dpR.ilNo
+            If IsDate(Format(Val(dlg.dpR.Validity), "0000-00-00")) Then dtiVal.Value = Format(Val(dlg.dpR.Validity), "0000-00-00")
         End If
     End Sub
 End Class

@@ -1,4 +1,0 @@
-Namespace RSALib
-    Public Class Dispatch : End Class
-    Public Class WebUtil : End Class
-End Namespace

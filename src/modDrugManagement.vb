@@ -117,9 +117,10 @@ Module modDrugManagement
         URIR.ReportCnt = "https://www.nims.or.kr/api/reportcnt.do"
 
         Dim DmSetting As New My.MySettings
-        If DmSetting.URITest = True Then
+        If DmSetting.URITest = True OrElse DmSetting.NimsBaseUrl <> "" Then
             Dim ReplaceUrl = Sub(ByRef URIStr As String)
                                  URIStr = Replace(URIStr, "https://www", "https://test")
+                                 If DmSetting.NimsBaseUrl <> "" Then URIStr = DmSetting.NimsBaseUrl & Mid(URIStr, InStr(9, URIStr, "/"))
                              End Sub
             Call ReplaceUrl(URIR.ProductInfo_kd)
             Call ReplaceUrl(URIR.BsshInfo_st)

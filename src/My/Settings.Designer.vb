@@ -127,6 +127,15 @@ Namespace My
                 Me("URITest") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property NimsBaseUrl() As String
+            Get
+                Return CType(Me("NimsBaseUrl"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

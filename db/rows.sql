@@ -18,8 +18,10 @@ INSERT IGNORE INTO member (user_id, user_pass, user_name, user_bu, user_part, us
 VALUES ('admin', UPPER(SHA2('admin1234', 256)), '관리자', '01', '9', '99991231', '0', DATE_FORMAT(NOW(), '%Y%m%d%H%i%s'));
 
 -- Business 01's NIMS registration, which the login reads (Set_LoginData); no window writes it.
--- The key is the one the NIMS stand-in accepts.
+-- Its NIMS key and encryption key (the RSA modulus in hex) are those of H00000001 in the NIMS
+-- stand-in's data file, stubs/NimsService/NimsData.xml.
 INSERT IGNORE INTO drugmanagementbase (dmb_saup, dmb_drugno, dmb_company, dmb_bogoname, dmb_name,
   dmb_tel, dmb_hptel, dmb_nimsid, dmb_nimskey, dmb_nimsenckey)
-VALUES ('01', 'H00000001', '테스트의원', '관리자', '관리자',
-  '02-000-0000', '010-0000-0000', 'testclinic', 'TESTNIMSKEY', 'TESTNIMSENCKEY');
+VALUES ('01', 'H00000001', '샘플의원', '관리자', '관리자',
+  '02-000-0000', '010-0000-0000', 'H00000001', 'F01A8E9CBB0B40E699F8973F15030CE6',
+  'ABD6B40D440C2404DE2B9C9EEABC330E7288AAC57405FC9CB131D8D9C51D2D9D42764FC51F796AF455DFB0E6F13E31302F1759A4AE59F9588C4C3C9D5A5E8DDC338D12AE4A94B6BBDC119C2245184B529292DAF21189F16DED1702F0DABBB528C80D8BF1595AFB9FB554961551E8D11FB67E0B242ACC28D41ED6FDE73B614C13');

@@ -68,7 +68,7 @@ Public Class frmSearchPurchase
             Case 3
                 dt = Get_PurchaseInfo_pd_v1(LogR.NimsKey, OptIndex(optAll, optMy), drugNo, drugName, strBarcode, Ymd)
             Case 4
-                dt = Get_acceptinfo_pd_v1(LogR.NimsKey, OptIndex(optAll, optMy), drugNo, drugName, strBarcode, Ymd)
+                dt = Get_acceptinfo_pd_v1(LogR.NimsKey, OptIndex(optAll, optMy), drugName, drugNo, strBarcode, Ymd)
         End Select
 
         If dt Is Nothing = False Then

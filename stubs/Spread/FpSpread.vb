@@ -137,6 +137,7 @@ Namespace FarPoint.Win.Spread
         Private _editSheet As SheetView
         Private _editRow, _editCol As Integer
         Private _editOld As Object
+        Private _editStartText As String
         Private _editQuiet As Boolean
 
         Public Sub New()
@@ -796,7 +797,7 @@ Namespace FarPoint.Win.Spread
             Dim sheet = ActiveSheet
             If sheet Is Nothing OrElse sheet.RowCount = 0 Then Return
             Dim ct = BaseCellType.Resolve(sheet.DataArea.CellType(sheet.ActiveRowIndex, sheet.ActiveColumnIndex))
-            If ct.Editor = EditorKind.Text AndAlso CanEdit(sheet, sheet.ActiveRowIndex, sheet.ActiveColumnIndex) Then
+            If ct.Editor = EditorKind.Text AndAlso Not ct.IsReadOnly AndAlso CanEdit(sheet, sheet.ActiveRowIndex, sheet.ActiveColumnIndex) Then
                 BeginEdit(e.KeyChar.ToString())
                 e.Handled = True
             End If
@@ -829,12 +830,14 @@ Namespace FarPoint.Win.Spread
             If sheet Is ActiveSheet Then RaiseEvent EnterCell(Me, New EnterCellEventArgs(Me, sheet.ActiveRowIndex, sheet.ActiveColumnIndex))
         End Sub
 
-        ''' <summary>Whether the user may change the cell: editing modes only, and not a locked cell of a protected sheet.</summary>
+        ''' <summary>
+        ''' Whether the cell may go into edit mode: editing operation modes only, and not a locked
+        ''' cell of a protected sheet. A read-only text cell does, with an editor that takes no typing.
+        ''' </summary>
         Private Function CanEdit(sheet As SheetView, r As Integer, c As Integer) As Boolean
             If Not Enabled OrElse r < 0 OrElse c < 0 OrElse r >= sheet.RowCount OrElse c >= sheet.ColumnCount Then Return False
             If sheet.OperationMode <> OperationMode.Normal AndAlso sheet.OperationMode <> OperationMode.RowMode Then Return False
-            If sheet.Protect AndAlso sheet.DataArea.Locked(r, c) Then Return False
-            Return Not BaseCellType.Resolve(sheet.DataArea.CellType(r, c)).IsReadOnly
+            Return Not (sheet.Protect AndAlso sheet.DataArea.Locked(r, c))
         End Function
 
         ''' <summary>Puts an editor over the active cell: a text box, or a drop-down list for combo cells.</summary>
@@ -851,7 +854,7 @@ Namespace FarPoint.Win.Spread
             Select Case ct.Editor
                 Case EditorKind.Text
                     Dim tb As New TextBox With {.BorderStyle = BorderStyle.None, .Multiline = ct.WrapsText,
-                                                .Font = sheet.DataArea.Font(r, c)}
+                                                .Font = sheet.DataArea.Font(r, c), .ReadOnly = ct.IsReadOnly}
                     If initialText IsNot Nothing Then
                         tb.Text = initialText
                     ElseIf TypeOf ct Is NumberCellType AndAlso value IsNot Nothing AndAlso IsNumeric(value) AndAlso Not TypeOf value Is String Then
@@ -859,6 +862,7 @@ Namespace FarPoint.Win.Spread
                     Else
                         tb.Text = ct.Format(value)
                     End If
+                    _editStartText = If(initialText Is Nothing, tb.Text, Nothing)
                     AddHandler tb.TextChanged, AddressOf Editor_TextChanged
                     AddHandler tb.KeyDown, AddressOf Editor_KeyDown
                     AddHandler tb.LostFocus, AddressOf Editor_LostFocus
@@ -887,6 +891,8 @@ Namespace FarPoint.Win.Spread
             End If
             _editQuiet = False
             RaiseEvent EditModeOn(Me, EventArgs.Empty)
+            ' A handler of EditModeOn may have changed whether the cell takes typing.
+            If tbox IsNot Nothing AndAlso _editor Is tbox Then tbox.ReadOnly = BaseCellType.Resolve(sheet.DataArea.CellType(r, c)).IsReadOnly
             Dim combo = TryCast(_editor, ComboBox)
             If combo IsNot Nothing AndAlso initialText Is Nothing Then combo.DroppedDown = True
         End Sub
@@ -952,7 +958,10 @@ Namespace FarPoint.Win.Spread
             BeginInvoke(New Action(Sub() If sender Is _editor Then EndEdit(True)))
         End Sub
 
-        ''' <summary>Ends editing: keeps the edited value (a number out of range gives the old one back) or restores the old one.</summary>
+        ''' <summary>
+        ''' Ends editing: keeps the edited text as the cell's value (a number out of range gives the
+        ''' old one back; text left as it was keeps the value untouched) or restores the old value.
+        ''' </summary>
         Public Sub EndEdit(commit As Boolean)
             If _editor Is Nothing Then Return
             Dim ed = _editor
@@ -960,7 +969,7 @@ Namespace FarPoint.Win.Spread
             Dim ct = BaseCellType.Resolve(_editSheet.DataArea.CellType(_editRow, _editCol))
             If Not commit Then
                 StoreEdited(_editOld)
-            ElseIf TypeOf ed Is TextBox Then
+            ElseIf TypeOf ed Is TextBox AndAlso ed.Text <> _editStartText Then
                 Dim v = ct.Parse(ed.Text)
                 Dim num = TryCast(ct, NumberCellType)
                 If num IsNot Nothing AndAlso Not num.InRange(v) Then v = _editOld

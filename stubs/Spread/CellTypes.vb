@@ -115,7 +115,7 @@ Namespace FarPoint.Win.Spread.CellType
         Public Property FormatString As String
     End Class
 
-    ''' <summary>A number shown with a fixed count of decimal places, optionally with separators.</summary>
+    ''' <summary>A number shown with a fixed count of decimal places, optionally with separators; text that is no number stays text.</summary>
     Public Class NumberCellType
         Inherits BaseCellType
         Public Property DecimalPlaces As Integer = 2
@@ -144,11 +144,13 @@ Namespace FarPoint.Win.Spread.CellType
             Dim d As Double
             If String.IsNullOrWhiteSpace(text) Then Return Nothing
             If Double.TryParse(text.Replace(",", ""), NumberStyles.Float, CultureInfo.CurrentCulture, d) Then Return d
-            Return Nothing
+            Return text
         End Function
 
+        ''' <summary>Whether an edited value may stay: empty, or a number within the limits.</summary>
         Friend Function InRange(value As Object) As Boolean
             If value Is Nothing Then Return True
+            If TypeOf value Is String Then Return False
             Dim d = CDbl(value)
             Return d >= MinimumValue AndAlso d <= MaximumValue
         End Function

@@ -95,8 +95,6 @@ Namespace FarPoint.Win.Spread.CellType
         Inherits BaseCellType
         Public Property [ReadOnly] As Boolean
         Public Property Multiline As Boolean
-        Public Property WordWrap As Boolean
-        Public Property MaxLength As Integer = 255
         Friend Overrides ReadOnly Property IsReadOnly As Boolean
             Get
                 Return [ReadOnly]
@@ -104,7 +102,7 @@ Namespace FarPoint.Win.Spread.CellType
         End Property
         Friend Overrides ReadOnly Property WrapsText As Boolean
             Get
-                Return Multiline OrElse WordWrap
+                Return Multiline
             End Get
         End Property
     End Class
@@ -120,7 +118,6 @@ Namespace FarPoint.Win.Spread.CellType
         Inherits BaseCellType
         Public Property DecimalPlaces As Integer = 2
         Public Property FixedPoint As Boolean = True
-        Public Property ShowSeparator As Boolean
         Public Property MinimumValue As Double = -99999999999999.0R
         Public Property MaximumValue As Double = 99999999999999.0R
         Public Property [ReadOnly] As Boolean
@@ -135,7 +132,7 @@ Namespace FarPoint.Win.Spread.CellType
             If value Is Nothing OrElse IsDBNull(value) Then Return ""
             If TypeOf value Is Boolean OrElse Not IsNumeric(value) Then Return MyBase.Format(value)
             Dim places = Math.Max(0, DecimalPlaces)
-            Dim fmt = If(ShowSeparator, "#,##0", "0")
+            Dim fmt = "0"
             If places > 0 Then fmt &= "." & New String(If(FixedPoint, "0"c, "#"c), places)
             Return CDbl(value).ToString(fmt, CultureInfo.CurrentCulture)
         End Function
@@ -285,7 +282,6 @@ Namespace FarPoint.Win.Spread.CellType
         Inherits BaseCellType
         Public ReadOnly Property Picture As New CheckBoxPicture
         Public Property FocusRectangle As Integer
-        Public Property Caption As String
 
         Friend Shared Function IsChecked(value As Object) As Boolean
             If value Is Nothing OrElse IsDBNull(value) Then Return False
@@ -325,10 +321,6 @@ Namespace FarPoint.Win.Spread.CellType
             Else
                 ControlPaint.DrawCheckBox(g, box, If(isOn, ButtonState.Checked, ButtonState.Normal) Or ButtonState.Flat Or If(look.Enabled, 0, ButtonState.Inactive))
             End If
-            If Not String.IsNullOrEmpty(Caption) Then
-                DrawText(g, New Rectangle(box.Right + 2, r.Y, Math.Max(0, r.Right - box.Right - 2), r.Height), Caption,
-                         New CellLook With {.Font = look.Font, .ForeColor = look.ForeColor, .HAlign = CellHorizontalAlignment.Left, .VAlign = look.VAlign}, False)
-            End If
         End Sub
     End Class
 
@@ -337,7 +329,6 @@ Namespace FarPoint.Win.Spread.CellType
         Inherits BaseCellType
         Public Property Text As String
         Public Property TextColor As Color = Color.Black
-        Public Property ButtonColor As Color = SystemColors.Control
         Friend Overrides ReadOnly Property Editor As EditorKind
             Get
                 Return EditorKind.Button
@@ -349,9 +340,7 @@ Namespace FarPoint.Win.Spread.CellType
         Friend Overrides Sub Paint(g As Graphics, r As Rectangle, value As Object, text As String, look As CellLook)
             Dim b = Rectangle.Inflate(r, -1, -1)
             If b.Width <= 2 OrElse b.Height <= 2 Then Return
-            Using br As New SolidBrush(ButtonColor)
-                g.FillRectangle(br, b)
-            End Using
+            g.FillRectangle(SystemBrushes.Control, b)
             ControlPaint.DrawBorder3D(g, b, Border3DStyle.Raised)
             DrawText(g, b, Me.Text, New CellLook With {.Font = look.Font, .ForeColor = If(TextColor.IsEmpty, look.ForeColor, TextColor),
                      .HAlign = CellHorizontalAlignment.Center, .VAlign = CellVerticalAlignment.Center, .Enabled = look.Enabled}, False)
@@ -375,39 +364,11 @@ Namespace FarPoint.Win.Spread.CellType
         End Sub
     End Class
 
-    Public Enum EditorValue : [String] : Index : ItemData : End Enum
-
-    ''' <summary>A drop-down list of texts; the value is the text, its index or its item data.</summary>
+    ''' <summary>A drop-down list of texts; the value is the chosen text.</summary>
     Public Class ComboBoxCellType
         Inherits BaseCellType
         Public Property Items As String() = New String() {}
-        Public Property ItemData As String() = New String() {}
-        Public Property EditorValue As EditorValue
         Public Property ListWidth As Integer
-        Public Property Editable As Boolean
-        Public Property MaxDrop As Integer = 8
-
-        Public Overrides Function Format(value As Object) As String
-            If value Is Nothing Then Return ""
-            Select Case EditorValue
-                Case EditorValue.Index
-                    Dim i = CInt(Val(value))
-                    Return If(i >= 0 AndAlso i < Items.Length, Items(i), "")
-                Case EditorValue.ItemData
-                    Dim i = Array.IndexOf(ItemData, CStr(value))
-                    Return If(i >= 0 AndAlso i < Items.Length, Items(i), CStr(value))
-            End Select
-            Return CStr(value)
-        End Function
-
-        Public Overrides Function Parse(text As String) As Object
-            Dim i = Array.IndexOf(Items, text)
-            Select Case EditorValue
-                Case EditorValue.Index : Return If(i >= 0, CObj(i), Nothing)
-                Case EditorValue.ItemData : Return If(i >= 0 AndAlso i < ItemData.Length, ItemData(i), text)
-            End Select
-            Return text
-        End Function
 
         Friend Overrides ReadOnly Property Editor As EditorKind
             Get
@@ -416,7 +377,7 @@ Namespace FarPoint.Win.Spread.CellType
         End Property
 
         Friend Overrides Function ComboItems() As List(Of KeyValuePair(Of String, Object))
-            Return Items.Select(Function(t) New KeyValuePair(Of String, Object)(t, Parse(t))).ToList()
+            Return Items.Select(Function(t) New KeyValuePair(Of String, Object)(t, t)).ToList()
         End Function
     End Class
 End Namespace

@@ -46,9 +46,6 @@ Namespace FarPoint.Win
         Public Sub New(color As Color, width As Integer)
             Me.New(ComplexBorderSideStyle.ThinLine, color) : Me.Width = width
         End Sub
-        Public Sub New(style As ComplexBorderSideStyle, color As Color, width As Integer)
-            Me.New(style, color) : Me.Width = width
-        End Sub
     End Class
 
     ''' <summary>The four sides of a cell border.</summary>
@@ -57,9 +54,6 @@ Namespace FarPoint.Win
         Public Property Top As ComplexBorderSide
         Public Property Right As ComplexBorderSide
         Public Property Bottom As ComplexBorderSide
-        Public Sub New(side As ComplexBorderSide)
-            Me.New(side, side, side, side)
-        End Sub
         Public Sub New(left As ComplexBorderSide, top As ComplexBorderSide, right As ComplexBorderSide, bottom As ComplexBorderSide)
             Me.Left = left : Me.Top = top : Me.Right = right : Me.Bottom = bottom
         End Sub

@@ -84,7 +84,7 @@ Namespace FarPoint.Win.Spread
         Public Sub Put(key As Keystroke, action As Object)
             _map(key.KeyData) = action
         End Sub
-        Public Function [Get](key As Keystroke) As Object
+        Friend Function [Get](key As Keystroke) As Object
             Dim a As Object = Nothing
             _map.TryGetValue(key.KeyData, a)
             Return a
@@ -115,7 +115,6 @@ Namespace FarPoint.Win.Spread
         Public Event TopChange As EventHandler(Of TopChangeEventArgs)
         Public Event EnterCell As EventHandler(Of EnterCellEventArgs)
         Public Event EditModeOn As EventHandler
-        Public Event EditModeOff As EventHandler
         Public Event DialogKey As EventHandler(Of DialogKeyEventArgs)
 
         Private ReadOnly _sheets As SheetViewCollection
@@ -127,7 +126,6 @@ Namespace FarPoint.Win.Spread
         Private ReadOnly _viewTop As New Dictionary(Of SheetView, Integer)
         Private ReadOnly _viewLeft As New Dictionary(Of SheetView, Integer)
         Private _anchorRow As Integer
-        Private ReadOnly _cursors As New Dictionary(Of CursorType, Cursor)
         Private ReadOnly _inputMap As New InputMap
         ' Layout of the last paint.
         Private _rowsAx, _colsAx As Axis
@@ -212,15 +210,10 @@ Namespace FarPoint.Win.Spread
         Public Property EditModeReplace As Boolean
         Public Property PaintSelectionHeader As Boolean = True
 
+        ''' <summary>The cursor for a part of the grid; the normal one is the control's cursor.</summary>
         Public Sub SetCursor(type As CursorType, cursor As Cursor)
-            _cursors(type) = cursor
             If type = CursorType.Normal Then Me.Cursor = cursor
         End Sub
-
-        Public Function GetCursor(type As CursorType) As Cursor
-            Dim c As Cursor = Nothing
-            Return If(_cursors.TryGetValue(type, c), c, Cursors.Default)
-        End Function
 
         Public Function GetInputMap(mode As InputMapMode) As InputMap
             Return _inputMap
@@ -361,17 +354,6 @@ Namespace FarPoint.Win.Spread
             If sheet Is Nothing Then Return
             DoLayout()
             ScrollTo(_rowsAx, Math.Min(_rowsAx.Ordinal(row), MaxStart(_rowsAx, _data.Height)), True)
-        End Sub
-
-        Public Function GetViewportTopRow(viewportIndex As Integer) As Integer
-            Return If(ActiveSheet Is Nothing, 0, ViewTop(ActiveSheet))
-        End Function
-
-        Public Sub SetViewportLeftColumn(viewportIndex As Integer, column As Integer)
-            Dim sheet = ActiveSheet
-            If sheet Is Nothing Then Return
-            DoLayout()
-            ScrollTo(_colsAx, Math.Min(_colsAx.Ordinal(column), MaxStart(_colsAx, _data.Width)), False)
         End Sub
 
         ''' <summary>Scrolls just enough to bring the active cell into view.</summary>
@@ -773,7 +755,7 @@ Namespace FarPoint.Win.Spread
                         RaiseEvent ButtonClicked(Me, New EditorNotifyEventArgs(Me, Nothing, r, c))
                     End If
                 Case Keys.C
-                    If (keyData And Keys.Control) <> 0 Then CopySelection(sheet)
+                    If _inputMap.Get(New Keystroke(key, keyData And Keys.Modifiers)) Is SpreadActions.ClipboardCopyAsString Then CopySelection(sheet)
             End Select
         End Sub
 
@@ -803,7 +785,7 @@ Namespace FarPoint.Win.Spread
             End If
         End Sub
 
-        ''' <summary>Ctrl+C: the selected cells' texts, tab between columns and a line a row.</summary>
+        ''' <summary>Copies the selected cells' texts, tab between columns and a line a row.</summary>
         Private Sub CopySelection(sheet As SheetView)
             Dim range = sheet.GetSelection(0)
             Dim r0 = sheet.ActiveRowIndex, c0 = sheet.ActiveColumnIndex, rn = 1, cn = 1
@@ -962,7 +944,7 @@ Namespace FarPoint.Win.Spread
         ''' Ends editing: keeps the edited text as the cell's value (a number out of range gives the
         ''' old one back; text left as it was keeps the value untouched) or restores the old value.
         ''' </summary>
-        Public Sub EndEdit(commit As Boolean)
+        Friend Sub EndEdit(commit As Boolean)
             If _editor Is Nothing Then Return
             Dim ed = _editor
             _editor = Nothing
@@ -979,14 +961,7 @@ Namespace FarPoint.Win.Spread
             Controls.Remove(ed)
             ed.Dispose()
             If hadFocus Then Focus()
-            RaiseEvent EditModeOff(Me, EventArgs.Empty)
         End Sub
-
-        Public ReadOnly Property IsEditing As Boolean
-            Get
-                Return _editor IsNot Nothing
-            End Get
-        End Property
 #End Region
     End Class
 End Namespace

@@ -10,7 +10,6 @@ Namespace FarPoint.Win.Spread
         Inherits BaseStyleInfo
         Public Value As Object
         Public Tag As Object
-        Public Note As String
         Public RowSpan As Integer = 1
         Public ColumnSpan As Integer = 1
     End Class
@@ -214,17 +213,6 @@ Namespace FarPoint.Win.Spread
             End Get
         End Property
 
-        Public ReadOnly Property Row As Row
-            Get
-                Return If(R1 >= 0 AndAlso R1 < Area.RowCount, Area.RowsObj.List(R1), Nothing)
-            End Get
-        End Property
-        Public ReadOnly Property Column As Column
-            Get
-                Return If(C1 >= 0 AndAlso C1 < Area.ColumnCount, Area.ColsObj.List(C1), Nothing)
-            End Get
-        End Property
-
         Public Property Value As Object
             Get
                 Dim cd = First
@@ -257,16 +245,6 @@ Namespace FarPoint.Win.Spread
             End Get
             Set(v As Object)
                 Apply(Sub(cd) cd.Tag = v)
-            End Set
-        End Property
-
-        Public Property Note As String
-            Get
-                Dim cd = First
-                Return If(cd Is Nothing, Nothing, cd.Note)
-            End Get
-            Set(v As String)
-                Apply(Sub(cd) cd.Note = v)
             End Set
         End Property
 
@@ -404,9 +382,6 @@ Namespace FarPoint.Win.Spread
         Public Function [Get](row As Integer, column As Integer) As Cell
             Return Item(row, column)
         End Function
-        Public Function [Get](row As Integer, column As Integer, row2 As Integer, column2 As Integer) As Cell
-            Return Item(row, column, row2, column2)
-        End Function
     End Class
 
     ''' <summary>A row: height, visibility, tag and its own style.</summary>
@@ -441,7 +416,6 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
         Public Property Tag As Object
-        Public Property Label As String
         Public Property Resizable As Boolean = True
 
         ''' <summary>Takes this row out of its sheet.</summary>
@@ -507,7 +481,6 @@ Namespace FarPoint.Win.Spread
         End Function
         Public Property Tag As Object
         Public Property Resizable As Boolean = True
-        Public Property DataField As String
     End Class
 
     ''' <summary>The rows of an area, with the default row that unset heights come from.</summary>
@@ -531,12 +504,6 @@ Namespace FarPoint.Win.Spread
             End While
         End Sub
 
-        Friend Sub Insert(index As Integer, count As Integer)
-            For i = 0 To count - 1
-                List.Insert(index, New Row With {.Owner = Sheet, .Collection = Me})
-            Next
-        End Sub
-
         Default Public ReadOnly Property Item(index As Integer) As Row
             Get
                 Return List(index)
@@ -553,13 +520,6 @@ Namespace FarPoint.Win.Spread
                 If Me Is Sheet.Rows Then Sheet.RowCount = value Else Resize(value)
             End Set
         End Property
-        ''' <summary>Adds count rows before row (data rows).</summary>
-        Public Sub Add(row As Integer, count As Integer)
-            Sheet.AddRows(row, count)
-        End Sub
-        Public Sub Remove(row As Integer, count As Integer)
-            Sheet.RemoveRows(row, count)
-        End Sub
     End Class
 
     ''' <summary>The columns of an area; a column is found by index, or by its tag or label.</summary>
@@ -597,12 +557,6 @@ Namespace FarPoint.Win.Spread
         End Property
         Public Function [Get](index As Integer) As Column
             Return List(index)
-        End Function
-        Public Function [Get](name As String) As Column
-            Return Item(name)
-        End Function
-        Public Function Contains(name As String) As Boolean
-            Return Item(name) IsNot Nothing
         End Function
         Public ReadOnly Property Count As Integer
             Get

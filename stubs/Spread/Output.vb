@@ -17,8 +17,6 @@ Namespace FarPoint.Win.Spread
         Public Property Right As Integer
         Public Property Top As Integer
         Public Property Bottom As Integer
-        Public Property Header As Integer
-        Public Property Footer As Integer
     End Class
 
     Public MustInherit Class SmartPrintRule
@@ -47,7 +45,6 @@ Namespace FarPoint.Win.Spread
         Public Property Margin As New PrintMargin
         ''' <summary>Header text; "/c", "/l", "/r" align, "/n" breaks the line, "/f..." picks a font.</summary>
         Public Property Header As String
-        Public Property Footer As String
         Public Property Orientation As PrintOrientation
         Public Property Centering As Centering
         Public Property PrintType As PrintType
@@ -55,7 +52,6 @@ Namespace FarPoint.Win.Spread
         Public Property SmartPrintRules As SmartPrintRulesCollection
         Public Property SmartPrintPagesWide As Integer = 1
         Public Property SmartPrintPagesTall As Integer = 1
-        Public Property Printer As String
     End Class
 
     Partial Public Class FpSpread
@@ -80,7 +76,6 @@ Namespace FarPoint.Win.Spread
             Dim rows = Enumerable.Range(0, sheet.RowCount).Where(Function(r) sheet.Rows(r).Visible).ToList()
             Dim nextRow = 0
             Using doc As New PrintDocument
-                If Not String.IsNullOrEmpty(info.Printer) Then doc.PrinterSettings.PrinterName = info.Printer
                 doc.DefaultPageSettings.Landscape = info.Orientation = PrintOrientation.Landscape
                 doc.DefaultPageSettings.Margins = New Margins(info.Margin.Left, info.Margin.Right, info.Margin.Top, info.Margin.Bottom)
                 AddHandler doc.PrintPage,

@@ -25,11 +25,6 @@ Namespace FarPoint.Win.Spread
             Reset()
         End Sub
 
-        Public Sub New(name As String)
-            Reset()
-            SheetName = name
-        End Sub
-
         ''' <summary>Back to an empty sheet with default settings.</summary>
         Public Sub Reset()
             _rows = New Rows(Me, 20)
@@ -157,6 +152,7 @@ Namespace FarPoint.Win.Spread
                 If value = _rows.Count Then Return
                 _rows.Resize(value)
                 _selections.RemoveAll(Function(s) s.Row >= value)
+                If _activeRow >= value Then _activeRow = Math.Max(0, value - 1)
                 DataArea.SpansChanged() : RowHeaderArea.SpansChanged()
                 Touch()
             End Set
@@ -178,20 +174,8 @@ Namespace FarPoint.Win.Spread
 
         ' ---- Values ----
 
-        Public Function GetValue(row As Integer, column As Integer) As Object
-            Return DataArea.Value(row, column)
-        End Function
-        Public Sub SetValue(row As Integer, column As Integer, value As Object)
-            Cells(row, column).Value = value
-        End Sub
-        Public Function GetText(row As Integer, column As Integer) As String
+        Friend Function GetText(row As Integer, column As Integer) As String
             Return DataArea.Text(row, column)
-        End Function
-        Public Sub SetText(row As Integer, column As Integer, value As String)
-            Cells(row, column).Text = value
-        End Sub
-        Public Function GetTag(row As Integer, column As Integer) As Object
-            Return Cells(row, column).Tag
         End Function
 
         ''' <summary>The first cell after startCell (row by row) whose tag equals tag; Nothing if none.</summary>
@@ -211,7 +195,7 @@ Namespace FarPoint.Win.Spread
             Return Nothing
         End Function
 
-        ''' <summary>Index of the last row holding a value (Data), a tag or a style of its own; -1 if none.</summary>
+        ''' <summary>Index of the last row holding a value (Data) or a tag (Tag); -1 if none.</summary>
         Public Function GetLastNonEmptyRow(flag As NonEmptyItemFlag) As Integer
             For r = RowCount - 1 To 0 Step -1
                 Dim d = _rows.List(r).Cells
@@ -219,7 +203,6 @@ Namespace FarPoint.Win.Spread
                 For Each cd In d.Values
                     If (flag And NonEmptyItemFlag.Data) <> 0 AndAlso cd.Value IsNot Nothing AndAlso Not (TypeOf cd.Value Is String AndAlso CStr(cd.Value) = "") Then Return r
                     If (flag And NonEmptyItemFlag.Tag) <> 0 AndAlso cd.Tag IsNot Nothing Then Return r
-                    If (flag And NonEmptyItemFlag.Note) <> 0 AndAlso Not String.IsNullOrEmpty(cd.Note) Then Return r
                 Next
             Next
             Return -1
@@ -246,17 +229,6 @@ Namespace FarPoint.Win.Spread
             Return Math.Max(h, Rows.Default.Height)
         End Function
 
-        ''' <summary>Inserts count empty rows before row.</summary>
-        Public Sub AddRows(row As Integer, count As Integer)
-            If count <= 0 Then Return
-            row = Math.Max(0, Math.Min(row, RowCount))
-            _rows.Insert(row, count)
-            ShiftSelections(row, count)
-            If _activeRow >= row AndAlso _activeRow < RowCount - count Then _activeRow += count
-            DataArea.SpansChanged() : RowHeaderArea.SpansChanged()
-            Touch()
-        End Sub
-
         ''' <summary>Removes count rows from row on.</summary>
         Public Sub RemoveRows(row As Integer, count As Integer)
             If row < 0 OrElse row >= RowCount OrElse count <= 0 Then Return
@@ -270,13 +242,6 @@ Namespace FarPoint.Win.Spread
             End If
             DataArea.SpansChanged() : RowHeaderArea.SpansChanged()
             Touch()
-        End Sub
-
-        Private Sub ShiftSelections(row As Integer, count As Integer)
-            For i = 0 To _selections.Count - 1
-                Dim s = _selections(i)
-                If s.Row >= row Then _selections(i) = New CellRange(s.Row + count, s.Column, s.RowCount, s.ColumnCount)
-            Next
         End Sub
 
         ''' <summary>
@@ -351,12 +316,6 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
 
-        Public ReadOnly Property ActiveCell As Cell
-            Get
-                Return Cells(_activeRow, _activeCol)
-            End Get
-        End Property
-
         ''' <summary>Makes the cell the active one and drops the selection.</summary>
         Public Sub SetActiveCell(row As Integer, column As Integer)
             _selections.Clear()
@@ -376,11 +335,6 @@ Namespace FarPoint.Win.Spread
             Touch()
         End Sub
 
-        Public Sub ClearSelection()
-            _selections.Clear()
-            Touch()
-        End Sub
-
         Public ReadOnly Property SelectionCount As Integer
             Get
                 Return _selections.Count
@@ -395,7 +349,7 @@ Namespace FarPoint.Win.Spread
             Return _selections.ToArray()
         End Function
 
-        Public Function IsSelected(row As Integer, column As Integer) As Boolean
+        Friend Function IsSelected(row As Integer, column As Integer) As Boolean
             Return _selections.Any(Function(s) s.Contains(row, column))
         End Function
 
@@ -415,7 +369,7 @@ Namespace FarPoint.Win.Spread
             _owner = owner
         End Sub
 
-        Public Sub Add(sheet As SheetView)
+        Friend Sub Add(sheet As SheetView)
             sheet.Owner = _owner
             _list.Add(sheet)
             _owner.SheetChanged(sheet)
@@ -424,11 +378,6 @@ Namespace FarPoint.Win.Spread
             For Each s In sheets
                 Add(s)
             Next
-        End Sub
-        Public Sub Remove(sheet As SheetView)
-            _list.Remove(sheet)
-            sheet.Owner = Nothing
-            _owner.SheetChanged(Nothing)
         End Sub
         Public ReadOnly Property Count As Integer
             Get
@@ -445,7 +394,7 @@ Namespace FarPoint.Win.Spread
                 Return _list.FirstOrDefault(Function(s) s.SheetName = name)
             End Get
         End Property
-        Public Function IndexOf(sheet As SheetView) As Integer
+        Friend Function IndexOf(sheet As SheetView) As Integer
             Return _list.IndexOf(sheet)
         End Function
     End Class

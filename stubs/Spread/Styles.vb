@@ -113,9 +113,6 @@ Namespace FarPoint.Win.Spread
         Public Sub New(name As String)
             Me.Name = name
         End Sub
-        Public Sub New(name As String, parent As String)
-            Me.Name = name : Me.Parent = parent
-        End Sub
     End Class
 
     Public Class NamedStyleCollection

@@ -349,7 +349,7 @@ Namespace FarPoint.Win.Spread
             Return _selections.ToArray()
         End Function
 
-        Friend Function IsSelected(row As Integer, column As Integer) As Boolean
+        Public Function IsSelected(row As Integer, column As Integer) As Boolean
             Return _selections.Any(Function(s) s.Contains(row, column))
         End Function
 

@@ -550,7 +550,7 @@ Namespace FarPoint.Win.Spread
         End Property
         Default Public ReadOnly Property Item(name As String) As Column
             Get
-                Dim col = List.FirstOrDefault(Function(c) c.Tag IsNot Nothing AndAlso CStr(c.Tag) = name)
+                Dim col = List.FirstOrDefault(Function(c) c.Tag IsNot Nothing AndAlso Convert.ToString(c.Tag) = name)
                 If col Is Nothing Then col = List.FirstOrDefault(Function(c) c.Label = name)
                 Return col
             End Get

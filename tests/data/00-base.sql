@@ -1,0 +1,1 @@
+-- test data: loaded by ProgramFixture

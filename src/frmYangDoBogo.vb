@@ -409,7 +409,7 @@ Public Class frmYangDoBogo
     Private Sub PrdClear()
         txtJejoNo.Text = ""
         txtIlNo.Text = ""
-        dtiVal.Value = vbNullString
+        dtiVal.Value = Nothing
         txtStorage.Clear()
         txtProductCode.Text = ""
         txtProductMyung.Text = ""

@@ -6,8 +6,9 @@ Imports DrugManagementVB
 Public Class ProgramFixture
     Implements IDisposable
 
-    ' The port that tests/app.config gives the program's NimsBaseUrl setting.
-    Friend Const NimsPort As Integer = 18089
+    ' tests/app.config gives the program's NimsBaseUrl setting port 18089; NIMS_TEST_PORT moves it,
+    ' so that two checkouts can run their tests at once.
+    Friend Shared ReadOnly NimsPort As Integer = CInt(If(Environ("NIMS_TEST_PORT"), "18089"))
     Private ReadOnly Nims As Process
     Private ReadOnly IniCopy As String
 
@@ -34,6 +35,11 @@ Public Class ProgramFixture
                    If Not CBool(Start.GetMethod("ClickSetupSetting", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, Nothing)) Then Throw New Exception("ClickSetupSetting failed: " & String.Join(" / ", Ui.Shown))
                    PathSetting()
                    SiteSetting()
+                   Dim Uri As Object = URIR
+                   For Each Field As FieldInfo In GetType(URIRecord).GetFields()
+                       Field.SetValue(Uri, Replace(CStr(Field.GetValue(Uri)), ":18089/", ":" & NimsPort & "/"))
+                   Next
+                   URIR = CType(Uri, URIRecord)
                End Sub)
         For Each f As String In IO.Directory.GetFiles(IO.Path.Combine(Bin, "data"), "*.sql").OrderBy(Function(x) x)
             My_EXECUTE(Connection, IO.File.ReadAllText(f))

@@ -7,6 +7,9 @@ Friend Module Ui
     Private Host As Control
     Private ReadOnly Answers As New List(Of KeyValuePair(Of String, Action(Of Form)))
     Private ReadOnly Seen As New HashSet(Of Form)
+    ' An exception that an event handler of the program let out, as the program's own
+    ' exception dialog would show it.
+    Private Fault As Exception
     ' The texts of the message boxes and the names of the other dialogs that were shown.
     Friend ReadOnly Shown As New List(Of String)
 
@@ -20,7 +23,8 @@ Friend Module Ui
 
     Friend Function Run(Of T)(Fn As Func(Of T)) As T
         If Host Is Nothing Then Start()
-        Dim Result As T, Fault As Exception = Nothing
+        Dim Result As T
+        Fault = Nothing
         Host.Invoke(New MethodInvoker(Sub()
                                           Try
                                               Result = Fn()
@@ -52,6 +56,7 @@ Friend Module Ui
     Private Sub Start()
         Dim Ready As New Threading.ManualResetEvent(False)
         Dim Thread As New Threading.Thread(Sub()
+                                               AddHandler Application.ThreadException, Sub(s, e) Fault = e.Exception
                                                Host = New Control
                                                Host.CreateControl()
                                                Dim Poll As New Timer With {.Interval = 50}

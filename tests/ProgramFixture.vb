@@ -35,9 +35,12 @@ Public Class ProgramFixture
                    If Not CBool(Start.GetMethod("ClickSetupSetting", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, Nothing)) Then Throw New Exception("ClickSetupSetting failed: " & String.Join(" / ", Ui.Shown))
                    PathSetting()
                    SiteSetting()
-                   Dim Uri As Object = URIR
+                   ' ValueType, not Object: VB hands an Object on as a copy of the boxed record.
+                   Dim Uri As ValueType = URIR
                    For Each Field As FieldInfo In GetType(URIRecord).GetFields()
-                       Field.SetValue(Uri, Replace(CStr(Field.GetValue(Uri)), ":18089/", ":" & NimsPort & "/"))
+                       ' Under Mono the test host does not read the setting, so the base is put here as SiteSetting puts it.
+                       Dim Url As String = CStr(Field.GetValue(Uri))
+                       Field.SetValue(Uri, "http://127.0.0.1:" & NimsPort & Mid(Url, InStr(9, Url, "/")))
                    Next
                    URIR = CType(Uri, URIRecord)
                End Sub)

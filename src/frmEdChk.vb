@@ -83,17 +83,19 @@ Public Class frmEdChk
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
         BogoCancel = 1
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub btnBogo_Click(sender As Object, e As EventArgs) Handles btnBogo.Click
         BogoCancel = 0
         BogoBool = True
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub frmEdChk_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         ' Closing the window without a button counts as stop reporting, so only btnBogo leaves 0.
+        ' The buttons close the window rather than dispose it: under Mono a modal window disposed
+        ' without closing leaves the report window that opened it unable to close.
         If BogoCancel = 0 And BogoBool = False Then
             BogoCancel = 2
         End If
@@ -102,6 +104,6 @@ Public Class frmEdChk
 
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
         BogoCancel = 2
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class

@@ -2163,8 +2163,10 @@ Module modDrugManagement
         Dim Chart As String
         Dim suName As String
 
-        If TypeOf Connection Is MySqlConnection Then
-            Call DllReflection("cspSeek.dll", "clsSeek").InjukSearch(Nothing, Connection, "통합", Value)
+        ' Without the clinic system's cspSeek.dll beside the program, its own search window serves.
+        Dim Seek As Object = If(TypeOf Connection Is MySqlConnection, DllReflection("cspSeek.dll", "clsSeek"), Nothing)
+        If Seek IsNot Nothing Then
+            Call Seek.InjukSearch(Nothing, Connection, "통합", Value)
         Else
             Dim cSeek As New clsDrugManagement
             cSeek.InjukSearch("통합", Value)

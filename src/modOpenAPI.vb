@@ -95,7 +95,7 @@ Module modOpenAPI
 			Dim ValList() As String = Split(ArrSplit, ",", CommaSplitIndex)
 
 			For Each FinalSplit As String In ValList
-				Dim FinalVal() As String = Split(FinalSplit, ":") : FinalVal(0) = Replace(FinalVal(0), """", "")
+				Dim FinalVal() As String = Split(FinalSplit, ":") : FinalVal(0) = Replace(FinalVal(0), """", "") & ""
 				Dim FinalLen As Integer = FinalVal.Length
 
 				If RstTable.Columns.Contains(FinalVal(0)) = True Then

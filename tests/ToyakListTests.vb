@@ -107,7 +107,8 @@ Public Class ToyakListTests
                End Sub)
     End Sub
 
-    ' Ticks the charts' prescriptions on the list and reports them at once from the safe S0002.
+    ' Ticks the charts' prescriptions on the list (the box stands on a prescription's first row)
+    ' and reports them at once from the safe S0002.
     Private Shared Sub ReportBatch(ParamArray Charts() As String)
         Buy()
         Inside(Of frmToyakListAmount)(Sub(a)
@@ -118,7 +119,7 @@ Public Class ToyakListTests
                    Dim f = OpenList()
                    With f.sprList.Sheets("미처리")
                        For r = 0 To .RowCount - 1
-                           If Charts.Contains(CStr(.Cells(r, 2).Value)) Then .Cells(r, 0).Value = True
+                           If Charts.Contains(CStr(.Cells(r, 2).Value)) AndAlso TypeOf .Cells(r, 0).CellType Is CellType.CheckBoxCellType Then .Cells(r, 0).Value = True
                        Next
                    End With
                    f.btnBatch.PerformClick()
@@ -286,10 +287,13 @@ Public Class ToyakListTests
         Assert.Contains("2026-11-10 13000003 투약수동 - 수동(사용자선택) 제품 포함 건", Shown)
         Assert.Contains("2026-11-10 13000004 투약미매칭 - 제품코드 매칭 필요", Shown)
         Assert.Contains("2026-11-10 13000012 재고부족 - 재고 수량 부족", Shown)
-        Assert.Equal(1, Reports("13000002").Rows.Count)
+        ' 13000002's two lines are one report.
+        Dim dm = Reports("13000002")
+        Assert.Equal(1, dm.Rows.Count)
+        Assert.Equal(2, dm.Rows(0)("dm_rnd"))
         Assert.Equal(0, Reports("13000003").Rows.Count + Reports("13000004").Rows.Count + Reports("13000012").Rows.Count)
-        Assert.Equal("1", Reported(1300002))
-        Assert.Equal(Stock - 2, NimsStock("T13Y001"))
+        Assert.Equal("1 1", Reported(1300002) & " " & Reported(1300017))
+        Assert.Equal(Stock - 3, NimsStock("T13Y001"))
     End Sub
 
     <Fact>

@@ -56,7 +56,7 @@ INSERT INTO sw (wj_chart, wj_suname, wj_birthday, wj_sex, bh_yuhyung) VALUES
   ('13000003', '투약수동', '19800103', '1', '11'), ('13000004', '투약미매칭', '19800104', '1', '11');
 
 -- The prescriptions of November 2026 (outpatient unless said): 13000001 and 13000011 half an
--- ampoule (the rest thrown away), 13000002 two ampoules, 13000003 the tablets chosen by hand,
+-- ampoule (the rest thrown away), 13000002 two lines of three ampoules, 13000003 the tablets chosen by hand,
 -- 13000004 the unmatched drug, 13000005 and 13000006 one ampoule each, 13000007 a foreigner,
 -- 13000008 from the expired lot, 13000009 an inpatient, 13000012 more than the stock holds,
 -- 13000013-13000015 one ampoule each, 13000016 two days of T13004.
@@ -86,12 +86,13 @@ INSERT INTO jinryo01.jy202611 (jy_auto, jy_jrauto, jy_saup, jy_ymd, jy_chart, jy
   (1300013, 1300013, '01', '20261110', '13000013', '11', '2', 'T13', 'T13001', '티미다졸람주', '04', 1, 1, 1, 1, 'W', '', '1', '0', ''),
   (1300014, 1300014, '01', '20261110', '13000014', '11', '2', 'T13', 'T13001', '티미다졸람주', '04', 1, 1, 1, 1, 'W', '', '1', '0', ''),
   (1300015, 1300015, '01', '20261110', '13000015', '11', '2', 'T13', 'T13001', '티미다졸람주', '04', 1, 1, 1, 1, 'W', '', '1', '0', ''),
-  (1300016, 1300016, '01', '20261110', '13000016', '11', '2', 'T13', 'T13004', '티조회정', '01', 1, 1, 2, 1, 'W', '', '1', '0', '');
+  (1300016, 1300016, '01', '20261110', '13000016', '11', '2', 'T13', 'T13004', '티조회정', '01', 1, 1, 2, 1, 'W', '', '1', '0', ''),
+  (1300017, 1300002, '01', '20261110', '13000002', '11', '2', 'T13', 'T13001', '티미다졸람주', '04', 1, 1, 1, 1, 'W', '', '1', '0', '');
 INSERT INTO jinryo01.js202611 (js_jrauto, js_saup, js_weibgu, js_chart, js_yuhyung, js_dd, js_symd, js_dup, js_skcode)
-  SELECT jy_jrauto, '01', jy_weibgu, jy_chart, '11', '10', '20261110', 1, 'f20' FROM jinryo01.jy202611 WHERE jy_auto BETWEEN 1300000 AND 1300999;
+  SELECT jy_jrauto, '01', jy_weibgu, jy_chart, '11', '10', '20261110', 1, 'f20' FROM jinryo01.jy202611 WHERE jy_auto = jy_jrauto AND jy_auto BETWEEN 1300000 AND 1300999;
 DELETE FROM durlist WHERE dl_chart BETWEEN '13000001' AND '13000099';
 INSERT INTO durlist (dl_saup, dl_chart, dl_weibgu, dl_ymd, dl_yuhyung, dl_tewonday, dl_dc, dl_inout, dl_jinchal, dl_gyobu, dl_skcode)
-  SELECT '01', jy_chart, jy_weibgu, '20261110', '11', '0', '0', '1', 'T13', CAST(jy_auto - 1300000 AS CHAR), '' FROM jinryo01.jy202611 WHERE jy_auto BETWEEN 1300000 AND 1300999;
+  SELECT '01', jy_chart, jy_weibgu, '20261110', '11', '0', '0', '1', 'T13', CAST(jy_jrauto - 1300000 AS CHAR), '' FROM jinryo01.jy202611 WHERE jy_auto = jy_jrauto AND jy_auto BETWEEN 1300000 AND 1300999;
 
 -- Expected use: chart 13000010 takes T13001 tomorrow, 1 a day for 3 days.
 EXECUTE IMMEDIATE CONCAT('CREATE TABLE IF NOT EXISTS jinryo01.jy', DATE_FORMAT(NOW() + INTERVAL 1 DAY, '%Y%m'), ' LIKE jinryo01.jy');

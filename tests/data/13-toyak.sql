@@ -63,7 +63,7 @@ INSERT INTO sw (wj_chart, wj_suname, wj_birthday, wj_sex, bh_yuhyung) VALUES
 CREATE TABLE IF NOT EXISTS jinryo01.jy202611 LIKE jinryo01.jy;
 CREATE TABLE IF NOT EXISTS jinryo01.jr202611 LIKE jinryo01.jr;
 CREATE TABLE IF NOT EXISTS jinryo01.js202611 LIKE jinryo01.js;
-DELETE FROM jinryo01.jy202611 WHERE jy_auto BETWEEN 1300000 AND 1300999;
+DELETE FROM jinryo01.jy202611 WHERE jy_auto BETWEEN 1300000 AND 1300999 OR jy_chart BETWEEN '13000001' AND '13000099';
 DELETE FROM jinryo01.jr202611 WHERE jr_auto BETWEEN 1300000 AND 1300999;
 DELETE FROM jinryo01.js202611 WHERE js_chart BETWEEN '13000001' AND '13000099';
 INSERT INTO jinryo01.jr202611 (jr_auto, jr_suname) VALUES
@@ -96,7 +96,7 @@ INSERT INTO durlist (dl_saup, dl_chart, dl_weibgu, dl_ymd, dl_yuhyung, dl_tewond
 
 -- Expected use: chart 13000010 takes T13001 tomorrow, 1 a day for 3 days.
 EXECUTE IMMEDIATE CONCAT('CREATE TABLE IF NOT EXISTS jinryo01.jy', DATE_FORMAT(NOW() + INTERVAL 1 DAY, '%Y%m'), ' LIKE jinryo01.jy');
-EXECUTE IMMEDIATE CONCAT('DELETE FROM jinryo01.jy', DATE_FORMAT(NOW() + INTERVAL 1 DAY, '%Y%m'), ' WHERE jy_auto BETWEEN 1300000 AND 1300999');
+EXECUTE IMMEDIATE CONCAT('DELETE FROM jinryo01.jy', DATE_FORMAT(NOW() + INTERVAL 1 DAY, '%Y%m'), ' WHERE jy_chart BETWEEN ''13000001'' AND ''13000099''');
 EXECUTE IMMEDIATE CONCAT('INSERT INTO jinryo01.jy', DATE_FORMAT(NOW() + INTERVAL 1 DAY, '%Y%m'),
-  ' (jy_auto, jy_saup, jy_ymd, jy_chart, jy_weibgu, jy_jinchal, jy_yscode, jy_myung, jy_ilto, jy_haesu, jy_chongto, jy_wecode, jy_gu, jy_dc) VALUES (1300010, ''01'', ''',
+  ' (jy_saup, jy_ymd, jy_chart, jy_weibgu, jy_jinchal, jy_yscode, jy_myung, jy_ilto, jy_haesu, jy_chongto, jy_wecode, jy_gu, jy_dc) VALUES (''01'', ''',
   DATE_FORMAT(NOW() + INTERVAL 1 DAY, '%Y%m%d'), ''', ''13000010'', ''2'', ''13'', ''T13001'', ''티미다졸람주'', 1, 1, 3, ''W'', ''1'', ''0'')');

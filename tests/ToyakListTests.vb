@@ -81,10 +81,10 @@ Public Class ToyakListTests
         Return f
     End Function
 
-    ' In frmToyakBogo: picks the first prescribed drug, ticks the lot (which fills in the amounts)
-    ' and adds it to the report.
+    ' In frmToyakBogo: picks the prescribed ampoules (T13001), ticks the lot (which fills in the
+    ' amounts) and adds it to the report.
     Private Shared Sub AddLot(b As frmToyakBogo, Lot As String)
-        ClickCell(b.sprYsList, 0, 0)
+        ClickCell(b.sprYsList, Enumerable.Range(0, b.sprYsList.Sheets(0).RowCount).First(Function(i) CStr(b.sprYsList.Sheets(0).Cells(i, 0).Value) = "T13001"), 0)
         Dim Sheet = b.sprYsListSub.Sheets(0)
         Dim r = RowOf(Sheet, "제조번호", Lot)
         Sheet.Cells(r, 0).Value = True
@@ -231,7 +231,12 @@ Public Class ToyakListTests
         ' Another user reports 13000015 while the dialog is open.
         ReportByHand("13000015", "T13LOT-A", Sub(b) My_EXECUTE(Connection, "UPDATE jinryo01.jy202611 SET jy_etc18 = '1' WHERE jy_auto = 1300015"))
         Assert.Contains("이미 보고완료된 데이터가 존재합니다.", ShownSince(Count))
-        Assert.Equal(0, Reports("13000012").Rows.Count + Reports("13000015").Rows.Count)
+        ' Only the ampoule of 13000018 is added: a part report needs a reason.
+        Ui.ExpectMessage(DialogResult.Yes)
+        ReportByHand("13000018", "T13LOT-A")
+        Assert.Contains("아직 등록되지 않은 제품이 존재합니다.", ShownSince(Count))
+        Assert.Contains("사유를 입력하지 않으면 부분 보고를 할 수 없습니다.", ShownSince(Count))
+        Assert.Equal(0, Reports("13000012").Rows.Count + Reports("13000015").Rows.Count + Reports("13000018").Rows.Count)
     End Sub
 
     <Fact>

@@ -50,7 +50,8 @@ INSERT INTO wj (wj_chart, wj_suname, wj_birthday, wj_sex, wj_jumin, wj_etc15, wj
   ('13000013', '미완보고', '19800113', '1', '8001131234567', '', ''),
   ('13000014', '연결실패', '19800114', '2', '8001142234567', '', ''),
   ('13000015', '이미보고', '19800115', '1', '8001151234567', '', ''),
-  ('13000016', '코드조회', '19800116', '2', '8001162234567', '', '');
+  ('13000016', '코드조회', '19800116', '2', '8001162234567', '', ''),
+  ('13000018', '부분보고', '19800118', '2', '8001182234567', '', '');
 DELETE FROM sw WHERE wj_chart BETWEEN '13000001' AND '13000099';
 INSERT INTO sw (wj_chart, wj_suname, wj_birthday, wj_sex, bh_yuhyung) VALUES
   ('13000003', '투약수동', '19800103', '1', '11'), ('13000004', '투약미매칭', '19800104', '1', '11');
@@ -59,7 +60,8 @@ INSERT INTO sw (wj_chart, wj_suname, wj_birthday, wj_sex, bh_yuhyung) VALUES
 -- ampoule (the rest thrown away), 13000002 two lines of three ampoules, 13000003 the tablets chosen by hand,
 -- 13000004 the unmatched drug, 13000005 and 13000006 one ampoule each, 13000007 a foreigner,
 -- 13000008 from the expired lot, 13000009 an inpatient, 13000012 more than the stock holds,
--- 13000013-13000015 one ampoule each, 13000016 two days of T13004.
+-- 13000013-13000015 one ampoule each, 13000016 two days of T13004, 13000018 an ampoule and a
+-- tablet.
 CREATE TABLE IF NOT EXISTS jinryo01.jy202611 LIKE jinryo01.jy;
 CREATE TABLE IF NOT EXISTS jinryo01.jr202611 LIKE jinryo01.jr;
 CREATE TABLE IF NOT EXISTS jinryo01.js202611 LIKE jinryo01.js;
@@ -69,7 +71,7 @@ DELETE FROM jinryo01.js202611 WHERE js_chart BETWEEN '13000001' AND '13000099';
 INSERT INTO jinryo01.jr202611 (jr_auto, jr_suname) VALUES
   (1300001, '투약일반'), (1300002, '투약일괄'), (1300003, '투약수동'), (1300004, '투약미매칭'), (1300005, '투약변경'),
   (1300006, '투약취소'), (1300007, '외국환자'), (1300008, '기한지남'), (1300009, '입원환자'), (1300011, '폐기환자'),
-  (1300012, '재고부족'), (1300013, '미완보고'), (1300014, '연결실패'), (1300015, '이미보고'), (1300016, '코드조회');
+  (1300012, '재고부족'), (1300013, '미완보고'), (1300014, '연결실패'), (1300015, '이미보고'), (1300016, '코드조회'), (1300018, '부분보고');
 INSERT INTO jinryo01.jy202611 (jy_auto, jy_jrauto, jy_saup, jy_ymd, jy_chart, jy_yuhyung, jy_weibgu, jy_jinchal, jy_yscode, jy_myung,
   jy_hcode, jy_ilto, jy_haesu, jy_chongto, jy_htoyak, jy_wecode, jy_dpgubun, jy_gu, jy_dc, jy_etc18) VALUES
   (1300001, 1300001, '01', '20261110', '13000001', '11', '2', 'T13', 'T13001', '티미다졸람주', '04', 0.5, 1, 1, 0.5, 'W', '', '1', '0', ''),
@@ -87,7 +89,9 @@ INSERT INTO jinryo01.jy202611 (jy_auto, jy_jrauto, jy_saup, jy_ymd, jy_chart, jy
   (1300014, 1300014, '01', '20261110', '13000014', '11', '2', 'T13', 'T13001', '티미다졸람주', '04', 1, 1, 1, 1, 'W', '', '1', '0', ''),
   (1300015, 1300015, '01', '20261110', '13000015', '11', '2', 'T13', 'T13001', '티미다졸람주', '04', 1, 1, 1, 1, 'W', '', '1', '0', ''),
   (1300016, 1300016, '01', '20261110', '13000016', '11', '2', 'T13', 'T13004', '티조회정', '01', 1, 1, 2, 1, 'W', '', '1', '0', ''),
-  (1300017, 1300002, '01', '20261110', '13000002', '11', '2', 'T13', 'T13001', '티미다졸람주', '04', 1, 1, 1, 1, 'W', '', '1', '0', '');
+  (1300017, 1300002, '01', '20261110', '13000002', '11', '2', 'T13', 'T13001', '티미다졸람주', '04', 1, 1, 1, 1, 'W', '', '1', '0', ''),
+  (1300018, 1300018, '01', '20261110', '13000018', '11', '2', 'T13', 'T13001', '티미다졸람주', '04', 1, 1, 1, 1, 'W', '', '1', '0', ''),
+  (1300019, 1300018, '01', '20261110', '13000018', '11', '2', 'T13', 'T13002', '티알프라졸람정', '01', 1, 1, 1, 1, 'W', '', '1', '0', '');
 INSERT INTO jinryo01.js202611 (js_jrauto, js_saup, js_weibgu, js_chart, js_yuhyung, js_dd, js_symd, js_dup, js_skcode)
   SELECT jy_jrauto, '01', jy_weibgu, jy_chart, '11', '10', '20261110', 1, 'f20' FROM jinryo01.jy202611 WHERE jy_auto = jy_jrauto AND jy_auto BETWEEN 1300000 AND 1300999;
 DELETE FROM durlist WHERE dl_chart BETWEEN '13000001' AND '13000099';

@@ -1,9 +1,10 @@
 ' Stand-in for the FarPoint / GrapeCity Spread grid: printing settings (PrintInfo, smart print rules)
 ' and the grid's output - PrintSheet / SafePrint and SaveExcel. All output bodies live in this file.
 Imports System.Drawing.Printing
-Imports System.IO
 Imports System.Text
+Imports FarPoint.Win.Spread.CellType
 Imports FarPoint.Win.Spread.Model
+Imports MiniExcelLibs
 
 Namespace FarPoint.Win.Spread
     Public Enum PrintHeader : Show : Hide : Inherit : End Enum
@@ -150,25 +151,37 @@ Namespace FarPoint.Win.Spread
         End Function
 
         ''' <summary>
-        ''' Saves the active sheet's shown cells as comma separated text (UTF-8), with the column
-        ''' labels as the first line unless includeHeaders is None.
+        ''' Saves the active sheet as an Excel workbook (.xlsx, whatever the file's name ends with): the
+        ''' texts of the shown rows and columns, under the column header rows' own texts and beside the
+        ''' row header's own texts as includeHeaders asks.
         ''' </summary>
         Public Function SaveExcel(fileName As String, includeHeaders As IncludeHeaders) As Boolean
             EndEdit(True)
             Dim sheet = ActiveSheet
             If sheet Is Nothing Then Return False
             Dim cols = Enumerable.Range(0, sheet.ColumnCount).Where(Function(c) sheet.Columns(c).Visible).ToList()
-            Dim quote = Function(s As String) If(s.IndexOfAny({","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0, """" & s.Replace("""", """""") & """", s)
-            Dim sb As New StringBuilder
-            If includeHeaders <> IncludeHeaders.None AndAlso includeHeaders <> IncludeHeaders.RowHeadersCustomOnly Then
-                sb.AppendLine(String.Join(",", cols.Select(Function(c) quote(If(sheet.Columns(c).Label, "")))))
+            Dim rhCols = If(includeHeaders = IncludeHeaders.RowHeadersCustomOnly OrElse includeHeaders = IncludeHeaders.BothCustomOnly,
+                            Enumerable.Range(0, sheet.RowHeaderArea.ColumnCount).Where(Function(c) sheet.RowHeader.Columns(c).Visible).ToList(), New List(Of Integer))
+            Dim custom = Function(area As Area, r As Integer, c As Integer) If(area.Value(r, c) Is Nothing, "", BaseCellType.Resolve(Nothing).Format(area.Value(r, c)))
+            Dim table As New List(Of Dictionary(Of String, Object))
+            Dim addRow = Sub(texts As IEnumerable(Of String))
+                             Dim d As New Dictionary(Of String, Object)
+                             For Each t In texts
+                                 d.Add(CStr(d.Count), t)
+                             Next
+                             table.Add(d)
+                         End Sub
+            If includeHeaders = IncludeHeaders.ColumnHeadersCustomOnly OrElse includeHeaders = IncludeHeaders.BothCustomOnly Then
+                For r = 0 To sheet.HeaderArea.RowCount - 1
+                    Dim rr = r
+                    If sheet.ColumnHeader.Rows(r).Visible Then addRow(rhCols.Select(Function(c) "").Concat(cols.Select(Function(c) custom(sheet.HeaderArea, rr, c))))
+                Next
             End If
             For r = 0 To sheet.RowCount - 1
-                If Not sheet.Rows(r).Visible Then Continue For
                 Dim rr = r
-                sb.AppendLine(String.Join(",", cols.Select(Function(c) quote(sheet.GetText(rr, c)))))
+                If sheet.Rows(r).Visible Then addRow(rhCols.Select(Function(c) custom(sheet.RowHeaderArea, rr, c)).Concat(cols.Select(Function(c) sheet.GetText(rr, c))))
             Next
-            File.WriteAllText(fileName, sb.ToString(), New UTF8Encoding(True))
+            MiniExcel.SaveAs(fileName, table, printHeader:=False, sheetName:=sheet.SheetName, excelType:=ExcelType.XLSX, overwriteFile:=True)
             Return True
         End Function
     End Class

@@ -475,7 +475,7 @@ Namespace FarPoint.Win.Spread
                 selected = (area.Kind = AreaKind.RowHeader AndAlso r = sheet.ActiveRowIndex) OrElse
                            (area.Kind = AreaKind.ColumnHeader AndAlso c = sheet.ActiveColumnIndex AndAlso sheet.OperationMode = OperationMode.Normal)
             End If
-            If selected Then back = Blend(back, If(isData, SystemColors.Highlight, Color.FromArgb(255, 200, 120)), If(isData, 0.28, 0.35))
+            If selected AndAlso Not _printing Then back = Blend(back, If(isData, SystemColors.Highlight, Color.FromArgb(255, 200, 120)), If(isData, 0.28, 0.35))
             Using br As New SolidBrush(back)
                 g.FillRectangle(br, rect)
             End Using
@@ -498,7 +498,7 @@ Namespace FarPoint.Win.Spread
             End If
             Dim v = area.VAlign(r, c)
             If v = CellVerticalAlignment.General OrElse v = CellVerticalAlignment.Justify OrElse v = CellVerticalAlignment.Distributed Then v = CellVerticalAlignment.Center
-            Dim look As New CellLook With {.Font = area.Font(r, c), .ForeColor = fore, .HAlign = h, .VAlign = v, .Enabled = Enabled}
+            Dim look As New CellLook With {.Font = PrintFont(area.Font(r, c)), .ForeColor = fore, .HAlign = h, .VAlign = v, .Enabled = Enabled}
             Dim state = g.Save()
             g.IntersectClip(rect)
             ct.Paint(g, rect, value, text, look)

@@ -44,7 +44,7 @@ Namespace FarPoint.Win.Spread
         Public Property ShowRowHeader As PrintHeader
         Public Property ShowColumnHeader As PrintHeader
         Public Property Margin As New PrintMargin
-        ''' <summary>Header text; "/c", "/l", "/r" align, "/n" breaks the line, "/f..." picks a font.</summary>
+        ''' <summary>Header text; "/c", "/l", "/r" align, "/n" breaks the line, "/p" is the page number, "/f..." picks a font.</summary>
         Public Property Header As String
         Public Property Orientation As PrintOrientation
         Public Property Centering As Centering
@@ -56,6 +56,20 @@ Namespace FarPoint.Win.Spread
     End Class
 
     Partial Public Class FpSpread
+        ' Set while a sheet prints: cells are drawn without the selection's highlight, in print fonts.
+        Private _printing As Boolean
+        Private ReadOnly _printFonts As New Dictionary(Of Font, Font)
+
+        ''' <summary>
+        ''' The font a cell is drawn with. A page is drawn in points and a grid pixel there is 3/4 point,
+        ''' so while printing a cell's font is 4/3 its size to keep its size to the cell.
+        ''' </summary>
+        Friend Function PrintFont(f As Font) As Font
+            If Not _printing Then Return f
+            If Not _printFonts.ContainsKey(f) Then _printFonts(f) = New Font(f.FontFamily, f.SizeInPoints * 4 / 3, f.Style, GraphicsUnit.Point, f.GdiCharSet)
+            Return _printFonts(f)
+        End Function
+
         ''' <summary>Prints a sheet of the grid; a failure to print is reported, not thrown.</summary>
         Public Shared Sub SafePrint(spread As FpSpread, sheetIndex As Integer)
             Try
@@ -66,88 +80,198 @@ Namespace FarPoint.Win.Spread
         End Sub
 
         ''' <summary>
-        ''' Prints the sheet's shown columns and rows (with the column header when asked) under the
-        ''' header text, scaled to the page width, as many pages as the rows need.
+        ''' Prints the sheet on the default printer: on each page the header text, then the column
+        ''' header (and row header, as PrintInfo asks) over the rows that fit, the shown columns and
+        ''' rows drawn as the grid draws them, scaled as the smart print rule asks.
         ''' </summary>
         Public Sub PrintSheet(sheetIndex As Integer)
             EndEdit(True)
             Dim sheet = _sheets(sheetIndex)
             Dim info = sheet.PrintInfo
-            Dim cols = Enumerable.Range(0, sheet.ColumnCount).Where(Function(c) sheet.Columns(c).Visible AndAlso sheet.Columns(c).Width > 0).ToList()
-            Dim rows = Enumerable.Range(0, sheet.RowCount).Where(Function(r) sheet.Rows(r).Visible).ToList()
-            Dim nextRow = 0
+            Dim rows As New Axis, cols As New Axis With {.Limit = Integer.MaxValue}
+            Dim hdrRows As New Axis With {.Limit = Integer.MaxValue}, rhCols As New Axis With {.Limit = Integer.MaxValue}
+            For Each col In sheet.DataArea.ColsObj.List
+                If col.Visible AndAlso col.Width > 0 Then cols.Add(col.Index, CInt(col.Width))
+            Next
+            For Each row In sheet.DataArea.RowsObj.List
+                If row.Visible Then rows.Add(row.Index, CInt(row.Height))
+            Next
+            If info.ShowColumnHeader = PrintHeader.Show OrElse (info.ShowColumnHeader = PrintHeader.Inherit AndAlso sheet.ColumnHeader.Visible) Then
+                For Each row In sheet.HeaderArea.RowsObj.List
+                    If row.Visible Then hdrRows.Add(row.Index, CInt(row.Height))
+                Next
+            End If
+            If info.ShowRowHeader = PrintHeader.Show OrElse (info.ShowRowHeader = PrintHeader.Inherit AndAlso sheet.RowHeader.Visible) Then
+                For Each col In sheet.RowHeaderArea.ColsObj.List
+                    If col.Visible Then rhCols.Add(col.Index, CInt(col.Width))
+                Next
+            End If
+            cols.Origin = rhCols.Total : rows.Origin = hdrRows.Total
+            Dim tableWidth = rhCols.Total + cols.Total
+            Dim lines = HeaderLines(info.Header, Font)
+            Dim zoom As Single = 0, pageNo = 0
             Using doc As New PrintDocument
-                doc.DefaultPageSettings.Landscape = info.Orientation = PrintOrientation.Landscape
+                ' A landscape sheet is drawn turned a quarter on a portrait page: Mono, asked for a
+                ' landscape page, also tells CUPS "landscape", which turns every page after the first.
+                Dim landscape = info.Orientation = PrintOrientation.Landscape
                 doc.DefaultPageSettings.Margins = New Margins(info.Margin.Left, info.Margin.Right, info.Margin.Top, info.Margin.Bottom)
                 AddHandler doc.PrintPage,
                     Sub(s, e)
-                        Dim g = e.Graphics, area = e.MarginBounds
-                        Dim y As Single = area.Top
-                        For Each line In HeaderLines(info.Header)
-                            Dim f As New StringFormat With {.Alignment = line.Item1}
-                            g.DrawString(line.Item2, Font, Brushes.Black, New RectangleF(area.Left, y, area.Width, Font.Height), f)
-                            y += Font.Height
-                        Next
-                        Dim total = cols.Sum(Function(c) sheet.Columns(c).Width)
-                        Dim scale = If(total > area.Width, CSng(area.Width / total), 1.0F)
-                        Dim x0 As Single = area.Left
-                        If info.Centering = Centering.Horizontal OrElse info.Centering = Centering.Both Then x0 += (area.Width - total * scale) / 2
-                        Dim drawRow = Sub(texts As Func(Of Integer, String), h As Single)
-                                          Dim x = x0
-                                          For Each c In cols
-                                              Dim w = sheet.Columns(c).Width * scale
-                                              Dim cell As New RectangleF(x, y, w, h)
-                                              g.DrawRectangle(Pens.Gray, x, y, w, h)
-                                              Using sf As New StringFormat With {.LineAlignment = StringAlignment.Center, .FormatFlags = StringFormatFlags.NoWrap}
-                                                  Using f As New Font(Font.FontFamily, Font.Size * scale)
-                                                      g.DrawString(texts(c), f, Brushes.Black, cell, sf)
-                                                  End Using
-                                              End Using
-                                              x += w
-                                          Next
-                                          y += h
-                                      End Sub
-                        If info.ShowColumnHeader <> PrintHeader.Hide Then
-                            drawRow(Function(c) If(sheet.Columns(c).Label, ""), sheet.ColumnHeader.Rows.Default.Height * scale)
+                        Dim g = e.Graphics
+                        ' Drawn in points: paper and margins come in 1/100 inch, the grid in pixels (1/96
+                        ' inch). Mono hands every page the same Graphics, so its transform starts afresh.
+                        g.PageUnit = GraphicsUnit.Point
+                        g.ResetTransform()
+                        Dim ps = e.PageSettings, mg = e.PageSettings.Margins
+                        Dim paper As New SizeF(ps.PaperSize.Width * 0.72F, ps.PaperSize.Height * 0.72F)
+                        If landscape Then
+                            g.TranslateTransform(0, paper.Height) : g.RotateTransform(-90)
+                            paper = New SizeF(paper.Height, paper.Width)
                         End If
-                        While nextRow < rows.Count
-                            Dim r = rows(nextRow)
-                            Dim h = sheet.Rows(r).Height * scale
-                            If y + h > area.Bottom AndAlso y > area.Top Then Exit While
-                            drawRow(Function(c) sheet.GetText(r, c), h)
-                            nextRow += 1
-                        End While
-                        e.HasMorePages = nextRow < rows.Count
+                        Dim page As New RectangleF(mg.Left * 0.72F, mg.Top * 0.72F, paper.Width - (mg.Left + mg.Right) * 0.72F, paper.Height - (mg.Top + mg.Bottom) * 0.72F)
+                        pageNo += 1
+                        Dim top = page.Top
+                        For Each line In lines
+                            top += DrawHeaderLine(g, line, page, top, pageNo)
+                        Next
+                        If zoom = 0 Then zoom = PrintZoom(info, tableWidth, rows.Total, hdrRows.Total, page.Width / 0.75F, (page.Bottom - top) / 0.75F)
+                        Dim left = page.Left
+                        If info.Centering = Centering.Horizontal OrElse info.Centering = Centering.Both Then left += Math.Max(0, page.Width - tableWidth * zoom * 0.75F) / 2
+                        g.TranslateTransform(left, top) : g.ScaleTransform(zoom * 0.75F, zoom * 0.75F)
+                        Dim n = If(rows.Idx.Count = 0, 0, rows.Fit(rows.Start, CInt((page.Bottom - top) / zoom / 0.75F) - hdrRows.Total))
+                        Dim bodyHeight = rows.Sizes.Skip(rows.Start).Take(n).Sum()
+                        rows.Limit = rows.Origin + bodyHeight
+                        If hdrRows.Total > 0 Then PaintArea(g, sheet, sheet.HeaderArea, hdrRows, cols, New Rectangle(cols.Origin, 0, cols.Total, hdrRows.Total))
+                        If rhCols.Total > 0 Then PaintArea(g, sheet, sheet.RowHeaderArea, rows, rhCols, New Rectangle(0, rows.Origin, rhCols.Total, bodyHeight))
+                        If hdrRows.Total > 0 AndAlso rhCols.Total > 0 Then
+                            Using br As New SolidBrush(HeaderBack(sheet.SheetCornerStyle))
+                                g.FillRectangle(br, 0, 0, rhCols.Total, hdrRows.Total)
+                            End Using
+                            g.DrawRectangle(SystemPens.ControlDark, 0, 0, rhCols.Total - 1, hdrRows.Total - 1)
+                        End If
+                        PaintArea(g, sheet, sheet.DataArea, rows, cols, New Rectangle(cols.Origin, rows.Origin, cols.Total, bodyHeight))
+                        rows.Start += n
+                        e.HasMorePages = rows.Start < rows.Idx.Count
                     End Sub
-                doc.Print()
+                _printing = True
+                Try
+                    doc.Print()
+                Finally
+                    _printing = False
+                    _printFonts.Clear()
+                End Try
             End Using
         End Sub
 
-        ''' <summary>The header text's lines with their alignment, the control codes taken out.</summary>
-        Private Shared Function HeaderLines(header As String) As List(Of Tuple(Of StringAlignment, String))
-            Dim result As New List(Of Tuple(Of StringAlignment, String))
-            If String.IsNullOrEmpty(header) Then Return result
-            For Each part In header.Split(New String() {"/n"}, StringSplitOptions.None)
-                Dim align = StringAlignment.Near
-                Dim text As New StringBuilder
-                Dim i = 0
-                While i < part.Length
-                    If part(i) = "/"c AndAlso i + 1 < part.Length Then
-                        Select Case Char.ToLower(part(i + 1))
-                            Case "c"c : align = StringAlignment.Center : i += 2 : Continue While
-                            Case "l"c : align = StringAlignment.Near : i += 2 : Continue While
-                            Case "r"c : align = StringAlignment.Far : i += 2 : Continue While
-                            Case "f"c
-                                ' "/fn"name"" style font codes: skip to the closing quote.
-                                Dim q1 = part.IndexOf(""""c, i), q2 = If(q1 >= 0, part.IndexOf(""""c, q1 + 1), -1)
-                                i = If(q2 >= 0, q2 + 1, i + 2) : Continue While
-                        End Select
-                    End If
-                    text.Append(part(i)) : i += 1
-                End While
-                result.Add(Tuple.Create(align, text.ToString().Trim()))
+        ''' <summary>
+        ''' The print's scale: 1 without smart printing; else the first factor of the scale rule, from
+        ''' its start down to its end factor, at which the table fits one page wide and at most
+        ''' SmartPrintPagesTall pages tall (the end factor when none does).
+        ''' </summary>
+        Private Shared Function PrintZoom(info As PrintInfo, width As Integer, height As Integer, headerHeight As Integer, pageWidth As Single, pageHeight As Single) As Single
+            Dim rule = If(info.UseSmartPrint AndAlso info.SmartPrintRules IsNot Nothing, info.SmartPrintRules.OfType(Of ScaleRule)().FirstOrDefault(), Nothing)
+            If rule Is Nothing Then Return 1
+            Dim steps = CInt(Math.Floor((rule.StartFactor - rule.EndFactor) / rule.Interval + 0.001))
+            For i = 0 To steps
+                Dim f = rule.StartFactor - i * rule.Interval
+                Dim pages = Math.Ceiling(height * f / Math.Max(1, pageHeight - headerHeight * f))
+                If width * f <= pageWidth AndAlso pages <= info.SmartPrintPagesTall Then Return f
             Next
+            Return rule.EndFactor
+        End Function
+
+        ' Stands in the header text for the page number (/p).
+        Private Const PageMark As Char = ChrW(1)
+
+        ''' <summary>One line of the header text: its left, centre and right parts as runs of text with their font.</summary>
+        Private Class HeaderLine
+            Public ReadOnly Parts As New Dictionary(Of StringAlignment, List(Of KeyValuePair(Of String, Font)))
+            Public Font As Font
+        End Class
+
+        ''' <summary>
+        ''' The header text's lines. Codes: /l, /c and /r start the left, centre and right part, /n a
+        ''' new line, /p is the page number; /fn"name", /fz"size", /fb1, /fi1 and /fu1 set the font's
+        ''' name, size, bold, italic and underline for the text after them (other /f codes are skipped).
+        ''' </summary>
+        Private Shared Function HeaderLines(header As String, baseFont As Font) As List(Of HeaderLine)
+            Dim result As New List(Of HeaderLine)
+            If String.IsNullOrEmpty(header) Then Return result
+            Dim name = baseFont.FontFamily.Name, size = baseFont.SizeInPoints, style = FontStyle.Regular
+            Dim font = baseFont
+            Dim line As New HeaderLine With {.Font = font}
+            Dim align = StringAlignment.Near
+            Dim text As New StringBuilder
+            Dim flush = Sub()
+                            If text.Length = 0 Then Return
+                            If Not line.Parts.ContainsKey(align) Then line.Parts(align) = New List(Of KeyValuePair(Of String, Font))
+                            line.Parts(align).Add(New KeyValuePair(Of String, Font)(text.ToString(), font))
+                            text.Clear()
+                        End Sub
+            Dim i = 0
+            While i < header.Length
+                Dim code = If(header(i) = "/"c AndAlso i + 1 < header.Length, Char.ToLower(header(i + 1)), ControlChars.NullChar)
+                Select Case code
+                    Case "l"c, "c"c, "r"c
+                        flush()
+                        align = If(code = "l"c, StringAlignment.Near, If(code = "c"c, StringAlignment.Center, StringAlignment.Far))
+                        i += 2
+                    Case "n"c
+                        flush() : result.Add(line)
+                        line = New HeaderLine With {.Font = font}
+                        i += 2
+                    Case "p"c
+                        text.Append(PageMark) : i += 2
+                    Case "f"c
+                        flush()
+                        Dim kind = If(i + 2 < header.Length, Char.ToLower(header(i + 2)), " "c)
+                        Dim j = i + 3, arg As String
+                        If j < header.Length AndAlso header(j) = """"c Then
+                            Dim q = header.IndexOf(""""c, j + 1)
+                            If q < 0 Then q = header.Length
+                            arg = header.Substring(j + 1, q - j - 1) : i = q + 1
+                        Else
+                            i = j
+                            While i < header.Length AndAlso Char.IsDigit(header(i)) : i += 1 : End While
+                            arg = header.Substring(j, i - j)
+                        End If
+                        Dim flag = Function(f As FontStyle) If(Val(arg) <> 0, style Or f, style And Not f)
+                        Select Case kind
+                            Case "n"c : name = arg
+                            Case "z"c : size = CSng(Val(arg))
+                            Case "b"c : style = flag(FontStyle.Bold)
+                            Case "i"c : style = flag(FontStyle.Italic)
+                            Case "u"c : style = flag(FontStyle.Underline)
+                        End Select
+                        font = New Font(name, If(size > 0, size, baseFont.SizeInPoints), style, GraphicsUnit.Point)
+                        If line.Parts.Count = 0 Then line.Font = font
+                    Case Else
+                        text.Append(header(i)) : i += 1
+                End Select
+            End While
+            flush()
+            If line.Parts.Count > 0 Then result.Add(line)
             Return result
+        End Function
+
+        ''' <summary>Draws one header line at top across the page; returns its height.</summary>
+        Private Shared Function DrawHeaderLine(g As Graphics, line As HeaderLine, page As RectangleF, top As Single, pageNo As Integer) As Single
+            Dim fmt = StringFormat.GenericTypographic
+            Dim height = Function(f As Font) g.MeasureString("Ag", f, PointF.Empty, fmt).Height
+            Dim runs = line.Parts.Values.SelectMany(Function(p) p).ToList()
+            Dim h = If(runs.Count > 0, runs.Max(Function(r) height(r.Value)), height(line.Font))
+            For Each part In line.Parts
+                Dim texts = part.Value.Select(Function(r) r.Key.Replace(PageMark, CStr(pageNo))).ToList()
+                Dim widths = texts.Select(Function(t, k) g.MeasureString(t, part.Value(k).Value, PointF.Empty, fmt).Width).ToList()
+                Dim x = page.Left
+                If part.Key = StringAlignment.Center Then x += (page.Width - widths.Sum()) / 2
+                If part.Key = StringAlignment.Far Then x = page.Right - widths.Sum()
+                For k = 0 To texts.Count - 1
+                    g.DrawString(texts(k), part.Value(k).Value, Brushes.Black, x, top + h - height(part.Value(k).Value), fmt)
+                    x += widths(k)
+                Next
+            Next
+            Return h
         End Function
 
         ''' <summary>

@@ -7,6 +7,13 @@ NIMS_PORT=${NIMS_PORT:-18080}
 dotnet build DrugManagementVB.slnx -v q -nologo
 mysqladmin ping > /dev/null 2>&1 || service mariadb start > /dev/null
 bash db/load.sh
+# Printing goes to cups-pdf's "PDF" queue as the default printer: each job's pages land in ~/PDF.
+if [ -e /usr/lib/cups/backend/cups-pdf ]; then
+    lpstat -r 2> /dev/null | grep -q "scheduler is running" || service cups start > /dev/null
+    for i in $(seq 10); do lpstat -r 2> /dev/null | grep -q "scheduler is running" && break; sleep 1; done
+    lpstat -v PDF > /dev/null 2>&1 || lpadmin -p PDF -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd -E 2> /dev/null
+    lpadmin -d PDF
+fi
 BIN=src/bin/Debug/net48
 # The NIMS stand-in answers every address of the program's NimsBaseUrl setting.
 if ! curl -s -o /dev/null "http://127.0.0.1:$NIMS_PORT/"; then

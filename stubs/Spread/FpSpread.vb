@@ -498,7 +498,7 @@ Namespace FarPoint.Win.Spread
             End If
             Dim v = area.VAlign(r, c)
             If v = CellVerticalAlignment.General OrElse v = CellVerticalAlignment.Justify OrElse v = CellVerticalAlignment.Distributed Then v = CellVerticalAlignment.Center
-            Dim look As New CellLook With {.Font = PrintFont(area.Font(r, c)), .ForeColor = fore, .HAlign = h, .VAlign = v, .Enabled = Enabled}
+            Dim look As New CellLook With {.Font = area.Font(r, c), .ForeColor = fore, .HAlign = h, .VAlign = v, .Enabled = Enabled}
             Dim state = g.Save()
             g.IntersectClip(rect)
             ct.Paint(g, rect, value, text, look)

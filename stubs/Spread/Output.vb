@@ -56,19 +56,8 @@ Namespace FarPoint.Win.Spread
     End Class
 
     Partial Public Class FpSpread
-        ' Set while a sheet prints: cells are drawn without the selection's highlight, in print fonts.
+        ' Set while a sheet prints: cells are drawn without the selection's highlight.
         Private _printing As Boolean
-        Private ReadOnly _printFonts As New Dictionary(Of Font, Font)
-
-        ''' <summary>
-        ''' The font a cell is drawn with. A page is drawn in points and a grid pixel there is 3/4 point,
-        ''' so while printing a cell's font is 4/3 its size to keep its size to the cell.
-        ''' </summary>
-        Friend Function PrintFont(f As Font) As Font
-            If Not _printing Then Return f
-            If Not _printFonts.ContainsKey(f) Then _printFonts(f) = New Font(f.FontFamily, f.SizeInPoints * 4 / 3, f.Style, GraphicsUnit.Point, f.GdiCharSet)
-            Return _printFonts(f)
-        End Function
 
         ''' <summary>Prints a sheet of the grid; a failure to print is reported, not thrown.</summary>
         Public Shared Sub SafePrint(spread As FpSpread, sheetIndex As Integer)
@@ -118,27 +107,29 @@ Namespace FarPoint.Win.Spread
                 AddHandler doc.PrintPage,
                     Sub(s, e)
                         Dim g = e.Graphics
-                        ' Drawn in points: paper and margins come in 1/100 inch, the grid in pixels (1/96
-                        ' inch). Mono hands every page the same Graphics, so its transform starts afresh.
+                        ' One world unit is one grid pixel, 3/4 point (paper and margins come in 1/100 inch):
+                        ' drawn so, fonts come out at their size (Mono sizes a 9 point font 12 units here,
+                        ' as on the screen). Mono hands every page the same Graphics: its transform starts afresh.
                         g.PageUnit = GraphicsUnit.Point
                         g.ResetTransform()
                         Dim ps = e.PageSettings, mg = e.PageSettings.Margins
-                        Dim paper As New SizeF(ps.PaperSize.Width * 0.72F, ps.PaperSize.Height * 0.72F)
+                        Dim paper As New SizeF(ps.PaperSize.Width * 0.96F, ps.PaperSize.Height * 0.96F)
                         If landscape Then
-                            g.TranslateTransform(0, paper.Height) : g.RotateTransform(-90)
+                            g.TranslateTransform(0, ps.PaperSize.Height * 0.72F) : g.RotateTransform(-90)
                             paper = New SizeF(paper.Height, paper.Width)
                         End If
-                        Dim page As New RectangleF(mg.Left * 0.72F, mg.Top * 0.72F, paper.Width - (mg.Left + mg.Right) * 0.72F, paper.Height - (mg.Top + mg.Bottom) * 0.72F)
+                        g.ScaleTransform(0.75F, 0.75F)
+                        Dim page As New RectangleF(mg.Left * 0.96F, mg.Top * 0.96F, paper.Width - (mg.Left + mg.Right) * 0.96F, paper.Height - (mg.Top + mg.Bottom) * 0.96F)
                         pageNo += 1
                         Dim top = page.Top
                         For Each line In lines
                             top += DrawHeaderLine(g, line, page, top, pageNo)
                         Next
-                        If zoom = 0 Then zoom = PrintZoom(info, tableWidth, rows.Total, hdrRows.Total, page.Width / 0.75F, (page.Bottom - top) / 0.75F)
+                        If zoom = 0 Then zoom = PrintZoom(info, tableWidth, rows.Total, hdrRows.Total, page.Width, page.Bottom - top)
                         Dim left = page.Left
-                        If info.Centering = Centering.Horizontal OrElse info.Centering = Centering.Both Then left += Math.Max(0, page.Width - tableWidth * zoom * 0.75F) / 2
-                        g.TranslateTransform(left, top) : g.ScaleTransform(zoom * 0.75F, zoom * 0.75F)
-                        Dim n = If(rows.Idx.Count = 0, 0, rows.Fit(rows.Start, CInt((page.Bottom - top) / zoom / 0.75F) - hdrRows.Total))
+                        If info.Centering = Centering.Horizontal OrElse info.Centering = Centering.Both Then left += Math.Max(0, page.Width - tableWidth * zoom) / 2
+                        g.TranslateTransform(left, top) : g.ScaleTransform(zoom, zoom)
+                        Dim n = If(rows.Idx.Count = 0, 0, rows.Fit(rows.Start, CInt((page.Bottom - top) / zoom) - hdrRows.Total))
                         Dim bodyHeight = rows.Sizes.Skip(rows.Start).Take(n).Sum()
                         rows.Limit = rows.Origin + bodyHeight
                         If hdrRows.Total > 0 Then PaintArea(g, sheet, sheet.HeaderArea, hdrRows, cols, New Rectangle(cols.Origin, 0, cols.Total, hdrRows.Total))
@@ -158,7 +149,6 @@ Namespace FarPoint.Win.Spread
                     doc.Print()
                 Finally
                     _printing = False
-                    _printFonts.Clear()
                 End Try
             End Using
         End Sub

@@ -1,5 +1,11 @@
 Public Class frmLoading
-    Public Declare Function SetParent Lib "user32" (ByVal child As Integer, ByVal parent As Integer) As Integer
+    ' user32's SetParent is not to be had here: the child form becomes a control inside the parent.
+    Public Function SetParent(ByVal child As IntPtr, ByVal parent As IntPtr) As Integer
+        Dim Child_ As Form = Control.FromHandle(child)
+        Child_.TopLevel = False
+        Child_.Parent = Control.FromHandle(parent)
+        Return 0
+    End Function
 
     Friend Sub LoadForm(Title As String, lbl1 As String, txt1 As String, lbl2 As String, txt2 As String, ParentCtrl As Control)
 

@@ -1,0 +1,300 @@
+Imports System.Reflection
+Imports DrugManagementVB
+Imports FarPoint.Win.Spread
+
+' Stock windows on the rows of tests/data/15-stock.sql: lots K15LOT-A (10 in, 2 out to chart
+' 15000001) and K15LOT-B (4 in, expired 2025-12-31) of product 8806521001201 (drug code K15001,
+' ycode K15Y001) in storage S0001.
+<Collection("Program")>
+Public Class StockTests
+
+    ' Raises a grid event as a click on the cell would.
+    Friend Shared Sub Fire(Spread As FpSpread, EventName As String, Args As EventArgs)
+        Dim D As [Delegate] = GetType(FpSpread).GetField(EventName & "Event", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Spread)
+        D?.DynamicInvoke(Spread, Args)
+    End Sub
+
+    Friend Shared Function Click(Spread As FpSpread, Row As Integer, Col As Integer, Optional Button As MouseButtons = MouseButtons.Left) As CellClickEventArgs
+        Spread.ActiveSheet.SetActiveCell(Row, Col)
+        Return New CellClickEventArgs(Spread, Row, Col, 0, 0, Button, False, False)
+    End Function
+
+    ' The first row whose column holds the text, or -1.
+    Friend Shared Function FindRow(Sheet As SheetView, Col As Integer, Text As String) As Integer
+        For r As Integer = 0 To Sheet.RowCount - 1
+            If Trim(Sheet.Cells(r, Col).Text) = Text Then Return r
+        Next
+        Return -1
+    End Function
+
+    Friend Shared Function Num(Sheet As SheetView, Row As Integer, Col As Object) As Decimal
+        Return CDec(Val(Sheet.Cells(Row, If(TypeOf Col Is String, Sheet.Columns(Col).Index, Col)).Value & ""))
+    End Function
+
+    ' Answers the next modal window of this type with Act, run a moment later from the window's
+    ' own message loop (Mono pumps messages while it maps the window, before that loop starts), so
+    ' that the dialogs Act opens are answered too.
+    Friend Shared Sub ExpectThen(TypeName As String, Act As Action(Of Form))
+        Ui.Expect(TypeName, Sub(f)
+                                Dim t As New Timer With {.Interval = 200}
+                                AddHandler t.Tick, Sub()
+                                                       t.Dispose()
+                                                       Act(f)
+                                                   End Sub
+                                t.Start()
+                            End Sub)
+    End Sub
+
+    Friend Shared Function Ledger(Lot As String) As Decimal
+        Return CDec(Val(ProgramFixture.Scalar("SELECT SUM(dpl_inamount) FROM drugproductlist WHERE dpl_saup = '01' AND dpl_jejono = '" & Lot & "' AND dpl_dc <> '1'") & ""))
+    End Function
+
+    ' A purchase of Pieces of the zolpidem lot from the wholesaler, reported to NIMS through the
+    ' purchase window.
+    Friend Shared Sub Purchase(Lot As String, Pieces As Integer)
+        ExpectThen("frmBuyBogo", Sub(b)
+                                     Dim Buy As frmBuyBogo = b
+                                     Buy.cmbOpDrugNo.Text = "W00000001"
+                                     Buy.txtOpDrugCompany.Text = "샘플약품도매"
+                                     Buy.txtProductCode.Text = "8806521001201"
+                                     Buy.txtProductMyung.Text = "샘플졸피뎀정10mg"
+                                     Buy.txtJejoNo.Text = Lot
+                                     Buy.dtiVal.Value = New Date(2027, 1, 31)
+                                     Buy.txtNSu.Text = Pieces
+                                     Buy.chkSendNims.Checked = False
+                                     Buy.btnListAdd.PerformClick()
+                                     Buy.btnOK.PerformClick()
+                                     Buy.Close()
+                                 End Sub)
+        Ui.Run(Sub() clsDrugManagement.BuyBogoLoad(ProgramFixture.Login(), "0"))
+    End Sub
+
+    Private Shared Function OpenSearchStock() As frmSearchStock
+        Return Ui.Run(Function()
+                          Dim x As New frmSearchStock With {.LogR = ProgramFixture.Login()}
+                          x.FormShowEvent(False)
+                          Return x
+                      End Function)
+    End Function
+
+    ' Stock by lot: the lot's stock at NIMS beside the ledger's, and the ledger's alone as of a
+    ' date (past-date search).
+    <Fact>
+    Public Sub SearchStockShowsNimsStockBesideTheLedger()
+        Purchase("K15LOT-N", 5)
+        Dim f As frmSearchStock = OpenSearchStock()
+        Dim Sheet As SheetView = f.sprList.Sheets(0)
+        Ui.Run(Sub()
+                   f.txtJejono.Text = "K15LOT-N"
+                   f.btnSearch.PerformClick()
+               End Sub)
+        Dim r As Integer = FindRow(Sheet, Sheet.Columns("제조번호").Index, "K15LOT-N")
+        Assert.True(r >= 0, String.Join(" / ", Ui.Shown))
+        Assert.Equal(5D, Num(Sheet, r, "Nims재고량"))
+        Assert.Equal(Ledger("K15LOT-N"), Num(Sheet, r, "재고량"))
+
+        Ui.Run(Sub()
+                   f.chkPastYmd.Checked = True
+                   f.txtJejono.Text = "K15LOT-A"
+                   f.btnSearch.PerformClick()
+               End Sub)
+        r = FindRow(Sheet, Sheet.Columns("제조번호").Index, "K15LOT-A")
+        Assert.True(r >= 0)
+        Assert.Equal(Ledger("K15LOT-A"), Num(Sheet, r, "재고량"))
+        Ui.Run(Sub() f.Close())
+    End Sub
+
+    ' A stock change from a row's menu is a purchase report kept in the ledger, not sent to NIMS.
+    <Fact>
+    Public Sub AStockChangeIsKeptInTheLedgerUnsent()
+        Dim Before As Decimal = Ledger("K15LOT-B")
+        Dim f As frmSearchStock = OpenSearchStock()
+        Dim Sheet As SheetView = f.sprList.Sheets(0)
+        Ui.Run(Sub()
+                   f.chkPastYmd.Checked = True
+                   f.txtJejono.Text = "K15LOT-B"
+                   f.btnSearch.PerformClick()
+               End Sub)
+        Dim r As Integer = FindRow(Sheet, Sheet.Columns("제조번호").Index, "K15LOT-B")
+        ExpectThen("frmBuyBogo", Sub(b)
+                                     Dim Buy As frmBuyBogo = b
+                                     Buy.txtNSu.Text = "3"
+                                     Buy.btnListAdd.PerformClick()
+                                     Buy.btnOK.PerformClick()
+                                     Buy.Close()
+                                 End Sub)
+        Ui.Run(Sub()
+                   Fire(f.sprList, "CellClick", Click(f.sprList, r, 1, MouseButtons.Right))
+                   f.ctms.Close()
+                   f.재고변경.PerformClick()
+               End Sub)
+        Assert.True(Before + 3 = Ledger("K15LOT-B"), String.Join(" / ", Ui.Shown))
+        Assert.Equal("0", ProgramFixture.Scalar("SELECT dm_send FROM drugmanagement JOIN drugproduct ON dp_userno = dm_userno WHERE dp_jejono = 'K15LOT-B' AND dm_gubun = 'PCM' ORDER BY dm_indate DESC LIMIT 1"))
+        r = FindRow(Sheet, Sheet.Columns("제조번호").Index, "K15LOT-B")
+        Assert.Equal(Before + 3, Num(Sheet, r, "재고량"))
+        Ui.Run(Sub() f.Close())
+    End Sub
+
+    ' The expected-use tab: tomorrow's prescriptions of the drug code against the ledger's stock.
+    <Fact>
+    Public Sub ExpectedUseTabSetsTomorrowsUseAgainstStock()
+        Dim f As frmSearchStock = OpenSearchStock()
+        Dim Sheet As SheetView = f.sprListToBe.Sheets(0)
+        Ui.Run(Sub()
+                   f.sTab.SelectedTabIndex = 1
+                   f.txtYcode1.Text = "K15Y001"
+                   f.btnSearch.PerformClick()
+               End Sub)
+        Dim r As Integer = FindRow(Sheet, 0, "K15Y001")
+        Assert.True(r >= 0, String.Join(" / ", Ui.Shown))
+        Dim Stock As Decimal = CDec(ProgramFixture.Scalar("SELECT SUM(dpl_inamount) FROM drugproductlist WHERE dpl_saup = '01' AND dpl_code = '8806521001201' AND dpl_dc <> '1'"))
+        Assert.Equal(3D, Num(Sheet, r, 4))
+        Assert.Equal(Stock, Num(Sheet, r, 5))
+        Assert.Equal(Stock - 3, Num(Sheet, r, "차"))
+        Ui.Run(Sub() f.Close())
+    End Sub
+
+    ' Both print buttons lead to the print of the list shown.
+    <Fact>
+    Public Sub PrintButtonsPrintTheList()
+        Dim f As frmSearchStock = OpenSearchStock()
+        Dim Before As Integer = Ui.Shown.Count
+        Ui.ExpectMessage(DialogResult.No)
+        Ui.ExpectMessage(DialogResult.No)
+        Ui.Run(Sub()
+                   f.chkPastYmd.Checked = True
+                   f.txtJejono.Text = "K15LOT-A"
+                   f.btnSearch.PerformClick()
+                   f.btnPrint.PerformClick()
+                   f.btnPrint_landScape.PerformClick()
+                   f.Close()
+               End Sub)
+        Assert.Equal(2, Ui.Shown.Skip(Before).Count(Function(s) s.Contains("출력하시겠습니까")))
+    End Sub
+
+    ' The stock picker of the disposal and transfer reports: a lot found by name, picked by a
+    ' double-click, goes back to the caller.
+    <Fact>
+    Public Sub StockPickerReturnsTheChosenLot()
+        ExpectThen("frmStock", Sub(s)
+                                   Dim x As frmStock = s
+                                   x.txtProductName.Text = "졸피뎀"
+                                   x.btnSearch.PerformClick()
+                                   Dim r As Integer = FindRow(x.sprStock.Sheets(0), 3, "K15LOT-A")
+                                   If r >= 0 Then Fire(x.sprStock, "CellDoubleClick", Click(x.sprStock, r, 1))
+                                   If x.Visible Then x.Close()
+                               End Sub)
+        Dim Picked As DrugProductListRecord = Ui.Run(Function()
+                                                         Dim dplR As New DrugProductListRecord
+                                                         clsDrugManagement.StockLoad(ProgramFixture.Login(), dplR)
+                                                         Return dplR
+                                                     End Function)
+        Assert.Equal("K15LOT-A", Picked.JejoNO)
+        Assert.Equal("8806521001201", Picked.Code)
+        Assert.Equal("S0001", Picked.Storage)
+    End Sub
+
+    ' A lot's row in the stock search opens its medication history: the dose given to chart
+    ' 15000001 and the total.
+    <Fact>
+    Public Sub StockListShowsALotsMedications()
+        Dim f As frmSearchStock = OpenSearchStock()
+        Dim Sheet As SheetView = f.sprList.Sheets(0)
+        Dim Rows As New List(Of String)
+        ExpectThen("frmStockList", Sub(s)
+                                       Dim x As frmStockList = s
+                                       x.dtiSymd.Value = New Date(2024, 3, 1)
+                                       x.btnSearch.PerformClick()
+                                       With x.sprList.Sheets(0)
+                                           For i As Integer = 0 To .RowCount - 1
+                                               Rows.Add(.Cells(i, 3).Text & "|" & .Cells(i, 4).Text & "|" & Val(.Cells(i, 8).Value & ""))
+                                           Next
+                                       End With
+                                       x.Close()
+                                   End Sub)
+        Ui.Run(Sub()
+                   f.chkPastYmd.Checked = True
+                   f.txtJejono.Text = "K15LOT-A"
+                   f.btnSearch.PerformClick()
+                   Dim r As Integer = FindRow(Sheet, Sheet.Columns("제조번호").Index, "K15LOT-A")
+                   Fire(f.sprList, "CellDoubleClick", Click(f.sprList, r, 1))
+                   f.Close()
+               End Sub)
+        Assert.Equal({"15000001|재고환자|2", "||2"}, Rows.ToArray())
+    End Sub
+
+    ' Choosing another lot for a dose: lots of the drug code in the storage, the first to expire
+    ' first; the ticked one goes back.
+    <Fact>
+    Public Sub ChangeOfLotReturnsTheTickedLot()
+        Dim Lots As New List(Of String)
+        Dim f As New frmChgExpProd
+        ExpectThen("frmChgExpProd", Sub(d)
+                                        Dim x As frmChgExpProd = d
+                                        With x.sprList.Sheets(0)
+                                            For i As Integer = 0 To .RowCount - 1
+                                                If Trim(.Cells(i, .Columns("제조번호").Index).Text) Like "K15LOT-*" Then Lots.Add(.Cells(i, .Columns("제조번호").Index).Text)
+                                            Next
+                                            Fire(x.sprList, "CellClick", Click(x.sprList, FindRow(x.sprList.Sheets(0), .Columns("제조번호").Index, "K15LOT-B"), 0))
+                                        End With
+                                        x.btnChoice.PerformClick()
+                                    End Sub)
+        Ui.Run(Sub()
+                   f.yCode = "K15Y001" : f.LogR = ProgramFixture.Login() : f.Storage = "S0001"
+                   f.ShowDialog()
+               End Sub)
+        Assert.Equal({"K15LOT-B", "K15LOT-A"}, Lots.ToArray())
+        Assert.Equal("K15LOT-B", f.JejoNo)
+        Assert.Equal("20251231", f.Validity)
+    End Sub
+
+    ' Choosing nothing asks whether to leave; No keeps the window open.
+    <Fact>
+    Public Sub ChangeOfLotWithNothingTickedAsksFirst()
+        Dim f As New frmChgExpProd
+        Dim Open As Boolean
+        Dim Before As Integer = Ui.Shown.Count
+        ExpectThen("frmChgExpProd", Sub(d)
+                                        Ui.ExpectMessage(DialogResult.No)
+                                        CType(d, frmChgExpProd).btnChoice.PerformClick()
+                                        Open = Not d.IsDisposed
+                                        CType(d, frmChgExpProd).btnExit.PerformClick()
+                                    End Sub)
+        Ui.Run(Sub()
+                   f.yCode = "K15Y001" : f.LogR = ProgramFixture.Login() : f.Storage = "S0001"
+                   f.ShowDialog()
+               End Sub)
+        Assert.True(Open)
+        Assert.Contains(Ui.Shown.Skip(Before), Function(s) s.Contains("선택된 제품이 없습니다"))
+        Assert.Equal("", f.JejoNo)
+    End Sub
+
+    ' The expiry check before a medication report lists the expired lots; reporting anyway
+    ' leaves 0, closing the window stops the report (2).
+    <Fact>
+    Public Sub ExpiryCheckListsExpiredLotsAndClosingStopsTheReport()
+        Dim Ed As String = ""
+        Assert.True(clsDrugManagement.EDchk("8806521001201", "K15LOT-B", "", Ed, Format(Now, "yyyyMMdd")))
+        Assert.False(clsDrugManagement.EDchk("8806521001201", "K15LOT-A", "", "", "20240101"))
+        Dim Shown As New List(Of String)
+        Dim Run = Function(Answer As Action(Of frmEdChk)) As frmEdChk
+                      ExpectThen("frmEdChk", Sub(d)
+                                                 Dim x As frmEdChk = d
+                                                 Shown.Add(x.lblChart.Text & "|" & x.sprED.Sheets(0).Cells(0, x.sprED.Sheets(0).Columns("제조번호").Index).Text & "|" & x.sprED.Sheets(0).Cells(0, x.sprED.Sheets(0).Columns("유통기한").Index).Text)
+                                                 Answer(x)
+                                             End Sub)
+                      Return Ui.Run(Function()
+                                        Dim x As New frmEdChk With {.Batch = False}
+                                        x.EdList = New List(Of EdModel) From {New EdModel With {.Chart = "15000001", .SuName = "재고환자", .Code = "8806521001201", .Jejo = "K15LOT-B", .ilNo = "", .Name = "샘플졸피뎀정10mg", .EdYmd = Ed}}
+                                        x.ShowDialog()
+                                        Return x
+                                    End Function)
+                  End Function
+        Dim Report As frmEdChk = Run(Sub(x) x.btnBogo.PerformClick())
+        Assert.Equal(0, Report.BogoCancel)
+        Assert.True(Report.BogoBool)
+        Dim Closed As frmEdChk = Run(Sub(x) x.Close())
+        Assert.Equal(2, Closed.BogoCancel)
+        Assert.Equal("15000001|K15LOT-B|2025-12-31", Shown(0))
+    End Sub
+End Class

@@ -19,6 +19,11 @@ Public Class StockTests
         Return New CellClickEventArgs(Spread, Row, Col, 0, 0, Button, False, False)
     End Function
 
+    ' Raises a key press of Enter on the box, as typing it would.
+    Friend Shared Sub PressEnter(Box As Control)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Box, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
     ' The first row whose column holds the text, or -1.
     Friend Shared Function FindRow(Sheet As SheetView, Col As Integer, Text As String) As Integer
         For r As Integer = 0 To Sheet.RowCount - 1

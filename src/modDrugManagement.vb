@@ -411,6 +411,7 @@ Module modDrugManagement
                     .Gyobu = Trim(field("MDC_PRSC_ORD_NO") & "") '	15	의료기관 교부번호		
                     .BogoSystem = Trim(field("DATA_CHARCT") & "") '	30	보고시스템경로		
                     .BogoYuhyung = Trim(field("RPT_TY_CD") & "") '	10	보고유형		
+                    .Status = Trim(field("STATUS") & "") ' 상태
                     .Subulkiho = Trim(field("RND_VARI_VALUE") & "") '	50	수불기호		
 
             End Select

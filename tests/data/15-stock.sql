@@ -41,9 +41,9 @@ INSERT INTO drugproductlist (dpl_saup, dpl_userno, dpl_userlineno, dpl_code, dpl
   ('01', 'MCM20240315K15C0000', 'MCM20240315K15C000001', '8806521001201', '샘플졸피뎀정10mg', 'K15LOT-A', '', 'S0001', 'K15001', 'K15Y001', '0',
    '20261231', 30, '정', 1, '병', -2, '1', '20240315100000', '0', '15000001', '2', '20240315', '00', '01');
 
--- Expected use: chart 15000001 takes K15001 tomorrow, 1 a day for 3 days.
+-- Expected use: chart 15000001 takes K15001 tomorrow, 1 a day for 3 days (jy_auto of our own).
 EXECUTE IMMEDIATE CONCAT('CREATE TABLE IF NOT EXISTS jinryo01.jy', DATE_FORMAT(NOW() + INTERVAL 1 DAY, '%Y%m'), ' LIKE jinryo01.jy');
-EXECUTE IMMEDIATE CONCAT('DELETE FROM jinryo01.jy', DATE_FORMAT(NOW() + INTERVAL 1 DAY, '%Y%m'), ' WHERE jy_chart BETWEEN ''15000001'' AND ''15000099''');
+EXECUTE IMMEDIATE CONCAT('DELETE FROM jinryo01.jy', DATE_FORMAT(NOW() + INTERVAL 1 DAY, '%Y%m'), ' WHERE jy_chart BETWEEN ''15000001'' AND ''15000099'' OR jy_auto = 1500001');
 EXECUTE IMMEDIATE CONCAT('INSERT INTO jinryo01.jy', DATE_FORMAT(NOW() + INTERVAL 1 DAY, '%Y%m'),
-  ' (jy_saup, jy_ymd, jy_chart, jy_weibgu, jy_yscode, jy_myung, jy_ilto, jy_haesu, jy_chongto, jy_wecode, jy_gu, jy_dc) VALUES (''01'', ''',
+  ' (jy_auto, jy_saup, jy_ymd, jy_chart, jy_weibgu, jy_yscode, jy_myung, jy_ilto, jy_haesu, jy_chongto, jy_wecode, jy_gu, jy_dc) VALUES (1500001, ''01'', ''',
   DATE_FORMAT(NOW() + INTERVAL 1 DAY, '%Y%m%d'), ''', ''15000001'', ''2'', ''K15001'', ''케이졸피뎀정'', 1, 1, 3, ''W'', ''1'', ''0'')');

@@ -156,7 +156,13 @@ Public Class StockTests
         Assert.Equal(3D, Num(Sheet, r, 4))
         Assert.Equal(Stock, Num(Sheet, r, 5))
         Assert.Equal(Stock - 3, Num(Sheet, r, "차"))
-        Ui.Run(Sub() f.Close())
+        ' A row leads to the patients of the expected use.
+        Dim Before As Integer = Ui.Shown.Count
+        Ui.Run(Sub()
+                   Fire(f.sprListToBe, "CellDoubleClick", Click(f.sprListToBe, r, 0))
+                   f.Close()
+               End Sub)
+        Assert.Contains("frmToyakExpected", Ui.Shown.Skip(Before))
     End Sub
 
     ' Both print buttons lead to the print of the list shown.

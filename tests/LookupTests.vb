@@ -49,8 +49,7 @@ Public Class LookupTests
                End Sub)
         Dim Check As List(Of String) = Rows(f.DetailSheet.Sheets("보고검증"), "사용자보고식별번호", "보고종류", "Nims보고", "연계보고보고", "비고")
         Assert.Contains(UserNo & "|구입|O|O|", Check)
-        Dim Unsent As String = ProgramFixture.Scalar("SELECT dm_userno FROM drugmanagement WHERE dm_saup = '01' AND dm_gubun = 'PCM' AND dm_send = '0' AND dm_bogoymd = '" & Format(Now, "yyyyMMdd") & "' LIMIT 1") & ""
-        If Unsent <> "" Then Assert.Contains(Unsent & "|구입|X|O|Nims보고 누락", Check)
+        Assert.Contains("PCM" & Format(Now, "yyyyMMdd") & "K15U0000|구입|X|O|Nims보고 누락", Check)
         Ui.Run(Sub() f.Close())
     End Sub
 

@@ -27,7 +27,9 @@ DELETE FROM drugproductlist WHERE dpl_jejono LIKE 'K15%';
 INSERT INTO drugmanagement (dm_saup, dm_userno, dm_ymd, dm_bogoymd, dm_drugno, dm_gubun, dm_bogocode, dm_bogostate, dm_toyaksuname, dm_toyakuserno, dm_bogoname, dm_indate, dm_send) VALUES
   ('01', 'PCM20240301K15A0000', '20240301', '20240301', 'H00000001', 'PCM', '0', '0', '', '', '관리자', '20240301090000', '1'),
   ('01', 'PCM20240302K15B0000', '20240302', '20240302', 'H00000001', 'PCM', '0', '0', '', '', '관리자', '20240302090000', '1'),
-  ('01', 'MCM20240315K15C0000', '20240315', '20240315', 'H00000001', 'MCM', '0', '0', '재고환자', '15000001', '관리자', '20240315100000', '1');
+  ('01', 'MCM20240315K15C0000', '20240315', '20240315', 'H00000001', 'MCM', '0', '0', '재고환자', '15000001', '관리자', '20240315100000', '1'),
+  -- a purchase of today kept unsent (not at NIMS)
+  ('01', CONCAT('PCM', DATE_FORMAT(NOW(), '%Y%m%d'), 'K15U0000'), DATE_FORMAT(NOW(), '%Y%m%d'), DATE_FORMAT(NOW(), '%Y%m%d'), 'H00000001', 'PCM', '0', '0', '', '', '관리자', DATE_FORMAT(NOW(), '%Y%m%d%H%i%s'), '0');
 INSERT INTO drugproduct (dp_saup, dp_userno, dp_userlineno, dp_storage, dp_mtcode, dp_code, dp_jejono, dp_ilno, dp_nsu, dp_myung, dp_validity, dp_dc) VALUES
   ('01', 'PCM20240301K15A0000', 'PCM20240301K15A000001', 'S0001', '0201', '8806521001201', 'K15LOT-A', '', 10, '샘플졸피뎀정10mg', '20261231', '0'),
   ('01', 'PCM20240302K15B0000', 'PCM20240302K15B000001', 'S0001', '0201', '8806521001201', 'K15LOT-B', '', 4, '샘플졸피뎀정10mg', '20251231', '0'),

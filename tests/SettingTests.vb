@@ -61,12 +61,33 @@ Public Class SettingTests
         Return Ui.Run(Function() passwordChange(User.ID, User.Pass))
     End Function
 
-    ' A new password is stored so that the login check takes it and no longer the old one.
+    ' A password older than six months is changed at login; the new one is stored so that the
+    ' login check takes it and no longer the old one.
     <Fact>
-    Public Sub ChangedPasswordIsTheOneTheLoginTakes()
-        Assert.True(Change("Old15pass!", "New15pass!x", "New15pass!x"))
+    Public Sub PasswordChangedAtLoginIsTheOneTheLoginTakes()
+        My_EXECUTE(Connection, "UPDATE member SET user_pass = UPPER(SHA2('Old15pass!', 256)), user_prevpass = '', user_pwdate = '20200101000000' WHERE user_id = 'pw15'")
+        Dim Before As Integer = Ui.Shown.Count
+        StockTests.ExpectThen("frmPassChange", Sub(d)
+                                                   Dim x As frmPassChange = d
+                                                   x.txtOldPassword.Text = "Old15pass!"
+                                                   x.txtNewPassword.Text = "New15pass!x"
+                                                   x.txtRePassword.Text = "New15pass!x"
+                                                   x.btnSave.PerformClick()
+                                               End Sub)
+        Dim LoggedIn As Boolean = Ui.Run(Function()
+                                             Dim f As New FrmLogin
+                                             f.Show()
+                                             f.txtID.Text = "pw15"
+                                             f.txtPass.Text = "Old15pass!"
+                                             f.btnLogin.PerformClick()
+                                             f.Close()
+                                             Return f.LoginTrue
+                                         End Function)
+        Assert.False(LoggedIn)
+        Assert.Contains(Ui.Shown.Skip(Before), Function(s) s.Contains("비밀번호가 변경되었습니다"))
         Assert.True(Passwd_Confirm("pw15", "New15pass!x"))
         Assert.False(Passwd_Confirm("pw15", "Old15pass!"))
+        Assert.Equal(UCase(GetSha256Hash("Old15pass!")), ProgramFixture.Scalar("SELECT user_prevpass FROM member WHERE user_id = 'pw15'"))
     End Sub
 
     ' A wrong old password, an empty new one or a confirmation that differs is refused with the

@@ -239,7 +239,7 @@ Public Class StockTests
     <Fact>
     Public Sub ChangeOfLotReturnsTheTickedLot()
         Dim Lots As New List(Of String)
-        Dim f As New frmChgExpProd
+        Dim f As frmChgExpProd = Nothing
         ExpectThen("frmChgExpProd", Sub(d)
                                         Dim x As frmChgExpProd = d
                                         With x.sprList.Sheets(0)
@@ -251,7 +251,7 @@ Public Class StockTests
                                         x.btnChoice.PerformClick()
                                     End Sub)
         Ui.Run(Sub()
-                   f.yCode = "K15Y001" : f.LogR = ProgramFixture.Login() : f.Storage = "S0001"
+                   f = New frmChgExpProd With {.yCode = "K15Y001", .LogR = ProgramFixture.Login(), .Storage = "S0001"}
                    f.ShowDialog()
                End Sub)
         Assert.Equal({"K15LOT-B", "K15LOT-A"}, Lots.ToArray())
@@ -262,7 +262,7 @@ Public Class StockTests
     ' Choosing nothing asks whether to leave; No keeps the window open.
     <Fact>
     Public Sub ChangeOfLotWithNothingTickedAsksFirst()
-        Dim f As New frmChgExpProd
+        Dim f As frmChgExpProd = Nothing
         Dim Open As Boolean
         Dim Before As Integer = Ui.Shown.Count
         ExpectThen("frmChgExpProd", Sub(d)
@@ -272,7 +272,7 @@ Public Class StockTests
                                         CType(d, frmChgExpProd).btnExit.PerformClick()
                                     End Sub)
         Ui.Run(Sub()
-                   f.yCode = "K15Y001" : f.LogR = ProgramFixture.Login() : f.Storage = "S0001"
+                   f = New frmChgExpProd With {.yCode = "K15Y001", .LogR = ProgramFixture.Login(), .Storage = "S0001"}
                    f.ShowDialog()
                End Sub)
         Assert.True(Open)

@@ -95,7 +95,7 @@ Public Class LookupTests
     Public Sub SeqInfoListsTheSerialsOfALot()
         Dim Before As Integer = Ui.Shown.Count
         Dim f As frmSearchSeqinfo = Nothing
-        StockTests.ExpectThen("frmSearchSeqinfo", Sub(d)
+        Ui.Expect("frmSearchSeqinfo", Sub(d)
                                                       f = d
                                                       f.btnSearch.PerformClick()
                                                       f.txtNo.Text = "ZP2401"
@@ -118,7 +118,7 @@ Public Class LookupTests
     <Fact>
     Public Sub SearchPurchaseListsTheSalesToThisClinic()
         Dim f As frmSearchPurchase = Nothing
-        StockTests.ExpectThen("frmSearchPurchase", Sub(d)
+        Ui.Expect("frmSearchPurchase", Sub(d)
                                                        f = d
                                                        f.dtiYmd.Value = New Date(2024, 1, 1)
                                                        f.btnSearch.PerformClick()

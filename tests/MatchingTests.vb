@@ -30,7 +30,7 @@ Public Class MatchingTests
         Dim Before As Integer = Ui.Shown.Count
         Dim Rows As New List(Of String)
         Dim Row = Function(Sheet As SheetView) StockTests.FindRow(Sheet, 0, "K15002")
-        StockTests.ExpectThen("frmMatchingYs", Sub(f)
+        Ui.Expect("frmMatchingYs", Sub(f)
                                                    Dim x As frmMatchingYs = f
                                                    Dim Sheet As SheetView = x.sprProduct.Sheets(0)
                                                    Rows.Add(Sheet.Cells(Row(Sheet), 3).Text & "|" & Sheet.Cells(StockTests.FindRow(Sheet, 0, "K15001"), 3).Text)
@@ -52,7 +52,7 @@ Public Class MatchingTests
     <Fact>
     Public Sub MatchingYsRefusesAProductCodeThatIsNot13Digits()
         Dim Before As Integer = Ui.Shown.Count
-        StockTests.ExpectThen("frmMatchingYs", Sub(f)
+        Ui.Expect("frmMatchingYs", Sub(f)
                                                    Dim x As frmMatchingYs = f
                                                    ExpectInput("880652100130")
                                                    StockTests.Fire(x.sprProduct, "ButtonClicked", New EditorNotifyEventArgs(x.sprProduct, Nothing, StockTests.FindRow(x.sprProduct.Sheets(0), 0, "K15002"), 3))
@@ -66,7 +66,7 @@ Public Class MatchingTests
     ' The batch choice of a drug code is stored with it.
     <Fact>
     Public Sub MatchingYsStoresTheBatchChoice()
-        StockTests.ExpectThen("frmMatchingYs", Sub(f)
+        Ui.Expect("frmMatchingYs", Sub(f)
                                                    Dim x As frmMatchingYs = f
                                                    Dim r As Integer = StockTests.FindRow(x.sprProduct.Sheets(0), 0, "K15001")
                                                    x.sprProduct.Sheets(0).Cells(r, 7).Value = "1 자동(재고잔량남김)"
@@ -82,7 +82,7 @@ Public Class MatchingTests
     ' double-click; leaving without a pick returns nothing.
     <Fact>
     Public Sub SearchYsReturnsThePickedProduct()
-        StockTests.ExpectThen("frmSearchYs", Sub(f)
+        Ui.Expect("frmSearchYs", Sub(f)
                                                  Dim x As frmSearchYs = f
                                                  x.txtCode.Text = "8806521001201"
                                                  StockTests.PressEnter(x.txtCode)
@@ -93,16 +93,16 @@ Public Class MatchingTests
         Assert.True(Ui.Run(Function() SearchYs(0, dpR)))
         Assert.Equal("8806521001201", dpR.Code)
         Assert.Equal("샘플졸피뎀정10mg", dpR.Myung)
-        StockTests.ExpectThen("frmSearchYs", Sub(f) CType(f, frmSearchYs).btnExit.PerformClick())
+        Ui.Expect("frmSearchYs", Sub(f) CType(f, frmSearchYs).btnExit.PerformClick())
         Assert.False(Ui.Run(Function() SearchYs(0, New DrugProductRecord)))
     End Sub
 
     ' A trading company found at NIMS is kept in the company list and picked from it.
     <Fact>
     Public Sub MatchingCompanyKeepsACompanyFoundAtNims()
-        StockTests.ExpectThen("frmMatchingCompany", Sub(f)
+        Ui.Expect("frmMatchingCompany", Sub(f)
                                                         Dim x As frmMatchingCompany = f
-                                                        StockTests.ExpectThen("frmSearchCompany", Sub(s)
+                                                        Ui.Expect("frmSearchCompany", Sub(s)
                                                                                                       Dim c As frmSearchCompany = s
                                                                                                       c.txtDrugNo.Text = "M00000001"
                                                                                                       c.btnSearch.PerformClick()

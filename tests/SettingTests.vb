@@ -14,7 +14,7 @@ Public Class SettingTests
         Dim Old As Object() = {Kept.AutoBarcode, Kept.UsePurchaseinfo, Kept.ds_gubun, Kept.ds_place, Kept.ds_office}
         Dim Before As Integer = Ui.Shown.Count
         Try
-            StockTests.ExpectThen("frmSearchOfficeinfo", Sub(d)
+            Ui.Expect("frmSearchOfficeinfo", Sub(d)
                                                              Dim x As frmSearchOfficeinfo = d
                                                              x.btnSearch.PerformClick()
                                                              x.txtOfficeName.Text = "예시구"
@@ -50,7 +50,7 @@ Public Class SettingTests
         My_EXECUTE(Connection, "UPDATE member SET user_pass = UPPER(SHA2('Old15pass!', 256)), user_prevpass = '' WHERE user_id = 'pw15'")
         Dim User As New userRecord
         userReadFromID("pw15", User)
-        StockTests.ExpectThen("frmPassChange", Sub(d)
+        Ui.Expect("frmPassChange", Sub(d)
                                                    Dim x As frmPassChange = d
                                                    x.txtOldPassword.Text = OldPass
                                                    x.txtNewPassword.Text = NewPass
@@ -67,7 +67,7 @@ Public Class SettingTests
     Public Sub PasswordChangedAtLoginIsTheOneTheLoginTakes()
         My_EXECUTE(Connection, "UPDATE member SET user_pass = UPPER(SHA2('Old15pass!', 256)), user_prevpass = '', user_pwdate = '20200101000000' WHERE user_id = 'pw15'")
         Dim Before As Integer = Ui.Shown.Count
-        StockTests.ExpectThen("frmPassChange", Sub(d)
+        Ui.Expect("frmPassChange", Sub(d)
                                                    Dim x As frmPassChange = d
                                                    x.txtOldPassword.Text = "Old15pass!"
                                                    x.txtNewPassword.Text = "New15pass!x"

@@ -36,20 +36,6 @@ Public Class StockTests
         Return CDec(Val(Sheet.Cells(Row, If(TypeOf Col Is String, Sheet.Columns(Col).Index, Col)).Value & ""))
     End Function
 
-    ' Answers the next modal window of this type with Act, run a moment later from the window's
-    ' own message loop (Mono pumps messages while it maps the window, before that loop starts), so
-    ' that the dialogs Act opens are answered too.
-    Friend Shared Sub ExpectThen(TypeName As String, Act As Action(Of Form))
-        Ui.Expect(TypeName, Sub(f)
-                                Dim t As New Timer With {.Interval = 200}
-                                AddHandler t.Tick, Sub()
-                                                       t.Dispose()
-                                                       Act(f)
-                                                   End Sub
-                                t.Start()
-                            End Sub)
-    End Sub
-
     Friend Shared Function Ledger(Lot As String) As Decimal
         Return CDec(Val(ProgramFixture.Scalar("SELECT SUM(dpl_inamount) FROM drugproductlist WHERE dpl_saup = '01' AND dpl_jejono = '" & Lot & "' AND dpl_dc <> '1'") & ""))
     End Function
@@ -57,7 +43,7 @@ Public Class StockTests
     ' A purchase of Pieces of the zolpidem lot from the wholesaler, reported to NIMS through the
     ' purchase window.
     Friend Shared Sub Purchase(Lot As String, Pieces As Integer)
-        ExpectThen("frmBuyBogo", Sub(b)
+        Ui.Expect("frmBuyBogo", Sub(b)
                                      Dim Buy As frmBuyBogo = b
                                      Buy.cmbOpDrugNo.Text = "W00000001"
                                      Buy.txtOpDrugCompany.Text = "샘플약품도매"
@@ -121,7 +107,7 @@ Public Class StockTests
                    f.btnSearch.PerformClick()
                End Sub)
         Dim r As Integer = FindRow(Sheet, Sheet.Columns("제조번호").Index, "K15LOT-B")
-        ExpectThen("frmBuyBogo", Sub(b)
+        Ui.Expect("frmBuyBogo", Sub(b)
                                      Dim Buy As frmBuyBogo = b
                                      Buy.txtNSu.Text = "3"
                                      Buy.btnListAdd.PerformClick()
@@ -187,7 +173,7 @@ Public Class StockTests
     ' double-click, goes back to the caller.
     <Fact>
     Public Sub StockPickerReturnsTheChosenLot()
-        ExpectThen("frmStock", Sub(s)
+        Ui.Expect("frmStock", Sub(s)
                                    Dim x As frmStock = s
                                    x.txtProductName.Text = "졸피뎀"
                                    x.btnSearch.PerformClick()
@@ -212,7 +198,7 @@ Public Class StockTests
         Dim f As frmSearchStock = OpenSearchStock()
         Dim Sheet As SheetView = f.sprList.Sheets(0)
         Dim Rows As New List(Of String)
-        ExpectThen("frmStockList", Sub(s)
+        Ui.Expect("frmStockList", Sub(s)
                                        Dim x As frmStockList = s
                                        x.dtiSymd.Value = New Date(2024, 3, 1)
                                        x.btnSearch.PerformClick()
@@ -240,7 +226,7 @@ Public Class StockTests
     Public Sub ChangeOfLotReturnsTheTickedLot()
         Dim Lots As New List(Of String)
         Dim f As frmChgExpProd = Nothing
-        ExpectThen("frmChgExpProd", Sub(d)
+        Ui.Expect("frmChgExpProd", Sub(d)
                                         Dim x As frmChgExpProd = d
                                         With x.sprList.Sheets(0)
                                             For i As Integer = 0 To .RowCount - 1
@@ -265,7 +251,7 @@ Public Class StockTests
         Dim f As frmChgExpProd = Nothing
         Dim Open As Boolean
         Dim Before As Integer = Ui.Shown.Count
-        ExpectThen("frmChgExpProd", Sub(d)
+        Ui.Expect("frmChgExpProd", Sub(d)
                                         Ui.ExpectMessage(DialogResult.No)
                                         CType(d, frmChgExpProd).btnChoice.PerformClick()
                                         Open = Not d.IsDisposed
@@ -289,7 +275,7 @@ Public Class StockTests
         Assert.False(clsDrugManagement.EDchk("8806521001201", "K15LOT-A", "", "", "20240101"))
         Dim Shown As New List(Of String)
         Dim Run = Function(Answer As Action(Of frmEdChk)) As frmEdChk
-                      ExpectThen("frmEdChk", Sub(d)
+                      Ui.Expect("frmEdChk", Sub(d)
                                                  Dim x As frmEdChk = d
                                                  Shown.Add(x.lblChart.Text & "|" & x.sprED.Sheets(0).Cells(0, x.sprED.Sheets(0).Columns("제조번호").Index).Text & "|" & x.sprED.Sheets(0).Cells(0, x.sprED.Sheets(0).Columns("유통기한").Index).Text)
                                                  Answer(x)

@@ -71,7 +71,7 @@ Friend Module Ui
     End Sub
 
     ' Answers each new modal window once: with the test's answer when one waits for its type,
-    ' else a message box with its first button and any other dialog by closing it.
+    ' else a message box with OK and any other dialog by closing it.
     Private Sub Answer(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible OrElse Not f.Modal OrElse Seen.Contains(f) Then Continue For
@@ -83,13 +83,21 @@ Friend Module Ui
                 Dim i As Integer = Answers.FindIndex(Function(a) a.Key = Name)
                 If i >= 0 Then Act = Answers(i).Value : Answers.RemoveAt(i)
             End SyncLock
-            If Act IsNot Nothing Then
-                Act(f)
-            ElseIf Name = "MessageBoxForm" Then
-                f.DialogResult = DialogResult.OK
-            Else
-                f.Close()
-            End If
+            If Act Is Nothing AndAlso Name = "MessageBoxForm" Then Act = Sub(m) m.DialogResult = DialogResult.OK
+            If Act Is Nothing Then Act = Sub(w) w.Close()
+            Later(f, Act)
         Next
+    End Sub
+
+    ' Runs the answer a moment later from the window's own message loop (Mono pumps messages while
+    ' it maps the window, before that loop starts), so that the dialogs the answer opens are
+    ' answered too.
+    Private Sub Later(f As Form, Act As Action(Of Form))
+        Dim Once As New Timer With {.Interval = 200}
+        AddHandler Once.Tick, Sub()
+                                  Once.Dispose()
+                                  Act(f)
+                              End Sub
+        Once.Start()
     End Sub
 End Module

@@ -102,6 +102,18 @@ Namespace DevComponents.DotNetBar.Controls
         Public Property DropDownColumns As String = ""
         Public Property DropDownColumnsHeaders As String = ""
 
+        ' Mono's combo box takes the text of an item that code picks (by Text or SelectedIndex)
+        ' without raising TextChanged; the control raises it, before SelectedIndexChanged.
+        Private _raisedText As String = ""
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            _raisedText = Text
+            MyBase.OnTextChanged(e)
+        End Sub
+        Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+            If Text <> _raisedText Then OnTextChanged(EventArgs.Empty)
+            MyBase.OnSelectedIndexChanged(e)
+        End Sub
+
         Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
             e.DrawBackground()
             Dim selected As Boolean = (e.State And DrawItemState.Selected) <> 0

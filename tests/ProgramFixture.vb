@@ -6,8 +6,9 @@ Imports DrugManagementVB
 Public Class ProgramFixture
     Implements IDisposable
 
-    ' tests/app.config gives the program's NimsBaseUrl setting port 18089; NIMS_TEST_PORT moves it,
-    ' so that two checkouts can run their tests at once.
+    ' The stand-in listens on port 18089, or on NIMS_TEST_PORT so that two checkouts can run their
+    ' tests at once. (Mono reads no settings from tests/app.config in the test host: its settings
+    ' look for the entry assembly's config, and there is none, so the fixture sets every address.)
     Friend Shared ReadOnly NimsPort As Integer = CInt(If(Environ("NIMS_TEST_PORT"), "18089"))
     Private ReadOnly Nims As Process
     Private ReadOnly IniCopy As String
@@ -35,9 +36,10 @@ Public Class ProgramFixture
                    If Not CBool(Start.GetMethod("ClickSetupSetting", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, Nothing)) Then Throw New Exception("ClickSetupSetting failed: " & String.Join(" / ", Ui.Shown))
                    PathSetting()
                    SiteSetting()
-                   Dim Uri As Object = URIR
+                   Dim Uri As ValueType = URIR
                    For Each Field As FieldInfo In GetType(URIRecord).GetFields()
-                       Field.SetValue(Uri, Replace(CStr(Field.GetValue(Uri)), ":18089/", ":" & NimsPort & "/"))
+                       Dim Url As String = CStr(Field.GetValue(Uri))
+                       Field.SetValue(Uri, "http://127.0.0.1:" & NimsPort & Mid(Url, InStr(9, Url, "/")))
                    Next
                    URIR = CType(Uri, URIRecord)
                End Sub)

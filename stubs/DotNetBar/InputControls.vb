@@ -160,13 +160,19 @@ Namespace DevComponents.DotNetBar.Controls
         Public ReadOnly Property Border As New ElementStyle
         Public Property PreventEnterBeep As Boolean
 
-        ' Nothing clears the box.
+        ' Nothing clears the box. Mono reads the \par that closes a document as a line break of
+        ' its own; the rich edit control takes it for the final paragraph mark, which is no text.
         Public Shadows Property Rtf As String
             Get
                 Return MyBase.Rtf
             End Get
             Set(value As String)
-                If value Is Nothing Then Clear() Else MyBase.Rtf = value
+                If value Is Nothing Then
+                    Clear()
+                Else
+                    MyBase.Rtf = value
+                    If Text.EndsWith(vbLf) Then [Select](TextLength - 1, 1) : SelectedText = ""
+                End If
             End Set
         End Property
     End Class

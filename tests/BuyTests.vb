@@ -1,0 +1,176 @@
+Imports System.Reflection
+Imports DrugManagementVB
+Imports FarPoint.Win.Spread
+
+' Purchase reports (PCM): the new and change window frmBuyBogo with its searches, the list frmBuy,
+' the cancel window frmBuyCancel.
+<Collection("Program")>
+Public Class BuyTests
+
+    ' Every report these tests make has this contact; tests/data/14a-buydis.sql removes them.
+    Friend Const Contact As String = "14a-buydis"
+
+    ' Chooses the supplier W00000001 as a user does the first time: the favourites, then a search
+    ' at NIMS that adds it there.
+    Friend Shared Sub ChooseSupplier(b As frmBuyBogo)
+        Grid.Later("frmMatchingCompany", Sub(m)
+                                             Dim mc = CType(m, frmMatchingCompany)
+                                             Grid.Later("frmSearchCompany", Sub(s)
+                                                                                Dim sc = CType(s, frmSearchCompany)
+                                                                                sc.txtDrugNo.Text = "W00000001"
+                                                                                sc.btnSearch.PerformClick()
+                                                                                Grid.Click(sc.sprCompany, 0, 0, True)
+                                                                            End Sub)
+                                             mc.btnSearchCompany.PerformClick()
+                                             Grid.Click(mc.sprCompany, Grid.RowOf(mc.sprCompany, 0, "W00000001"), 0, True)
+                                         End Sub)
+        b.btnSearchCompany.PerformClick()
+    End Sub
+
+    ' Picks the product from the matched products, as the product search shows them.
+    Friend Shared Sub ChooseProduct(b As frmBuyBogo, Code As String)
+        Grid.Later("frmSearchYs", Sub(y)
+                                      Dim ys = CType(y, frmSearchYs)
+                                      Grid.Click(ys.sprProduct, Grid.RowOf(ys.sprProduct, 1, Code), 1, True)
+                                  End Sub)
+        b.btnSearchProduct.PerformClick()
+    End Sub
+
+    ' A new purchase of USu units of a lot of product 8806521001201, sent to NIMS through the
+    ' purchase window; its user number.
+    Friend Shared Function MakePurchase(LogR As LoginRecord, Lot As String, USu As Integer) As String
+        Grid.Later("frmBuyBogo", Sub(f)
+                                     Dim b = CType(f, frmBuyBogo)
+                                     ChooseSupplier(b)
+                                     ChooseProduct(b, "8806521001201")
+                                     b.txtJejoNo.Text = Lot
+                                     b.dtiVal.Value = #1/31/2027#
+                                     b.txtUSu.Text = CStr(USu)
+                                     b.btnListAdd.PerformClick()
+                                     b.txtName.Text = Contact
+                                     b.btnOK.PerformClick()
+                                 End Sub)
+        Ui.Run(Sub() clsDrugManagement.BuyBogoLoad(LogR, "0"))
+        Return Newest("PCM")
+    End Function
+
+    ' The user number of the newest report of this kind that these tests made.
+    Friend Shared Function Newest(Gubun As String) As String
+        Return CStr(ProgramFixture.Scalar("SELECT dm_userno FROM drugmanagement WHERE dm_name = '" & Contact & "' AND dm_gubun = '" & Gubun & "' ORDER BY dm_indate DESC, dm_userno DESC LIMIT 1"))
+    End Function
+
+    Friend Shared Function Field(UserNo As String, Column As String) As String
+        Return CStr(ProgramFixture.Scalar("SELECT " & Column & " FROM drugmanagement WHERE dm_userno = '" & UserNo & "'"))
+    End Function
+
+    ' The report's state at NIMS ("0" in force, "1" cancelled, "2" changed) as the program's
+    ' report look-up gives it; Nothing when NIMS does not hold it.
+    Friend Shared Function AtNims(LogR As LoginRecord, UserNo As String) As String
+        Return Ui.Run(Function()
+                          Dim Dt As DataTable = Get_Reportdtl(LogR.NimsKey, "", "", "", "", "", "")
+                          Dim Rows = If(Dt Is Nothing, {}, Dt.Select("USR_RPT_ID_NO = '" & UserNo & "'"))
+                          Return If(Rows.Length = 0, Nothing, CStr(Rows(0)("STATUS")))
+                      End Function)
+    End Function
+
+    <Fact>
+    Public Sub ANewPurchaseIsSavedSentToNimsAndListed()
+        Dim LogR As LoginRecord = ProgramFixture.Login()
+        Dim Before As Integer = Ui.Shown.Count
+        Dim UserNo As String = MakePurchase(LogR, "14A-N1", 2)
+
+        Assert.Contains("저장이 완료되었습니다", Ui.Shown.Skip(Before))
+        Assert.Equal("1", Field(UserNo, "dm_send"))
+        Assert.Equal("W00000001", Field(UserNo, "dm_opdrugno"))
+        Assert.Equal(60D, CDec(ProgramFixture.Scalar("SELECT SUM(dpl_inamount) FROM drugproductlist WHERE dpl_userno = '" & UserNo & "'")))
+        Assert.Equal("0", AtNims(LogR, UserNo))
+
+        Dim Shown As String() = Ui.Run(Function()
+                                            clsDrugManagement.BuyBogoLoad(LogR, "99")
+                                            Dim l = Application.OpenForms.OfType(Of frmBuy).Last()
+                                            l.btnSearch.PerformClick()
+                                            Dim r As Integer = Grid.RowOf(l.sprList, 12, UserNo)
+                                            Dim Cells As String() = If(r < 0, {}, {CStr(l.sprList.Sheets(0).Cells(r, 6).Value), CStr(l.sprList.Sheets(0).Cells(r, 7).Value), CStr(l.sprList.Sheets(0).Cells(r, 9).Value)})
+                                            l.Close()
+                                            Return Cells
+                                        End Function)
+        Assert.Equal({"신규보고", "정상", "Y"}, Shown)
+    End Sub
+    ' Opens the purchase list, finds the report and clicks its cancel (10) or change (11) cell.
+    Friend Shared Sub ClickInList(LogR As LoginRecord, UserNo As String, Col As Integer)
+        Ui.Run(Sub()
+                   clsDrugManagement.BuyBogoLoad(LogR, "99")
+                   Dim l = Application.OpenForms.OfType(Of frmBuy).Last()
+                   l.btnSearch.PerformClick()
+                   Grid.Click(l.sprList, Grid.RowOf(l.sprList, 12, UserNo), Col)
+                   l.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AChangeAndACancelReferToTheEarlierReportAndNeedAReason()
+        Dim LogR As LoginRecord = ProgramFixture.Login()
+        Dim Before As Integer = Ui.Shown.Count
+        Dim First As String = MakePurchase(LogR, "14A-C1", 1)
+
+        Grid.Later("frmBuyBogo", Sub(f)
+                                     Dim b = CType(f, frmBuyBogo)
+                                     b.btnOK.PerformClick()
+                                     b.txtBigo.Text = "수량 정정"
+                                     Grid.Click(b.sprList, 0, 0)
+                                     b.txtUSu.Text = "3"
+                                     b.btnReplace.PerformClick()
+                                     b.btnOK.PerformClick()
+                                 End Sub)
+        ClickInList(LogR, First, 11)
+        Dim Change As String = Newest("PCM")
+        Assert.Contains("취소 또는 변경보고시에는 사유를 입력해야합니다.", Ui.Shown.Skip(Before))
+        Assert.Equal({"2", First, "2"}, {Field(Change, "dm_bogocode"), Field(Change, "dm_refuserno"), Field(First, "dm_bogostate")})
+        Assert.Equal(90D, CDec(ProgramFixture.Scalar("SELECT SUM(dpl_inamount) FROM drugproductlist WHERE dpl_userno = '" & Change & "'")))
+        Assert.Equal({"2", "0"}, {AtNims(LogR, First), AtNims(LogR, Change)})
+
+        Grid.Later("frmBuyCancel", Sub(f)
+                                       Dim c = CType(f, frmBuyCancel)
+                                       c.btnCancelBogo.PerformClick()
+                                       c.txtBigo.Text = "반품"
+                                       c.btnCancelBogo.PerformClick()
+                                   End Sub)
+        ClickInList(LogR, Change, 10)
+        Dim Cancel As String = Newest("PCM")
+        Assert.Contains("취소사유를 입력해주세요.", Ui.Shown.Skip(Before))
+        Assert.Equal({"1", Change, "1"}, {Field(Cancel, "dm_bogocode"), Field(Cancel, "dm_refuserno"), Field(Change, "dm_bogostate")})
+        Assert.Equal("1", AtNims(LogR, Change))
+    End Sub
+End Class
+
+' Helpers of the purchase and disposal tests.
+Friend Module Grid
+    ' The next window of this type gets the action, run from the window's own message loop (so that
+    ' the dialogs it opens are answered too); a window the action leaves open is closed after it.
+    Friend Sub Later(TypeName As String, Act As Action(Of Form))
+        Ui.Expect(TypeName, Sub(f) f.BeginInvoke(New MethodInvoker(Sub()
+                                                                      Try
+                                                                          Act(f)
+                                                                      Finally
+                                                                          If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                                                                      End Try
+                                                                  End Sub)))
+    End Sub
+
+    ' Makes the cell active and raises the grid's CellClick (or CellDoubleClick) as a mouse click on it does.
+    Friend Sub Click(Spr As FpSpread, Row As Integer, Col As Integer, Optional Twice As Boolean = False)
+        Spr.ActiveSheet.SetActiveCell(Row, Col)
+        Dim Handler = CType(GetType(FpSpread).GetField(If(Twice, "CellDoubleClickEvent", "CellClickEvent"), BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Spr), [Delegate])
+        Handler?.DynamicInvoke(Spr, New CellClickEventArgs(Spr, Row, Col, 0, 0, MouseButtons.Left, False, False))
+    End Sub
+
+    ' The first row whose cell in the column shows the text; -1 when none does.
+    Friend Function RowOf(Spr As FpSpread, Col As Integer, Text As String) As Integer
+        With Spr.Sheets(0)
+            For r As Integer = 0 To .RowCount - 1
+                If CStr(.Cells(r, Col).Value) = Text Then Return r
+            Next
+        End With
+        Return -1
+    End Function
+End Module

@@ -77,12 +77,25 @@ Public Class BuyTests
     Public Sub ANewPurchaseIsSavedSentToNimsAndListed()
         Dim LogR As LoginRecord = ProgramFixture.Login()
         Dim Before As Integer = Ui.Shown.Count
-        Dim UserNo As String = MakePurchase(LogR, "14A-N1", 2)
+        ' Once the supplier is chosen the barcode window opens (setting AutoBarcode) and takes a scan.
+        Grid.Later("frmBuyBogo", Sub(f)
+                                     Dim b = CType(f, frmBuyBogo)
+                                     Grid.Later("frmBarCode", Sub(c)
+                                                                  CType(c, frmBarCode).txtBarcode.Text = "01088065210012011727013110 14A-N1[GS]21000777"
+                                                                  Grid.Key(CType(c, frmBarCode).txtBarcode, Keys.Enter)
+                                                              End Sub)
+                                     ChooseSupplier(b)
+                                     b.txtUSu.Text = "2"
+                                     b.btnListAdd.PerformClick()
+                                     b.txtName.Text = Contact
+                                     b.btnOK.PerformClick()
+                                 End Sub)
+        Ui.Run(Sub() clsDrugManagement.BuyBogoLoad(LogR, "0"))
+        Dim UserNo As String = Newest("PCM")
 
         Assert.Contains("저장이 완료되었습니다", Ui.Shown.Skip(Before))
-        Assert.Equal("1", Field(UserNo, "dm_send"))
-        Assert.Equal("W00000001", Field(UserNo, "dm_opdrugno"))
-        Assert.Equal(60D, CDec(ProgramFixture.Scalar("SELECT SUM(dpl_inamount) FROM drugproductlist WHERE dpl_userno = '" & UserNo & "'")))
+        Assert.Equal({"1", "W00000001"}, {Field(UserNo, "dm_send"), Field(UserNo, "dm_opdrugno")})
+        Assert.Equal("8806521001201 14A-N1 000777 20270131 60.0000", CStr(ProgramFixture.Scalar("SELECT CONCAT_WS(' ', dpl_code, dpl_jejono, dpl_ilno, dpl_validity, dpl_inamount) FROM drugproductlist WHERE dpl_userno = '" & UserNo & "'")))
         Assert.Equal("0", AtNims(LogR, UserNo))
 
         Dim Shown As String() = Ui.Run(Function()
@@ -96,6 +109,104 @@ Public Class BuyTests
                                         End Function)
         Assert.Equal({"신규보고", "정상", "Y"}, Shown)
     End Sub
+
+    ' With the setting that shows the supplier's sales (an administrator's choice in frmSetting),
+    ' a sale reported to NIMS fills the lines; ticked "not to NIMS", the report is only saved.
+    <Fact>
+    Public Sub APurchaseFromTheSuppliersSalesAtNimsCanBeKeptUnsent()
+        Dim LogR As LoginRecord = ProgramFixture.Login()
+        Dim Lines As Integer
+        Grid.Later("frmBuyBogo", Sub(f)
+                                     Dim b = CType(f, frmBuyBogo)
+                                     Grid.Later("frmSetting", Sub(g)
+                                                                  Dim st = CType(g, frmSetting)
+                                                                  st.sTab.SelectedTabIndex = st.sTab.Tabs.IndexOf(st.sTab.Tabs.Cast(Of Object).First(Function(t) t.Text = "관리자설정"))
+                                                                  st.txtPwd.Text = "ADMIN_PASSWORD"
+                                                                  Grid.Key(st.txtPwd, Keys.Enter)
+                                                                  st.chkPurchaseinfo.Checked = True
+                                                                  st.btnSave.PerformClick()
+                                                              End Sub)
+                                     b.btnSetting.PerformClick()
+                                     Grid.Later("frmSearchPurchase", Sub(p)
+                                                                         Dim sp = CType(p, frmSearchPurchase)
+                                                                         sp.dtiYmd.Value = #1/1/2024#
+                                                                         sp.btnSearch.PerformClick()
+                                                                         Grid.Click(sp.sprGroup, Grid.RowOf(sp.sprGroup, 1, "W00000001"), 1)
+                                                                         Grid.Click(sp.sprList, 0, 0, True)
+                                                                     End Sub)
+                                     b.btnPurchase.PerformClick()
+                                     Lines = b.sprList.Sheets(0).RowCount
+                                     b.chkSendNims.Checked = True
+                                     b.txtName.Text = Contact
+                                     b.btnOK.PerformClick()
+                                 End Sub)
+        Try
+            Ui.Run(Sub() clsDrugManagement.BuyBogoLoad(LogR, "0"))
+        Finally
+            Dim Setting As New DrugManagementVB.My.MySettings With {.UsePurchaseinfo = False}
+            Setting.Save()
+        End Try
+        Dim UserNo As String = Newest("PCM")
+
+        Assert.Equal(2, Lines)
+        Assert.Equal({"0", "W00000001", "2"}, {Field(UserNo, "dm_send"), Field(UserNo, "dm_opdrugno"), Field(UserNo, "dm_rnd")})
+        Assert.Null(AtNims(LogR, UserNo))
+    End Sub
+
+    <Fact>
+    Public Sub APurchaseMissingARequiredFieldIsRefused()
+        Dim LogR As LoginRecord = ProgramFixture.Login()
+        Dim Before As Integer = Ui.Shown.Count
+        Dim Saved As Object = ProgramFixture.Scalar("SELECT COUNT(*) FROM drugmanagement WHERE dm_name = '" & Contact & "'")
+        Dim Lines As New List(Of Integer)
+        Grid.Later("frmBuyBogo", Sub(f)
+                                     Dim b = CType(f, frmBuyBogo)
+                                     ChooseSupplier(b)
+                                     b.btnJejoNo.PerformClick()
+                                     ChooseProduct(b, "8806521001201")
+                                     b.dtiVal.Value = #1/31/2027#
+                                     b.txtUSu.Text = "1"
+                                     b.btnListAdd.PerformClick()
+                                     Grid.Later("frmSearchSeqinfo", Sub(q)
+                                                                        Dim sq = CType(q, frmSearchSeqinfo)
+                                                                        sq.txtNo.Text = "000102"
+                                                                        sq.btnSearch.PerformClick()
+                                                                        Grid.Click(sq.sprSeq, 0, 0, True)
+                                                                    End Sub)
+                                     b.btnIlNo.PerformClick()
+                                     b.dtiVal.Value = Nothing
+                                     b.btnListAdd.PerformClick()
+                                     b.dtiVal.Value = #1/31/2027#
+                                     b.txtUSu.Text = "0"
+                                     b.btnListAdd.PerformClick()
+                                     Lines.Add(b.sprList.Sheets(0).RowCount)
+                                     b.txtUSu.Text = "1"
+                                     b.btnListAdd.PerformClick()
+                                     b.txtName.Text = Contact
+                                     b.txtMPhone.Text = ""
+                                     b.btnOK.PerformClick()
+                                     b.txtMPhone.Text = "010-1414-0000"
+                                     ' A product NIMS does not know (matched to B14009) is refused there.
+                                     ChooseProduct(b, "8806521009999")
+                                     b.txtJejoNo.Text = "14A-X1"
+                                     b.dtiVal.Value = #1/31/2027#
+                                     b.txtUSu.Text = "1"
+                                     b.btnListAdd.PerformClick()
+                                     b.btnOK.PerformClick()
+                                     Lines.Add(b.sprList.Sheets(0).RowCount)
+                                 End Sub)
+        Ui.Run(Sub() clsDrugManagement.BuyBogoLoad(LogR, "0"))
+
+        Dim Said = Ui.Shown.Skip(Before).ToList()
+        For Each Message In {"제품코드를 먼저 입력해 주세요.", "제조번호는 필수입력 사항입니다.", "유효기한은 필수입력사항입니다.",
+                             "최소유통단위수량 또는 낱개단위수량을 확인해주세요.", "담당자 휴대전화를 확인해주세요."}
+            Assert.Contains(Message, Said)
+        Next
+        Assert.Contains(Said, Function(m) m.Contains("보고 실패하였습니다") AndAlso m.Contains("E400"))
+        Assert.Equal({0, 2}, Lines)
+        Assert.Equal(Saved, ProgramFixture.Scalar("SELECT COUNT(*) FROM drugmanagement WHERE dm_name = '" & Contact & "'"))
+    End Sub
+
     ' Opens the purchase list, finds the report and clicks its cancel (10) or change (11) cell.
     Friend Shared Sub ClickInList(LogR As LoginRecord, UserNo As String, Col As Integer)
         Ui.Run(Sub()
@@ -162,6 +273,11 @@ Friend Module Grid
         Spr.ActiveSheet.SetActiveCell(Row, Col)
         Dim Handler = CType(GetType(FpSpread).GetField(If(Twice, "CellDoubleClickEvent", "CellClickEvent"), BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Spr), [Delegate])
         Handler?.DynamicInvoke(Spr, New CellClickEventArgs(Spr, Row, Col, 0, 0, MouseButtons.Left, False, False))
+    End Sub
+
+    ' Raises the control's KeyDown as a key press does.
+    Friend Sub Key(Ctl As Control, K As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ctl, {New KeyEventArgs(K)})
     End Sub
 
     ' The first row whose cell in the column shows the text; -1 when none does.

@@ -215,7 +215,7 @@ Partial Public Class frmBuyBogo
         dmR.InDate = Format(Now, "yyyyMMddHHmmss")
         dmR.Send = IIf(chkSendNims.Checked = True, "0", "1")
 
-        StorageSeek(cmbStorage.Text, dmR.OpStorage, "")
+        StorageSeek(cmbOpStorage.Text, dmR.OpStorage, "")
 
         ' An empty storage result is replaced by the fixed code "S0001".
         If dmR.OpStorage = "" Then dmR.OpStorage = "S0001"

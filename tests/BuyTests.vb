@@ -10,6 +10,16 @@ Public Class BuyTests
     ' Every report these tests make has this contact; tests/data/14a-buydis.sql removes them.
     Friend Const Contact As String = "14a-buydis"
 
+    ' The two products of the supplier's sale get a hospital code unless another test's data
+    ' matched them already: the program takes the first code of a product, and B14 would come first.
+    Shared Sub New()
+        For Each P In {"'B14001', '8806521001201', '샘플졸피뎀정10mg', '향정', '전문의약품', 30, '정', 1, '병'",
+                       "'B14002', '8806521001403', '샘플펜타닐주50mcg', '마약', '전문의약품', 10, '앰플', 1, '상자'"}
+            My_EXECUTE(Connection, "INSERT INTO drugproductcode (dpc_ycode, dpc_code, dpc_name, dpc_druggubun, dpc_special, dpc_prdnsu, dpc_prdndanwi, dpc_prdusu, dpc_prdudanwi) " &
+                                   "SELECT " & P & " FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM drugproductcode WHERE dpc_code = " & P.Split(","c)(1) & ")")
+        Next
+    End Sub
+
     ' Chooses the supplier W00000001 as a user does the first time: the favourites, then a search
     ' at NIMS that adds it there.
     Friend Shared Sub ChooseSupplier(b As frmBuyBogo)
@@ -36,14 +46,16 @@ Public Class BuyTests
         b.btnSearchProduct.PerformClick()
     End Sub
 
-    ' A new purchase of USu units of a lot of product 8806521001201, sent to NIMS through the
-    ' purchase window; its user number.
+    ' A new purchase of USu units of a lot (with a serial number, which a product matched as
+    ' 중점관리대상 needs) of product 8806521001201, sent to NIMS through the purchase window; its
+    ' user number.
     Friend Shared Function MakePurchase(LogR As LoginRecord, Lot As String, USu As Integer) As String
         Grid.Later("frmBuyBogo", Sub(f)
                                      Dim b = CType(f, frmBuyBogo)
                                      ChooseSupplier(b)
                                      ChooseProduct(b, "8806521001201")
                                      b.txtJejoNo.Text = Lot
+                                     b.txtIlNo.Text = Lot & "S"
                                      b.dtiVal.Value = #1/31/2027#
                                      b.txtUSu.Text = CStr(USu)
                                      b.btnListAdd.PerformClick()

@@ -83,13 +83,13 @@ Public Class frmEdChk
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
         BogoCancel = 1
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub btnBogo_Click(sender As Object, e As EventArgs) Handles btnBogo.Click
         BogoCancel = 0
         BogoBool = True
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub frmEdChk_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
@@ -102,6 +102,6 @@ Public Class frmEdChk
 
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
         BogoCancel = 2
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class

@@ -10,13 +10,13 @@ Public Class frmJoje_Cancel
         Bigo = txtBigo.Text
 
 
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
         ' Only this button sets Cancel; the report button leaves it False.
         Cancel = True
-        Me.Dispose()
+        Me.Close()
     End Sub
 
 

@@ -171,6 +171,8 @@ Partial Public Class frmJoje_Main
                     If Not IsBlockedSpread(sender, 0) Then .AddSelection(e.Row, 0, 1, .ColumnCount)
                     ' The list context menu opens only on sprList while the "미처리" tab is selected.
                     If sender.Name = sprList.Name AndAlso tabList.SelectedTab.Text = "미처리" Then ctmsList.Show(Cursor.Position)
+                    ' The DC list's menu marks the DC lines of the clicked prescription done or not done.
+                    If sender.Name = sprDCList.Name Then ctmsDC.Tag = DR : ctmsDC.Show(Cursor.Position)
             End Select
         End With
     End Sub

@@ -100,6 +100,8 @@ Partial Public Class frmJoje_Main
         ' The identification number stays read-only while type "01" is selected and becomes
         ' editable for any other type.
         ccc.ReadOnly = c.Value = "01"
+        ' Another type may take the number registered at reception (btnWjForeignNum).
+        btnWjForeignNum.Visible = Not ccc.ReadOnly
     End Sub
 
     Private Sub sprInfo_EnterCell(sender As Object, e As FarPoint.Win.Spread.EnterCellEventArgs) Handles sprInfo.EnterCell

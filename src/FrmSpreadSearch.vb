@@ -103,7 +103,7 @@ Public Class FrmSpreadSearch
     End Sub
 
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub FocusTimer_Tick(sender As Object, e As EventArgs)

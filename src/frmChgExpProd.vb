@@ -253,9 +253,9 @@ Public Class frmChgExpProd
             ' Untouched fields are Nothing, which compares equal to "", so this also catches the
             ' case where nothing was ever chosen. Answering Yes closes the form with no selection.
             If Me.JejoNo = "" And Me.ilNo = "" And Me.Validity = "" Then
-                If Msg("선택된 제품이 없습니다. 종료하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.Yes Then Me.Dispose()
+                If Msg("선택된 제품이 없습니다. 종료하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.Yes Then Me.Close()
             Else
-                Me.Dispose()
+                Me.Close()
             End If
         End With
 
@@ -274,6 +274,6 @@ Public Class frmChgExpProd
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
         ' Cleared so the caller can tell the picker was left without a choice.
         Me.JejoNo = "" : Me.ilNo = "" : Me.Validity = ""
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class

@@ -26,7 +26,7 @@ Public Class frmPassChange
     '-------------------------------------------------------------
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
         uChange = False
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     '-------------------------------------------------------------
@@ -116,7 +116,7 @@ Public Class frmPassChange
         My_EXECUTE(Connection, SQLQuery, WSREC.DBDir)
 
         uChange = True
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     '-------------------------------------------------------------

@@ -6,6 +6,13 @@ Namespace DevComponents.DotNetBar
         Inherits Form
 
         Public Property EnableGlass As Boolean = True
+
+        ' Mono leaves the other windows disabled when a modal form is disposed while it shows;
+        ' closing it first ends its modal loop as Windows does.
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing AndAlso Modal AndAlso Visible Then Close()
+            MyBase.Dispose(disposing)
+        End Sub
     End Class
 
     Public NotInheritable Class MessageBoxEx

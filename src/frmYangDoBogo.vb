@@ -368,7 +368,7 @@ Public Class frmYangDoBogo
                     ' the row selected in the grid is the one that changes.
                     Dim rCnt As Integer = If(AddLine, .RowCount, .ActiveRowIndex) : If AddLine Then .RowCount += 1
 
-                    dpR.Special = IIf(dpR.Special = "1", "중점관리대상", "일반관리대상")
+                    dpR.Special = IIf(dpR.Special = "1" OrElse dpR.Special = "중점관리대상", "중점관리대상", "일반관리대상")
 
                     Call ReplaceProductDanwi(dpR.Code, dpR.PrdUDanwi, dpR.PrdNDanwi, 0, 0)
 

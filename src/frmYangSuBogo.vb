@@ -389,7 +389,7 @@ Public Class frmYangSuBogo
                         ' Update mode writes over the active row instead of appending.
                         iLine = .ActiveRowIndex
                     End If
-                    dpR.Special = IIf(dpR.Special = "1", "중점관리대상", "일반관리대상")
+                    dpR.Special = IIf(dpR.Special = "1" OrElse dpR.Special = "중점관리대상", "중점관리대상", "일반관리대상")
                     ReplaceProductDanwi(dpR.Code, dpR.PrdUDanwi, dpR.PrdNDanwi, dpR.PrdUSu, dpR.PrdNSu)
 
                     ' The full record is kept in the tag. Save, row click and delete all read it

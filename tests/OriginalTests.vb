@@ -1,0 +1,51 @@
+Imports DrugManagementVB
+
+' The original (opening stock) report (issue 14): frmOriginalBogo lists the representative product
+' codes and reports each entered quantity as a purchase of lot 9999; frmOriginalBogoChange changes one.
+<Collection("Program")>
+Public Class OriginalTests
+
+    ' Opens the original report as the main window's menu does; Fill gets it with the row of S14002.
+    Private Shared Sub Open(LogR As LoginRecord, Fill As Action(Of frmOriginalBogo, Integer))
+        StorYang.Fill(Of frmOriginalBogo)(Sub(f) Fill(f, Grid.RowOf(f.sprList, 0, "S14002")))
+        Ui.Run(Sub() clsDrugManagement.OrignalBogoLoad(LogR, "0"))
+    End Sub
+
+    <Fact>
+    Public Sub TheOriginalReportIsSentAndItsChangeReplacesIt()
+        Dim LogR As LoginRecord = ProgramFixture.Login()
+        Dim Reported, Changed As String
+        Open(LogR, Sub(f, r)
+                       f.sprList.Sheets(0).Cells(r, 7).Value = 25
+                       f.cmbCompany.Text = "14b 도매"
+                       Ui.ExpectMessage(DialogResult.Yes)
+                       f.btnBogo.PerformClick()
+                       ' The reported row shows its quantity and company and takes no second report.
+                       Reported = String.Join(" ", {6, 10}.Select(Function(c) CStr(f.sprList.Sheets(0).Cells(r, c).Value))) & " " & f.sprList.Sheets(0).Cells(r, 7).Locked
+                       StorYang.Fill(Of frmOriginalBogoChange)(Sub(c)
+                                                                   c.txtNSu.Text = "20"
+                                                                   c.txtBigo.Text = "재고 정정"
+                                                                   c.btnBogoChange.PerformClick()
+                                                               End Sub)
+                       Grid.Click(f.sprList, r, 9)
+                       Changed = CStr(f.sprList.Sheets(0).Cells(r, 6).Value)
+                   End Sub)
+        Assert.Equal("25 14b 도매 True", Reported)
+        Assert.Equal("20", Changed)
+        Dim Nos() As String = CStr(ProgramFixture.Scalar("SELECT GROUP_CONCAT(dp_userno ORDER BY dp_userno) FROM drugproduct WHERE dp_code = '8806521001403' AND dp_jejono = '9999'")).Split(","c)
+        Assert.Equal({"0 2 ", "2 0 " & Nos(0)}, Nos.Select(Function(n) StorYang.Report(n)))
+        Assert.Equal({"2", "0"}, Nos.Select(Function(n) StorYang.AtNims(LogR, "PCM", n)))
+        Assert.Equal("20.0000", CStr(ProgramFixture.Scalar("SELECT SUM(dpl_inamount) FROM drugproductlist WHERE dpl_code = '8806521001403' AND dpl_jejono = '9999' AND dpl_dc <> '1'")))
+    End Sub
+
+    <Fact>
+    Public Sub AnOriginalReportWithoutTheCompanyIsRefused()
+        Dim LogR As LoginRecord = ProgramFixture.Login()
+        Dim Before As Integer = Ui.Shown.Count
+        Open(LogR, Sub(f, r)
+                       f.sprList.Sheets(0).Cells(r, 7).Value = 5
+                       f.btnBogo.PerformClick()
+                   End Sub)
+        Assert.Equal({"frmOriginalBogo", "구입업체명을 입력해 주세요."}, Ui.Shown.Skip(Before))
+    End Sub
+End Class

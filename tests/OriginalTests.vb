@@ -1,7 +1,8 @@
 Imports DrugManagementVB
 
 ' The original (opening stock) report (issue 14): frmOriginalBogo lists the representative product
-' codes and reports each entered quantity as a purchase of lot 9999; frmOriginalBogoChange changes one.
+' codes and reports each entered quantity as a purchase of lot 9999; frmOriginalBogoChange changes one
+' and frmBuyCancel cancels one.
 <Collection("Program")>
 Public Class OriginalTests
 
@@ -12,30 +13,38 @@ Public Class OriginalTests
     End Sub
 
     <Fact>
-    Public Sub TheOriginalReportIsSentAndItsChangeReplacesIt()
+    Public Sub TheOriginalReportIsSentChangedAndCancelled()
         Dim LogR As LoginRecord = ProgramFixture.Login()
-        Dim Reported, Changed As String
+        Dim Reported, Changed, Cancelled As String
         Open(LogR, Sub(f, r)
+                       Dim Cells = Function() String.Join(" ", {6, 10}.Select(Function(c) CStr(f.sprList.Sheets(0).Cells(r, c).Value))) & " " & f.sprList.Sheets(0).Cells(r, 7).Locked
                        f.sprList.Sheets(0).Cells(r, 7).Value = 25
                        f.cmbCompany.Text = "14b 도매"
                        Ui.ExpectMessage(DialogResult.Yes)
                        f.btnBogo.PerformClick()
-                       ' The reported row shows its quantity and company and takes no second report.
-                       Reported = String.Join(" ", {6, 10}.Select(Function(c) CStr(f.sprList.Sheets(0).Cells(r, c).Value))) & " " & f.sprList.Sheets(0).Cells(r, 7).Locked
+                       ' A reported row shows its quantity and company and takes no second report.
+                       Reported = Cells()
                        StorYang.Fill(Of frmOriginalBogoChange)(Sub(c)
                                                                    c.txtNSu.Text = "20"
                                                                    c.txtBigo.Text = "재고 정정"
                                                                    c.btnBogoChange.PerformClick()
                                                                End Sub)
                        Grid.Click(f.sprList, r, 9)
-                       Changed = CStr(f.sprList.Sheets(0).Cells(r, 6).Value)
+                       Changed = Cells()
+                       StorYang.Fill(Of frmBuyCancel)(Sub(c)
+                                                          c.txtBigo.Text = "잘못 보고"
+                                                          Ui.ExpectMessage(DialogResult.Yes)
+                                                          c.btnCancelBogo.PerformClick()
+                                                      End Sub)
+                       Grid.Click(f.sprList, r, 8)
+                       Cancelled = Cells()
                    End Sub)
-        Assert.Equal("25 14b 도매 True", Reported)
-        Assert.Equal("20", Changed)
+        Assert.Equal({"25 14b 도매 True", "20 14b 도매 True", "  False"}, {Reported, Changed, Cancelled})
         Dim Nos() As String = CStr(ProgramFixture.Scalar("SELECT GROUP_CONCAT(dp_userno ORDER BY dp_userno) FROM drugproduct WHERE dp_code = '8806521001403' AND dp_jejono = '9999'")).Split(","c)
-        Assert.Equal({"0 2 ", "2 0 " & Nos(0)}, Nos.Select(Function(n) StorYang.Report(n)))
-        Assert.Equal({"2", "0"}, Nos.Select(Function(n) StorYang.AtNims(LogR, "PCM", n)))
-        Assert.Equal("20.0000", CStr(ProgramFixture.Scalar("SELECT SUM(dpl_inamount) FROM drugproductlist WHERE dpl_code = '8806521001403' AND dpl_jejono = '9999' AND dpl_dc <> '1'")))
+        Dim Cancel As String = CStr(ProgramFixture.Scalar("SELECT dm_userno FROM drugmanagement WHERE dm_refuserno = '" & Nos(1) & "'"))
+        Assert.Equal({"0 2 ", "2 1 " & Nos(0), "1 0 " & Nos(1)}, {Nos(0), Nos(1), Cancel}.Select(Function(n) StorYang.Report(n)))
+        Assert.Equal({"2", "1", "0"}, {Nos(0), Nos(1), Cancel}.Select(Function(n) StorYang.AtNims(LogR, "PCM", n)))
+        Assert.Null(ProgramFixture.Scalar("SELECT dpl_userno FROM drugproductlist WHERE dpl_code = '8806521001403' AND dpl_jejono = '9999' AND dpl_dc <> '1'"))
     End Sub
 
     <Fact>

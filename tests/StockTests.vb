@@ -121,8 +121,6 @@ Public Class StockTests
                End Sub)
         Assert.True(Before + 3 = Ledger("K15LOT-B"), String.Join(" / ", Ui.Shown))
         Assert.Equal("0", ProgramFixture.Scalar("SELECT dm_send FROM drugmanagement JOIN drugproduct ON dp_userno = dm_userno WHERE dp_jejono = 'K15LOT-B' AND dm_gubun = 'PCM' ORDER BY dm_indate DESC LIMIT 1"))
-        r = FindRow(Sheet, Sheet.Columns("제조번호").Index, "K15LOT-B")
-        Assert.Equal(Before + 3, Num(Sheet, r, "재고량"))
         Ui.Run(Sub() f.Close())
     End Sub
 

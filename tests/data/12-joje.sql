@@ -22,7 +22,7 @@ INSERT INTO jk (jk_code, jk_ymd, jk_ycode, jk_kormyung) VALUES
 REPLACE INTO drugproductcode (dpc_ycode, dpc_code, dpc_name, dpc_druggubun, dpc_special, dpc_prdnsu, dpc_prdndanwi, dpc_prdusu, dpc_prdudanwi) VALUES
   ('J12Y001', '8806521001302', '샘플알프라졸람정0.25mg', '향정', '일반관리대상', 100, '정', 1, '병'),
   ('J12Y003', '8806521001504', '샘플미다졸람주5mg', '향정', '일반관리대상', 10, '앰플', 1, '상자'),
-  ('J12Y004', '8806521001201', '샘플졸피뎀정10mg', '향정', '중점관리대상', 30, '정', 1, '병');
+  ('J12Y004', '8806521001605', '샘플옥시코돈정5mg', '마약', '중점관리대상', 30, '정', 1, '병');
 
 INSERT INTO doctor (doctor_code, doctor_ymd, doctor_jungji, doctor_saup, doctor_kwamok, doctor_myung, doctor_name, doctor_jong, doctor_meonheo) VALUES
   ('J12', '20200101', '', '01', '01', '제이진료실', '김제이', '1', '12345');

@@ -94,8 +94,6 @@ Public Class frmEdChk
 
     Private Sub frmEdChk_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         ' Closing the window without a button counts as stop reporting, so only btnBogo leaves 0.
-        ' The buttons close the window rather than dispose it: under Mono a modal window disposed
-        ' without closing leaves the report window that opened it unable to close.
         If BogoCancel = 0 And BogoBool = False Then
             BogoCancel = 2
         End If

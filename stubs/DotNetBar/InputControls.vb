@@ -102,6 +102,18 @@ Namespace DevComponents.DotNetBar.Controls
         Public Property DropDownColumns As String = ""
         Public Property DropDownColumnsHeaders As String = ""
 
+        ' Mono's combo box takes the text of an item that code picks (by Text or SelectedIndex)
+        ' without raising TextChanged; the control raises it, before SelectedIndexChanged.
+        Private _raisedText As String = ""
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            _raisedText = Text
+            MyBase.OnTextChanged(e)
+        End Sub
+        Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+            If Text <> _raisedText Then OnTextChanged(EventArgs.Empty)
+            MyBase.OnSelectedIndexChanged(e)
+        End Sub
+
         Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
             e.DrawBackground()
             Dim selected As Boolean = (e.State And DrawItemState.Selected) <> 0
@@ -148,13 +160,19 @@ Namespace DevComponents.DotNetBar.Controls
         Public ReadOnly Property Border As New ElementStyle
         Public Property PreventEnterBeep As Boolean
 
-        ' Nothing clears the box.
+        ' Nothing clears the box. Mono reads the \par that closes a document as a line break of
+        ' its own; the rich edit control takes it for the final paragraph mark, which is no text.
         Public Shadows Property Rtf As String
             Get
                 Return MyBase.Rtf
             End Get
             Set(value As String)
-                If value Is Nothing Then Clear() Else MyBase.Rtf = value
+                If value Is Nothing Then
+                    Clear()
+                Else
+                    MyBase.Rtf = value
+                    If Text.EndsWith(vbLf) Then [Select](TextLength - 1, 1) : SelectedText = ""
+                End If
             End Set
         End Property
     End Class

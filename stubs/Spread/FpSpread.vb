@@ -475,7 +475,7 @@ Namespace FarPoint.Win.Spread
                 selected = (area.Kind = AreaKind.RowHeader AndAlso r = sheet.ActiveRowIndex) OrElse
                            (area.Kind = AreaKind.ColumnHeader AndAlso c = sheet.ActiveColumnIndex AndAlso sheet.OperationMode = OperationMode.Normal)
             End If
-            If selected Then back = Blend(back, If(isData, SystemColors.Highlight, Color.FromArgb(255, 200, 120)), If(isData, 0.28, 0.35))
+            If selected AndAlso Not _printing Then back = Blend(back, If(isData, SystemColors.Highlight, Color.FromArgb(255, 200, 120)), If(isData, 0.28, 0.35))
             Using br As New SolidBrush(back)
                 g.FillRectangle(br, rect)
             End Using

@@ -56,16 +56,16 @@ Public Class ToyakListTests
         Return Enumerable.Range(0, Sheet.RowCount).Concat({-1}).First(Function(r) r = -1 OrElse CStr(Sheet.Cells(r, Sheet.Columns(Col).Index).Value) = Text)
     End Function
 
-    ' Runs the action in the next dialog of this type once its own message loop runs, so that the
-    ' message boxes it opens get answered too; then closes the dialog if it is still open.
+    ' Runs the action in the next dialog of this type (from its own message loop, so that the
+    ' message boxes it opens get answered too), then closes the dialog if it is still open.
     Private Shared Sub Inside(Of T As Form)(Act As Action(Of T))
-        Ui.Expect(GetType(T).Name, Sub(f) f.BeginInvoke(New MethodInvoker(Sub()
-                                                                               Try
-                                                                                   Act(CType(f, T))
-                                                                               Finally
-                                                                                   If Not f.IsDisposed Then f.Close()
-                                                                               End Try
-                                                                           End Sub)))
+        Ui.Expect(GetType(T).Name, Sub(f)
+                                       Try
+                                           Act(CType(f, T))
+                                       Finally
+                                           If Not f.IsDisposed Then f.Close()
+                                       End Try
+                                   End Sub)
     End Sub
 
     ' The list of 2026-11-10 (on the UI thread), outpatients unless said, searched for the chart.
@@ -346,7 +346,6 @@ Public Class ToyakListTests
         ReportBatch("13000006")
         Dim Count = Ui.Shown.Count
         Inside(Of frmToyakCancel)(Sub(c)
-                                      c.txtBigo.Text = ""
                                       c.btnCancelBogo.PerformClick()
                                       c.txtBigo.Text = "처방 취소"
                                       c.btnCancelBogo.PerformClick()

@@ -220,6 +220,6 @@ Partial Public Class frmToyakList
 
     Private Sub btnHomePage_Click(sender As Object, e As EventArgs) Handles btnHomePage.Click
         Dim proc As Integer
-        proc = Shell("Explorer http://www.nims.or.kr", AppWinStyle.MinimizedFocus, False, -1)
+        Process.Start("http://www.nims.or.kr") ' the default browser; Explorer is Windows's own
     End Sub
 End Class

@@ -22,7 +22,7 @@ if ! curl -s -o /dev/null "http://127.0.0.1:$NIMS_PORT/"; then
 fi
 perl -0pi -e "s#(<setting name=\"NimsBaseUrl\"[^>]*>\s*)<value(\s*/>|>[^<]*</value>)#\\1<value>http://127.0.0.1:$NIMS_PORT</value>#" "$BIN/DrugManagementVB.exe.config"
 if [ -z "$DISPLAY" ]; then
-    Xvfb :77 -screen 0 1600x1000x24 > /dev/null 2>&1 &
+    Xvfb :77 -screen 0 1920x1200x24 > /dev/null 2>&1 &
     export DISPLAY=:77
     sleep 1
 fi

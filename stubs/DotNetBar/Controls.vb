@@ -21,8 +21,23 @@ Namespace DevComponents.DotNetBar
 
         Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon,
                                     Optional defaultButton As MessageBoxDefaultButton = MessageBoxDefaultButton.Button1) As DialogResult
-            Return MessageBox.Show(Form.ActiveForm, text, caption, buttons, icon, defaultButton)
+            Dim Typing As New NoTyping
+            Application.AddMessageFilter(Typing)
+            Try
+                Return MessageBox.Show(Form.ActiveForm, text, caption, buttons, icon, defaultButton)
+            Finally
+                Application.RemoveMessageFilter(Typing)
+            End Try
         End Function
+
+        ' Mono's message box throws on some typed letters ("i") and ends the program; a typed
+        ' character means nothing to a message box, so none reaches it while it shows.
+        Private Class NoTyping
+            Implements IMessageFilter
+            Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+                Return m.Msg = &H102 AndAlso m.WParam.ToInt64() >= 32
+            End Function
+        End Class
     End Class
 
     Public Class LabelX

@@ -1,6 +1,4 @@
-Imports System.Reflection
 Imports DrugManagementVB
-Imports FarPoint.Win.Spread
 
 ' Purchase reports (PCM): the new and change window frmBuyBogo with its searches, the list frmBuy,
 ' the cancel window frmBuyCancel.
@@ -23,10 +21,8 @@ Public Class BuyTests
     ' Chooses the supplier W00000001 as a user does the first time: the favourites, then a search
     ' at NIMS that adds it there.
     Friend Shared Sub ChooseSupplier(b As frmBuyBogo)
-        Grid.Later("frmMatchingCompany", Sub(m)
-                                             Dim mc = CType(m, frmMatchingCompany)
-                                             Grid.Later("frmSearchCompany", Sub(s)
-                                                                                Dim sc = CType(s, frmSearchCompany)
+        Ui.Inside(Of frmMatchingCompany)(Sub(mc)
+                                             Ui.Inside(Of frmSearchCompany)(Sub(sc)
                                                                                 sc.txtDrugNo.Text = "W00000001"
                                                                                 sc.btnSearch.PerformClick()
                                                                                 Grid.Click(sc.sprCompany, 0, 0, True)
@@ -39,8 +35,7 @@ Public Class BuyTests
 
     ' Picks the product from the matched products, as the product search shows them.
     Friend Shared Sub ChooseProduct(b As frmBuyBogo, Code As String)
-        Grid.Later("frmSearchYs", Sub(y)
-                                      Dim ys = CType(y, frmSearchYs)
+        Ui.Inside(Of frmSearchYs)(Sub(ys)
                                       Grid.Click(ys.sprProduct, Grid.RowOf(ys.sprProduct, 1, Code), 1, True)
                                   End Sub)
         b.btnSearchProduct.PerformClick()
@@ -50,8 +45,7 @@ Public Class BuyTests
     ' 중점관리대상 needs) of product 8806521001201, sent to NIMS through the purchase window; its
     ' user number.
     Friend Shared Function MakePurchase(LogR As LoginRecord, Lot As String, USu As Integer) As String
-        Grid.Later("frmBuyBogo", Sub(f)
-                                     Dim b = CType(f, frmBuyBogo)
+        Ui.Inside(Of frmBuyBogo)(Sub(b)
                                      ChooseSupplier(b)
                                      ChooseProduct(b, "8806521001201")
                                      b.txtJejoNo.Text = Lot
@@ -90,11 +84,10 @@ Public Class BuyTests
         Dim LogR As LoginRecord = ProgramFixture.Login()
         Dim Before As Integer = Ui.Shown.Count
         ' Once the supplier is chosen the barcode window opens (setting AutoBarcode) and takes a scan.
-        Grid.Later("frmBuyBogo", Sub(f)
-                                     Dim b = CType(f, frmBuyBogo)
-                                     Grid.Later("frmBarCode", Sub(c)
-                                                                  CType(c, frmBarCode).txtBarcode.Text = "01088065210012011727013110 14A-N1[GS]21000777"
-                                                                  Grid.Key(CType(c, frmBarCode).txtBarcode, Keys.Enter)
+        Ui.Inside(Of frmBuyBogo)(Sub(b)
+                                     Ui.Inside(Of frmBarCode)(Sub(c)
+                                                                  c.txtBarcode.Text = "01088065210012011727013110 14A-N1[GS]21000777"
+                                                                  Grid.Key(c.txtBarcode, Keys.Enter)
                                                               End Sub)
                                      ChooseSupplier(b)
                                      b.txtUSu.Text = "2"
@@ -128,10 +121,8 @@ Public Class BuyTests
     Public Sub APurchaseFromTheSuppliersSalesAtNimsCanBeKeptUnsent()
         Dim LogR As LoginRecord = ProgramFixture.Login()
         Dim Lines As Integer
-        Grid.Later("frmBuyBogo", Sub(f)
-                                     Dim b = CType(f, frmBuyBogo)
-                                     Grid.Later("frmSetting", Sub(g)
-                                                                  Dim st = CType(g, frmSetting)
+        Ui.Inside(Of frmBuyBogo)(Sub(b)
+                                     Ui.Inside(Of frmSetting)(Sub(st)
                                                                   st.sTab.SelectedTabIndex = st.sTab.Tabs.IndexOf(st.sTab.Tabs.Cast(Of Object).First(Function(t) t.Text = "관리자설정"))
                                                                   st.txtPwd.Text = "ADMIN_PASSWORD"
                                                                   Grid.Key(st.txtPwd, Keys.Enter)
@@ -139,8 +130,7 @@ Public Class BuyTests
                                                                   st.btnSave.PerformClick()
                                                               End Sub)
                                      b.btnSetting.PerformClick()
-                                     Grid.Later("frmSearchPurchase", Sub(p)
-                                                                         Dim sp = CType(p, frmSearchPurchase)
+                                     Ui.Inside(Of frmSearchPurchase)(Sub(sp)
                                                                          sp.dtiYmd.Value = #1/1/2024#
                                                                          sp.btnSearch.PerformClick()
                                                                          Grid.Click(sp.sprGroup, Grid.RowOf(sp.sprGroup, 1, "W00000001"), 1)
@@ -171,16 +161,14 @@ Public Class BuyTests
         Dim Before As Integer = Ui.Shown.Count
         Dim Saved As Object = ProgramFixture.Scalar("SELECT COUNT(*) FROM drugmanagement WHERE dm_name = '" & Contact & "'")
         Dim Lines As New List(Of Integer)
-        Grid.Later("frmBuyBogo", Sub(f)
-                                     Dim b = CType(f, frmBuyBogo)
+        Ui.Inside(Of frmBuyBogo)(Sub(b)
                                      ChooseSupplier(b)
                                      b.btnJejoNo.PerformClick()
                                      ChooseProduct(b, "8806521001201")
                                      b.dtiVal.Value = #1/31/2027#
                                      b.txtUSu.Text = "1"
                                      b.btnListAdd.PerformClick()
-                                     Grid.Later("frmSearchSeqinfo", Sub(q)
-                                                                        Dim sq = CType(q, frmSearchSeqinfo)
+                                     Ui.Inside(Of frmSearchSeqinfo)(Sub(sq)
                                                                         sq.txtNo.Text = "000102"
                                                                         sq.btnSearch.PerformClick()
                                                                         Grid.Click(sq.sprSeq, 0, 0, True)
@@ -236,8 +224,7 @@ Public Class BuyTests
         Dim Before As Integer = Ui.Shown.Count
         Dim First As String = MakePurchase(LogR, "14A-C1", 1)
 
-        Grid.Later("frmBuyBogo", Sub(f)
-                                     Dim b = CType(f, frmBuyBogo)
+        Ui.Inside(Of frmBuyBogo)(Sub(b)
                                      b.btnOK.PerformClick()
                                      b.txtBigo.Text = "수량 정정"
                                      Grid.Click(b.sprList, 0, 0)
@@ -252,8 +239,7 @@ Public Class BuyTests
         Assert.Equal(90D, CDec(ProgramFixture.Scalar("SELECT SUM(dpl_inamount) FROM drugproductlist WHERE dpl_userno = '" & Change & "'")))
         Assert.Equal({"2", "0"}, {AtNims(LogR, First), AtNims(LogR, Change)})
 
-        Grid.Later("frmBuyCancel", Sub(f)
-                                       Dim c = CType(f, frmBuyCancel)
+        Ui.Inside(Of frmBuyCancel)(Sub(c)
                                        c.btnCancelBogo.PerformClick()
                                        c.txtBigo.Text = "반품"
                                        c.btnCancelBogo.PerformClick()
@@ -265,40 +251,3 @@ Public Class BuyTests
         Assert.Equal("1", AtNims(LogR, Change))
     End Sub
 End Class
-
-' Helpers of the purchase and disposal tests.
-Friend Module Grid
-    ' The next window of this type gets the action, run from the window's own message loop (so that
-    ' the dialogs it opens are answered too); a window the action leaves open is closed after it.
-    Friend Sub Later(TypeName As String, Act As Action(Of Form))
-        Ui.Expect(TypeName, Sub(f) f.BeginInvoke(New MethodInvoker(Sub()
-                                                                      Try
-                                                                          Act(f)
-                                                                      Finally
-                                                                          If Not f.IsDisposed AndAlso f.Visible Then f.Close()
-                                                                      End Try
-                                                                  End Sub)))
-    End Sub
-
-    ' Makes the cell active and raises the grid's CellClick (or CellDoubleClick) as a mouse click on it does.
-    Friend Sub Click(Spr As FpSpread, Row As Integer, Col As Integer, Optional Twice As Boolean = False)
-        Spr.ActiveSheet.SetActiveCell(Row, Col)
-        Dim Handler = CType(GetType(FpSpread).GetField(If(Twice, "CellDoubleClickEvent", "CellClickEvent"), BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Spr), [Delegate])
-        Handler?.DynamicInvoke(Spr, New CellClickEventArgs(Spr, Row, Col, 0, 0, MouseButtons.Left, False, False))
-    End Sub
-
-    ' Raises the control's KeyDown as a key press does.
-    Friend Sub Key(Ctl As Control, K As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ctl, {New KeyEventArgs(K)})
-    End Sub
-
-    ' The first row whose cell in the column shows the text; -1 when none does.
-    Friend Function RowOf(Spr As FpSpread, Col As Integer, Text As String) As Integer
-        With Spr.Sheets(0)
-            For r As Integer = 0 To .RowCount - 1
-                If CStr(.Cells(r, Col).Value) = Text Then Return r
-            Next
-        End With
-        Return -1
-    End Function
-End Module

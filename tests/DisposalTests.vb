@@ -8,8 +8,7 @@ Public Class DisposalTests
     ' Fills an open disposal window: the lot from the stock list, NSu pieces, type 1, reason 01,
     ' method 1, a place, and the office found at NIMS.
     Private Shared Sub Fill(d As frmDisposalBogo, Lot As String, NSu As Integer)
-        Grid.Later("frmStock", Sub(f)
-                                   Dim s = CType(f, frmStock)
+        Ui.Inside(Of frmStock)(Sub(s)
                                    Grid.Click(s.sprStock, Grid.RowOf(s.sprStock, 3, Lot), 3, True)
                                End Sub)
         d.btnSearchProduct.PerformClick()
@@ -24,8 +23,7 @@ Public Class DisposalTests
         d.cmbDsSayu.SelectedIndex = 0
         d.cmbDsWay.SelectedIndex = 0
         d.txtDsPlace.Text = "14a 폐기장"
-        Grid.Later("frmSearchOfficeinfo", Sub(f)
-                                              Dim o = CType(f, frmSearchOfficeinfo)
+        Ui.Inside(Of frmSearchOfficeinfo)(Sub(o)
                                               o.txtOfficeName.Text = "샘플구"
                                               o.btnSearch.PerformClick()
                                               Grid.Click(o.sprOffice, 0, 0, True)
@@ -84,8 +82,7 @@ Public Class DisposalTests
         Dim First As String = MakeDisposal(LogR, "14A-D2", 5)
         Dim Before As Integer = Ui.Shown.Count
 
-        Grid.Later("frmDisposalBogo", Sub(f)
-                                          Dim d = CType(f, frmDisposalBogo)
+        Ui.Inside(Of frmDisposalBogo)(Sub(d)
                                           Grid.Click(d.sprList, 0, 0)
                                           d.txtNSu.Text = "7"
                                           d.btnReplace.PerformClick()
@@ -100,8 +97,7 @@ Public Class DisposalTests
         Assert.Equal(23D, Stock("14A-D2"))
         Assert.Equal({"2", "0"}, {BuyTests.AtNims(LogR, First), BuyTests.AtNims(LogR, Change)})
 
-        Grid.Later("frmDisposalCancel", Sub(f)
-                                            Dim c = CType(f, frmDisposalCancel)
+        Ui.Inside(Of frmDisposalCancel)(Sub(c)
                                             c.btnCancelBogo.PerformClick()
                                             c.txtBigo.Text = "오입력"
                                             c.btnCancelBogo.PerformClick()
@@ -120,8 +116,7 @@ Public Class DisposalTests
     Public Sub ADisposalFromADispensingLineGivesBackItsMemoLine()
         Dim LogR As LoginRecord = ProgramFixture.Login()
         BuyTests.MakePurchase(LogR, "14A-D3", 1)
-        Grid.Later("frmDisposalBogo", Sub(f)
-                                          Dim d = CType(f, frmDisposalBogo)
+        Ui.Inside(Of frmDisposalBogo)(Sub(d)
                                           d.btnListAdd.PerformClick()
                                           Kind(d)
                                           d.txtName.Text = BuyTests.Contact
@@ -178,12 +173,10 @@ Public Class DisposalTests
             Ui.Run(Sub()
                        clsDrugManagement.DisposalBogoLoad(LogR, "0")
                        Dim d = Application.OpenForms.OfType(Of frmDisposalBogo).Last()
-                       Grid.Later("frmSetting", Sub(g)
-                                                    Dim st = CType(g, frmSetting)
+                       Ui.Inside(Of frmSetting)(Sub(st)
                                                     st.cmbDsGubun.SelectedIndex = 2
                                                     st.txtDsPlace.Text = "14a 소각장"
-                                                    Grid.Later("frmSearchOfficeinfo", Sub(f)
-                                                                                          Dim o = CType(f, frmSearchOfficeinfo)
+                                                    Ui.Inside(Of frmSearchOfficeinfo)(Sub(o)
                                                                                           o.txtOfficeCode.Text = "6410000"
                                                                                           o.btnSearch.PerformClick()
                                                                                           Grid.Click(o.sprOffice, 0, 0, True)
@@ -193,7 +186,7 @@ Public Class DisposalTests
                                                 End Sub)
                        d.btnSetting.PerformClick()
                        Filled = {d.cmbDsGubun.Text, d.txtDsPlace.Text, d.txtOfficeCode.Text, d.txtOffice.Text}
-                       Grid.Later("frmStock", Sub(f) Grid.Click(CType(f, frmStock).sprStock, Grid.RowOf(CType(f, frmStock).sprStock, 3, "14A-D5"), 3, True))
+                       Ui.Inside(Of frmStock)(Sub(s) Grid.Click(s.sprStock, Grid.RowOf(s.sprStock, 3, "14A-D5"), 3, True))
                        d.btnSearchProduct.PerformClick()
                        d.txtNSu.Text = "2"
                        d.btnListAdd.PerformClick()

@@ -27,30 +27,6 @@ Public Class JojeMainTests
                       End Function)
     End Function
 
-    ' Raises the grid's event as the mouse or the editor does.
-    Private Shared Sub Raise(Spr As FpSpread, EventName As String, Args As EventArgs)
-        Dim Handler = CType(GetType(FpSpread).GetField(EventName & "Event", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Spr), [Delegate])
-        Handler?.DynamicInvoke(Spr, Args)
-    End Sub
-
-    Private Shared Sub Click(Spr As FpSpread, Row As Integer, Col As Integer, Optional Button As MouseButtons = MouseButtons.Left, Optional Twice As Boolean = False)
-        Spr.ActiveSheet.SetActiveCell(Row, Col)
-        Raise(Spr, If(Twice, "CellDoubleClick", "CellClick"), New CellClickEventArgs(Spr, Row, Col, 0, 0, Button, False, False))
-    End Sub
-
-    Private Shared Sub Key(c As Control, Keys As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys)})
-    End Sub
-
-    Private Shared Function RowOf(Spr As FpSpread, Column As String, Text As String) As Integer
-        With Spr.Sheets(0)
-            For r As Integer = 0 To .RowCount - 1
-                If CStr(.Cells(r, .Columns(Column).Index).Value) = Text Then Return r
-            Next
-        End With
-        Return -1
-    End Function
-
     Private Shared Function Cell(Spr As FpSpread, Row As Integer, Column As String) As String
         Return CStr(Spr.Sheets(0).Cells(Row, Spr.Sheets(0).Columns(Column).Index).Value)
     End Function
@@ -58,14 +34,14 @@ Public Class JojeMainTests
     ' Picks the prescription in the list as a click on its row does.
     Private Shared Sub Pick(f As frmJoje_Main, Gyobu As String, Optional Spr As FpSpread = Nothing)
         Spr = If(Spr, f.sprList)
-        Click(Spr, RowOf(Spr, "처방전발급번호", Gyobu), 0)
+        Grid.Click(Spr, Grid.RowOf(Spr, "처방전발급번호", Gyobu), 0)
     End Sub
 
     ' Ticks the lot in the stock list as a click on its box does.
     Private Shared Sub TickLot(f As frmJoje_Main, Lot As String)
-        Dim r As Integer = RowOf(f.sprJegoList, "제조번호", Lot)
+        Dim r As Integer = Grid.RowOf(f.sprJegoList, "제조번호", Lot)
         f.sprJegoList.Sheets(0).Cells(r, 0).Value = True
-        Raise(f.sprJegoList, "ButtonClicked", New EditorNotifyEventArgs(f.sprJegoList, Nothing, r, 0))
+        Grid.Raise(f.sprJegoList, "ButtonClicked", New EditorNotifyEventArgs(f.sprJegoList, Nothing, r, 0))
     End Sub
 
     Private Shared Sub Report(f As frmJoje_Main, Gyobu As String)
@@ -97,16 +73,16 @@ Public Class JojeMainTests
         Dim f = Open()
         Dim Before = Ui.Shown.Count
         Ui.Run(Sub()
-                   Dim r = RowOf(f.sprList, "처방전발급번호", "2024061012002")
+                   Dim r = Grid.RowOf(f.sprList, "처방전발급번호", "2024061012002")
                    Assert.Equal("조제자동", Cell(f.sprList, r, "수진자명"))
                    Assert.Equal("보험", Cell(f.sprList, r, "유형"))
                    Assert.Equal("J12 제이진료실", Cell(f.sprList, r, "진료실"))
                    Assert.Equal("외래", Cell(f.sprList, r, "외/입"))
-                   Assert.Equal(-1, RowOf(f.sprList, "처방전발급번호", "2024061012012"))
-                   Assert.NotEqual(-1, RowOf(f.sprDCList, "처방전발급번호", "2024061012011"))
+                   Assert.Equal(-1, Grid.RowOf(f.sprList, "처방전발급번호", "2024061012012"))
+                   Assert.NotEqual(-1, Grid.RowOf(f.sprDCList, "처방전발급번호", "2024061012011"))
                    f.tabList.SelectedTab = f.stabiOk
-                   Assert.NotEqual(-1, RowOf(f.sprList, "처방전발급번호", "2024061012012"))
-                   Assert.Equal(-1, RowOf(f.sprList, "처방전발급번호", "2024061012002"))
+                   Assert.NotEqual(-1, Grid.RowOf(f.sprList, "처방전발급번호", "2024061012012"))
+                   Assert.Equal(-1, Grid.RowOf(f.sprList, "처방전발급번호", "2024061012002"))
                    Assert.Equal("변경보고", f.btnBogo.Text)
                    f.dtpSymd.Value = New Date(2024, 6, 11)
                    f.btnListSearch.PerformClick()
@@ -134,9 +110,9 @@ Public Class JojeMainTests
                    Assert.Equal(1, f.sprJojeList.Sheets(0).RowCount)
                    Assert.Equal("3", Cell(f.sprJojeList, 0, "총"))
                    Assert.Equal("6", Cell(f.sprJojeList, 0, "사용량"))
-                   Click(f.sprJojeList, 0, 2)
+                   Grid.Click(f.sprJojeList, 0, 2)
                    Assert.Equal(Val(Db("SELECT SUM(dpl_inamount) FROM drugproductlist WHERE dpl_jejono = 'J12LOT-A' AND dpl_dc <> '1'")),
-                                Val(Cell(f.sprJegoList, RowOf(f.sprJegoList, "제조번호", "J12LOT-A"), "재고량")))
+                                Val(Cell(f.sprJegoList, Grid.RowOf(f.sprJegoList, "제조번호", "J12LOT-A"), "재고량")))
                End Sub)
     End Sub
 
@@ -146,9 +122,9 @@ Public Class JojeMainTests
         Dim Before = Ui.Shown.Count
         Ui.Run(Sub()
                    Pick(f, "2024061012001")
-                   Click(f.sprJojeList, 0, 2)
+                   Grid.Click(f.sprJojeList, 0, 2)
                    TickLot(f, "J12LOT-A")
-                   Assert.Equal("3", Cell(f.sprJegoList, RowOf(f.sprJegoList, "제조번호", "J12LOT-A"), "사용량"))
+                   Assert.Equal("3", Cell(f.sprJegoList, Grid.RowOf(f.sprJegoList, "제조번호", "J12LOT-A"), "사용량"))
                    f.btnLineAdd.PerformClick()
                    Assert.Equal(1, f.sprBogoList.Sheets(0).RowCount)
                    Assert.Equal("O", Cell(f.sprCompare, 0, "일치여부"))
@@ -161,7 +137,7 @@ Public Class JojeMainTests
         Assert.Equal("1", Db("SELECT djl_chk FROM drugjojelist WHERE djl_jojeymd = '20240610' AND djl_jojeno = '12001'"))
         Assert.Equal("0", NimsStatus(f, UserNo))
         Ui.Run(Sub() f.tabList.SelectedTab = f.stabiOk)
-        Assert.NotEqual(-1, Ui.Run(Function() RowOf(f.sprList, "처방전발급번호", "2024061012001")))
+        Assert.NotEqual(-1, Ui.Run(Function() Grid.RowOf(f.sprList, "처방전발급번호", "2024061012001")))
     End Sub
 
     <Fact>
@@ -184,26 +160,26 @@ Public Class JojeMainTests
         Dim Before = Ui.Shown.Count
         Ui.Run(Sub()
                    Pick(f, "2024061012002")
-                   Click(f.sprJojeList, 0, 2)
+                   Grid.Click(f.sprJojeList, 0, 2)
                    f.btnLineAdd.PerformClick()
-                   Dim r = RowOf(f.sprJegoList, "제조번호", "J12LOT-A")
+                   Dim r = Grid.RowOf(f.sprJegoList, "제조번호", "J12LOT-A")
                    TickLot(f, "J12LOT-A")
                    With f.sprJegoList.Sheets(0)
                        .Cells(r, .Columns("사용량").Index).Value = 100000
-                       Raise(f.sprJegoList, "EditChange", New EditorNotifyEventArgs(f.sprJegoList, Nothing, r, .Columns("사용량").Index))
+                       Grid.Raise(f.sprJegoList, "EditChange", New EditorNotifyEventArgs(f.sprJegoList, Nothing, r, .Columns("사용량").Index))
                    End With
                    Assert.False(f.btnLineAdd.Enabled)
                    f.btnAutoLineAdd.PerformClick()
                    With f.sprBogoList.Sheets(0)
                        .Cells(0, .Columns("일투").Index).Value = 0
-                       Raise(f.sprBogoList, "EditChange", New EditorNotifyEventArgs(f.sprBogoList, Nothing, 0, .Columns("일투").Index))
+                       Grid.Raise(f.sprBogoList, "EditChange", New EditorNotifyEventArgs(f.sprBogoList, Nothing, 0, .Columns("일투").Index))
                        Assert.Equal("2", Cell(f.sprBogoList, 0, "일투"))
                    End With
                    ' Delete takes a line of a reported prescription out.
                    f.tabList.SelectedTab = f.stabiOk
                    Pick(f, "2024061012012")
                    f.sprBogoList.Sheets(0).SetActiveCell(0, 0)
-                   Key(f.sprBogoList, Keys.Delete)
+                   Grid.Key(f.sprBogoList, Keys.Delete)
                    Assert.Equal(0, f.sprBogoList.Sheets(0).RowCount)
                    Assert.Equal("X", Cell(f.sprCompare, 0, "일치여부"))
                End Sub)
@@ -219,10 +195,10 @@ Public Class JojeMainTests
         Ui.ExpectMessage(DialogResult.No)
         Ui.Run(Sub()
                    Pick(f, "2024061012014")
-                   Click(f.sprJojeList, 0, 2)
+                   Grid.Click(f.sprJojeList, 0, 2)
                    TickLot(f, "J12LOT-A")
                    ' 0.5 a day for 2 days is used, the other half of each ampoule thrown away.
-                   Assert.Equal("1", Cell(f.sprJegoList, RowOf(f.sprJegoList, "제조번호", "J12LOT-A"), "사용량"))
+                   Assert.Equal("1", Cell(f.sprJegoList, Grid.RowOf(f.sprJegoList, "제조번호", "J12LOT-A"), "사용량"))
                    f.btnLineAdd.PerformClick()
                    Assert.Equal(0, f.sprBogoList.Sheets(0).RowCount)
                End Sub)
@@ -236,9 +212,9 @@ Public Class JojeMainTests
         Ui.ExpectMessage(DialogResult.Yes)
         Ui.Run(Sub()
                    With f.sprList.Sheets(0)
-                       .SetActiveCell(RowOf(f.sprList, "처방전발급번호", "2024061012005"), 0)
-                       .AddSelection(RowOf(f.sprList, "처방전발급번호", "2024061012005"), 0, 1, .ColumnCount)
-                       .AddSelection(RowOf(f.sprList, "처방전발급번호", "2024061012006"), 0, 1, .ColumnCount)
+                       .SetActiveCell(Grid.RowOf(f.sprList, "처방전발급번호", "2024061012005"), 0)
+                       .AddSelection(Grid.RowOf(f.sprList, "처방전발급번호", "2024061012005"), 0, 1, .ColumnCount)
+                       .AddSelection(Grid.RowOf(f.sprList, "처방전발급번호", "2024061012006"), 0, 1, .ColumnCount)
                    End With
                    f.선택건조제보고.PerformClick()
                End Sub)
@@ -332,7 +308,7 @@ Public Class JojeMainTests
         Ui.Run(Sub()
                    Pick(f, "2024061012013")
                    Assert.False(f.chkSendNims.Visible)
-                   Key(f, Keys.ShiftKey Or Keys.Control Or Keys.Alt Or Keys.Shift)
+                   Grid.Key(f, Keys.ShiftKey Or Keys.Control Or Keys.Alt Or Keys.Shift)
                    Assert.True(f.chkSendNims.Visible)
                    f.chkSendNims.Checked = True
                    f.btnAutoLineAdd.PerformClick()
@@ -349,14 +325,14 @@ Public Class JojeMainTests
         Dim f = Open()
         Dim Chk = Function() Db("SELECT CONCAT(djl_chk, djl_dcchk, djl_dcgubun) FROM drugjojelist WHERE djl_jojeymd = '20240610' AND djl_jojeno = '12011' AND djl_dc = '2'")
         Ui.Run(Sub()
-                   Click(f.sprDCList, RowOf(f.sprDCList, "처방전발급번호", "2024061012011"), 0, MouseButtons.Right)
+                   Grid.Click(f.sprDCList, Grid.RowOf(f.sprDCList, "처방전발급번호", "2024061012011"), 0, Button:=MouseButtons.Right)
                    f.DC건완료처리.PerformClick()
-                   Assert.Equal(-1, RowOf(f.sprDCList, "처방전발급번호", "2024061012011"))
+                   Assert.Equal(-1, Grid.RowOf(f.sprDCList, "처방전발급번호", "2024061012011"))
                End Sub)
         Assert.Equal("11폐기", Chk())
         Ui.Run(Sub()
                    f.tabList.SelectedTab = f.stabiOk
-                   Click(f.sprDCList, RowOf(f.sprDCList, "처방전발급번호", "2024061012011"), 0, MouseButtons.Right)
+                   Grid.Click(f.sprDCList, Grid.RowOf(f.sprDCList, "처방전발급번호", "2024061012011"), 0, Button:=MouseButtons.Right)
                    f.DC건미처리.PerformClick()
                End Sub)
         Assert.Equal("00폐기", Chk())
@@ -366,8 +342,8 @@ Public Class JojeMainTests
                    f.btnDC.PerformClick()
                    Assert.Equal("제이알프라졸람주", Cell(f.sprDCJojeList, 0, "약수가명칭"))
                    Assert.Equal(1, Val(Cell(f.sprDCJojeList, 0, "DC수량")))
-                   Dim r = RowOf(f.sprJojeList, "코드", "J12002")
-                   Click(f.sprJojeList, r, 1, MouseButtons.Right)
+                   Dim r = Grid.RowOf(f.sprJojeList, "코드", "J12002")
+                   Grid.Click(f.sprJojeList, r, 1, Button:=MouseButtons.Right)
                    Assert.True(f.DC구분변경반납.Visible AndAlso Not f.DC구분변경폐기.Visible)
                    f.DC구분변경반납.PerformClick()
                    Assert.Equal("반납", Cell(f.sprJojeList, r, "DC"))
@@ -380,14 +356,11 @@ Public Class JojeMainTests
         Dim f = Open()
         Ui.Run(Sub() Report(f, "2024061012008"))
         Dim Disposal As frmDisposalBogo = Nothing
-        Ui.Expect("frmDisposalBogo", Sub(d)
-                                         Disposal = CType(d, frmDisposalBogo)
-                                         d.Close()
-                                     End Sub)
+        Ui.Inside(Of frmDisposalBogo)(Sub(d) Disposal = d)
         Ui.Run(Sub()
                    f.tabList.SelectedTab = f.stabiOk
                    Pick(f, "2024061012008")
-                   Click(f.sprJojeList, RowOf(f.sprJojeList, "코드", "J12002"), 1, MouseButtons.Right)
+                   Grid.Click(f.sprJojeList, Grid.RowOf(f.sprJojeList, "코드", "J12002"), 1, Button:=MouseButtons.Right)
                    Assert.True(f.폐기보고하기.Visible)
                    f.폐기보고하기.PerformClick()
                End Sub)
@@ -405,7 +378,7 @@ Public Class JojeMainTests
                    f.rtxtMemo.Text = "보호자 수령"
                    f.btnMemoSave.PerformClick()
                    f.btnListSearch.PerformClick()
-                   Assert.Equal("보호자 수령", Cell(f.sprList, RowOf(f.sprList, "처방전발급번호", "2024061012007"), "메모"))
+                   Assert.Equal("보호자 수령", Cell(f.sprList, Grid.RowOf(f.sprList, "처방전발급번호", "2024061012007"), "메모"))
                    Pick(f, "2024061012007")
                    Assert.Equal("보호자 수령", f.rtxtMemo.Text)
                End Sub)
@@ -421,9 +394,9 @@ Public Class JojeMainTests
         Ui.Run(Sub()
                    f.tabList.SelectedTab = f.stabiOk
                    f.txtGyobuSearch.Text = "2024061012099"
-                   Key(f.txtGyobuSearch, Keys.Enter)
+                   Grid.Key(f.txtGyobuSearch, Keys.Enter)
                    f.txtGyobuSearch.Text = "2024061012002"
-                   Key(f.txtGyobuSearch, Keys.Enter)
+                   Grid.Key(f.txtGyobuSearch, Keys.Enter)
                    Assert.Equal("미처리", f.tabList.SelectedTab.Text)
                    Assert.Equal("조제자동", f.InfoSet("환자명"))
                End Sub)
@@ -437,7 +410,7 @@ Public Class JojeMainTests
                    Pick(f, "2024061012010")
                    Assert.Equal("02", f.sprInfo.Sheets(0).GetCellFromTag(Nothing, "조제투약환자식별번호유형").Value)
                    Assert.Equal("", f.InfoSet("조제투약환자식별번호"))
-                   Raise(f.sprInfo, "EditModeOn", EventArgs.Empty)
+                   Grid.Raise(f.sprInfo, "EditModeOn", EventArgs.Empty)
                    Assert.True(f.btnWjForeignNum.Visible)
                    f.btnWjForeignNum.PerformClick()
                    Assert.Equal("8001105234567", f.InfoSet("조제투약환자식별번호"))
@@ -455,7 +428,7 @@ Public Class JojeMainTests
                               End Sub)
         Ui.Run(Sub()
                    Pick(f, "2024061012009")
-                   Click(f.sprJojeList, 0, 2)
+                   Grid.Click(f.sprJojeList, 0, 2)
                    TickLot(f, "J12LOT-X")
                    f.btnLineAdd.PerformClick()
                    f.btnBogo.PerformClick()
@@ -486,12 +459,12 @@ Public Class JojeMainTests
                    c.dtpSymd.Value = New Date(2024, 6, 10)
                    c.dtpEymd.Value = New Date(2024, 6, 10)
                    c.btnSearch.PerformClick()
-                   Dim r = RowOf(c.sprCompare, "처방전발급번호", "2024061012012")
+                   Dim r = Grid.RowOf(c.sprCompare, "처방전발급번호", "2024061012012")
                    Assert.Equal("3", Cell(c.sprCompare, r, "조제사용량"))
                    Assert.Equal("2", Val(Cell(c.sprCompare, r, "보고사용량")) & "")
                    Assert.Equal("X", Cell(c.sprCompare, r, "일치여부"))
                    c.btnPrint.PerformClick()
-                   Click(c.sprCompare, r, 0, Twice:=True)
+                   Grid.Click(c.sprCompare, r, 0, Twice:=True)
                    c.Close()
                    Assert.Equal("처리완료", f.tabList.SelectedTab.Text)
                    Assert.Equal("보고완료", f.InfoSet("환자명"))
@@ -511,7 +484,7 @@ Public Class JojeMainTests
                    l.dtpSymd.Value = New Date(2024, 6, 10)
                    l.dtpEymd.Value = New Date(2024, 6, 10)
                    l.btnSearch.PerformClick()
-                   Click(l.sprList, RowOf(l.sprList, "처방전발급번호", "2024061012012"), 0, Twice:=True)
+                   Grid.Click(l.sprList, Grid.RowOf(l.sprList, "처방전발급번호", "2024061012012"), 0, Twice:=True)
                    l.Close()
                    Assert.Equal("보고완료", f.InfoSet("환자명"))
                End Sub)

@@ -80,7 +80,7 @@ Public Class LookupTests
                                             Dim f As New frmStockIoInfo_ft With {.LogR = ProgramFixture.Login()}
                                             f.Show()
                                             f.txtMyung.Text = "졸피뎀"
-                                            StockTests.PressEnter(f.txtMyung)
+                                            Grid.Key(f.txtMyung, Keys.Enter)
                                             Return f.sprStock.Sheets(0)
                                         End Function)
         Dim L As List(Of String) = Rows(Sheet, "취급일자", "보고구분", "제조번호", "저장소", "입고수량", "상대업체명")
@@ -100,7 +100,7 @@ Public Class LookupTests
                                                       f.btnSearch.PerformClick()
                                                       f.txtNo.Text = "ZP2401"
                                                       f.btnSearch.PerformClick()
-                                                      StockTests.Fire(f.sprSeq, "CellDoubleClick", StockTests.Click(f.sprSeq, 1, 0))
+                                                      Grid.Click(f.sprSeq, 1, 0, True)
                                                   End Sub)
         Ui.Run(Sub()
                    Dim x As New frmSearchSeqinfo With {.LogR = ProgramFixture.Login()}
@@ -122,8 +122,8 @@ Public Class LookupTests
                                                        f = d
                                                        f.dtiYmd.Value = New Date(2024, 1, 1)
                                                        f.btnSearch.PerformClick()
-                                                       StockTests.Fire(f.sprGroup, "CellClick", StockTests.Click(f.sprGroup, 0, 0))
-                                                       StockTests.Fire(f.sprList, "CellDoubleClick", StockTests.Click(f.sprList, 0, 0))
+                                                       Grid.Click(f.sprGroup, 0, 0)
+                                                       Grid.Click(f.sprList, 0, 0, True)
                                                    End Sub)
         Ui.Run(Sub()
                    Dim x As New frmSearchPurchase With {.LogR = ProgramFixture.Login()}

@@ -29,19 +29,17 @@ Public Class MatchingTests
     Public Sub MatchingYsMatchesADrugCodeToANimsProductAndDeletesIt()
         Dim Before As Integer = Ui.Shown.Count
         Dim Rows As New List(Of String)
-        Dim Row = Function(Sheet As SheetView) StockTests.FindRow(Sheet, 0, "K15002")
-        Ui.Expect("frmMatchingYs", Sub(f)
-                                                   Dim x As frmMatchingYs = f
-                                                   Dim Sheet As SheetView = x.sprProduct.Sheets(0)
-                                                   Rows.Add(Sheet.Cells(Row(Sheet), 3).Text & "|" & Sheet.Cells(StockTests.FindRow(Sheet, 0, "K15001"), 3).Text)
-                                                   ExpectInput("8806521001302")
-                                                   StockTests.Fire(x.sprProduct, "ButtonClicked", New EditorNotifyEventArgs(x.sprProduct, Nothing, Row(Sheet), 3))
-                                                   Rows.Add(Sheet.Cells(Row(Sheet), 3).Text & "|" & Sheet.Cells(Row(Sheet), 2).Text & "|" & Sheet.Cells(Row(Sheet), 6).Text)
-                                                   Rows.Add(Matched("K15Y002"))
-                                                   StockTests.Fire(x.sprProduct, "ButtonClicked", New EditorNotifyEventArgs(x.sprProduct, Nothing, Row(Sheet), 4))
-                                                   Rows.Add(Sheet.Cells(Row(Sheet), 3).Text)
-                                                   x.Close()
-                                               End Sub)
+        Dim Row = Function(Sheet As SheetView) Grid.RowOf(Sheet, 0, "K15002")
+        Ui.Inside(Of frmMatchingYs)(Sub(x)
+                                        Dim Sheet As SheetView = x.sprProduct.Sheets(0)
+                                        Rows.Add(Sheet.Cells(Row(Sheet), 3).Text & "|" & Sheet.Cells(Grid.RowOf(Sheet, 0, "K15001"), 3).Text)
+                                        ExpectInput("8806521001302")
+                                        Grid.Raise(x.sprProduct, "ButtonClicked", New EditorNotifyEventArgs(x.sprProduct, Nothing, Row(Sheet), 3))
+                                        Rows.Add(Sheet.Cells(Row(Sheet), 3).Text & "|" & Sheet.Cells(Row(Sheet), 2).Text & "|" & Sheet.Cells(Row(Sheet), 6).Text)
+                                        Rows.Add(Matched("K15Y002"))
+                                        Grid.Raise(x.sprProduct, "ButtonClicked", New EditorNotifyEventArgs(x.sprProduct, Nothing, Row(Sheet), 4))
+                                        Rows.Add(Sheet.Cells(Row(Sheet), 3).Text)
+                                    End Sub)
         Ui.Run(Sub() clsDrugManagement.MatchingYsLoad(ProgramFixture.Login()))
         Assert.Equal({"NO|OK", "OK|샘플알프라졸람정0.25mg|향정", "8806521001302", "NO"}, Rows.ToArray())
         Assert.Equal("", Matched("K15Y002"))
@@ -52,12 +50,10 @@ Public Class MatchingTests
     <Fact>
     Public Sub MatchingYsRefusesAProductCodeThatIsNot13Digits()
         Dim Before As Integer = Ui.Shown.Count
-        Ui.Expect("frmMatchingYs", Sub(f)
-                                                   Dim x As frmMatchingYs = f
-                                                   ExpectInput("880652100130")
-                                                   StockTests.Fire(x.sprProduct, "ButtonClicked", New EditorNotifyEventArgs(x.sprProduct, Nothing, StockTests.FindRow(x.sprProduct.Sheets(0), 0, "K15002"), 3))
-                                                   x.Close()
-                                               End Sub)
+        Ui.Inside(Of frmMatchingYs)(Sub(x)
+                                        ExpectInput("880652100130")
+                                        Grid.Raise(x.sprProduct, "ButtonClicked", New EditorNotifyEventArgs(x.sprProduct, Nothing, Grid.RowOf(x.sprProduct, 0, "K15002"), 3))
+                                    End Sub)
         Ui.Run(Sub() clsDrugManagement.MatchingYsLoad(ProgramFixture.Login()))
         Assert.Contains(Ui.Shown.Skip(Before), Function(s) s.Contains("숫자 13자리만 입력해야 합니다"))
         Assert.Equal("", Matched("K15Y002"))
@@ -66,13 +62,11 @@ Public Class MatchingTests
     ' The batch choice of a drug code is stored with it.
     <Fact>
     Public Sub MatchingYsStoresTheBatchChoice()
-        Ui.Expect("frmMatchingYs", Sub(f)
-                                                   Dim x As frmMatchingYs = f
-                                                   Dim r As Integer = StockTests.FindRow(x.sprProduct.Sheets(0), 0, "K15001")
-                                                   x.sprProduct.Sheets(0).Cells(r, 7).Value = "1 자동(재고잔량남김)"
-                                                   StockTests.Fire(x.sprProduct, "ComboCloseUp", New EditorNotifyEventArgs(x.sprProduct, Nothing, r, 7))
-                                                   x.Close()
-                                               End Sub)
+        Ui.Inside(Of frmMatchingYs)(Sub(x)
+                                        Dim r As Integer = Grid.RowOf(x.sprProduct, 0, "K15001")
+                                        x.sprProduct.Sheets(0).Cells(r, 7).Value = "1 자동(재고잔량남김)"
+                                        Grid.Raise(x.sprProduct, "ComboCloseUp", New EditorNotifyEventArgs(x.sprProduct, Nothing, r, 7))
+                                    End Sub)
         Ui.Run(Sub() clsDrugManagement.MatchingYsLoad(ProgramFixture.Login()))
         Assert.Equal("1", ProgramFixture.Scalar("SELECT ys_notbatch FROM ys WHERE ys_code = 'K15001'"))
         My_EXECUTE(Connection, "UPDATE ys SET ys_notbatch = '0' WHERE ys_code = 'K15001'")
@@ -85,9 +79,9 @@ Public Class MatchingTests
         Ui.Expect("frmSearchYs", Sub(f)
                                                  Dim x As frmSearchYs = f
                                                  x.txtCode.Text = "8806521001201"
-                                                 StockTests.PressEnter(x.txtCode)
+                                                 Grid.Key(x.txtCode, Keys.Enter)
                                                  Dim r As Integer = x.sprProduct.ActiveSheet.ActiveRowIndex
-                                                 StockTests.Fire(x.sprProduct, "CellDoubleClick", New CellClickEventArgs(x.sprProduct, r, 0, 0, 0, MouseButtons.Left, False, False))
+                                                 Grid.Click(x.sprProduct, r, 0, True)
                                              End Sub)
         Dim dpR As New DrugProductRecord
         Assert.True(Ui.Run(Function() SearchYs(0, dpR)))
@@ -106,11 +100,11 @@ Public Class MatchingTests
                                                                                                       Dim c As frmSearchCompany = s
                                                                                                       c.txtDrugNo.Text = "M00000001"
                                                                                                       c.btnSearch.PerformClick()
-                                                                                                      StockTests.Fire(c.sprCompany, "CellDoubleClick", StockTests.Click(c.sprCompany, 0, 0))
+                                                                                                      Grid.Click(c.sprCompany, 0, 0, True)
                                                                                                   End Sub)
                                                         x.btnSearchCompany.PerformClick()
-                                                        Dim r As Integer = StockTests.FindRow(x.sprCompany.Sheets(0), 0, "M00000001")
-                                                        StockTests.Fire(x.sprCompany, "CellDoubleClick", StockTests.Click(x.sprCompany, r, 1))
+                                                        Dim r As Integer = Grid.RowOf(x.sprCompany, 0, "M00000001")
+                                                        Grid.Click(x.sprCompany, r, 1, True)
                                                     End Sub)
         Dim dmR As New DrugManagementRecord
         Ui.Run(Sub() clsDrugManagement.MatchingCompanyLoad(ProgramFixture.Login(), dmR))
@@ -132,7 +126,7 @@ Public Class MatchingTests
                    f.dtpSymd.Value = New Date(2024, 3, 1)
                    f.txtUserNo.Text = "MCM20240315K15C0000"
                    f.btnSearch.PerformClick()
-                   StockTests.Fire(f.sprList, "CellClick", StockTests.Click(f.sprList, 0, 1))
+                   Grid.Click(f.sprList, 0, 1)
                End Sub)
         With f.sprList.Sheets(0)
             Assert.Equal(1, .RowCount)
@@ -144,7 +138,7 @@ Public Class MatchingTests
             Assert.Equal("K15001|8806521001201|K15LOT-A|2", .Cells(0, 0).Text & "|" & .Cells(0, 1).Text & "|" & .Cells(0, 5).Text & "|" & Val(.Cells(0, 7).Value & ""))
         End With
         Ui.Run(Sub()
-                   StockTests.Fire(f.sprList2, "CellDoubleClick", StockTests.Click(f.sprList2, 0, 1))
+                   Grid.Click(f.sprList2, 0, 1, True)
                    f.Close()
                End Sub)
         Assert.Contains("frmSearchStock", Ui.Shown.Skip(Before))
@@ -161,7 +155,7 @@ Public Class MatchingTests
                                            SprSearchShow(x.sprProduct, 0, 1, "제품코드")
                                            Dim s As FrmSpreadSearch = Application.OpenForms.OfType(Of FrmSpreadSearch).Last()
                                            s.txtSearch.Text = "^" & Sheet.Cells(Last, 1).Text & "$"
-                                           StockTests.PressEnter(s.txtSearch)
+                                           Grid.Key(s.txtSearch, Keys.Enter)
                                            Dim Hit As Integer = Sheet.ActiveRowIndex
                                            x.Close()
                                            If Not s.IsDisposed Then s.Close()

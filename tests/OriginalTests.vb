@@ -8,7 +8,7 @@ Public Class OriginalTests
 
     ' Opens the original report as the main window's menu does; Fill gets it with the row of S14002.
     Private Shared Sub Open(LogR As LoginRecord, Fill As Action(Of frmOriginalBogo, Integer))
-        StorYang.Fill(Of frmOriginalBogo)(Sub(f) Fill(f, Grid.RowOf(f.sprList, 0, "S14002")))
+        Ui.Inside(Of frmOriginalBogo)(Sub(f) Fill(f, Grid.RowOf(f.sprList, 0, "S14002")))
         Ui.Run(Sub() clsDrugManagement.OrignalBogoLoad(LogR, "0"))
     End Sub
 
@@ -24,18 +24,18 @@ Public Class OriginalTests
                        f.btnBogo.PerformClick()
                        ' A reported row shows its quantity and company and takes no second report.
                        Reported = Cells()
-                       StorYang.Fill(Of frmOriginalBogoChange)(Sub(c)
-                                                                   c.txtNSu.Text = "20"
-                                                                   c.txtBigo.Text = "재고 정정"
-                                                                   c.btnBogoChange.PerformClick()
-                                                               End Sub)
+                       Ui.Inside(Of frmOriginalBogoChange)(Sub(c)
+                                                               c.txtNSu.Text = "20"
+                                                               c.txtBigo.Text = "재고 정정"
+                                                               c.btnBogoChange.PerformClick()
+                                                           End Sub)
                        Grid.Click(f.sprList, r, 9)
                        Changed = Cells()
-                       StorYang.Fill(Of frmBuyCancel)(Sub(c)
-                                                          c.txtBigo.Text = "잘못 보고"
-                                                          Ui.ExpectMessage(DialogResult.Yes)
-                                                          c.btnCancelBogo.PerformClick()
-                                                      End Sub)
+                       Ui.Inside(Of frmBuyCancel)(Sub(c)
+                                                      c.txtBigo.Text = "잘못 보고"
+                                                      Ui.ExpectMessage(DialogResult.Yes)
+                                                      c.btnCancelBogo.PerformClick()
+                                                  End Sub)
                        Grid.Click(f.sprList, r, 8)
                        Cancelled = Cells()
                    End Sub)

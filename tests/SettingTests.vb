@@ -19,7 +19,7 @@ Public Class SettingTests
                                                              x.btnSearch.PerformClick()
                                                              x.txtOfficeName.Text = "예시구"
                                                              x.btnSearch.PerformClick()
-                                                             StockTests.Fire(x.sprOffice, "CellDoubleClick", StockTests.Click(x.sprOffice, 0, 0))
+                                                             Grid.Click(x.sprOffice, 0, 0, True)
                                                          End Sub)
             Ui.Run(Sub()
                        Dim f As New frmSetting With {.LogR = ProgramFixture.Login()}

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports DrugManagementVB
 Imports FarPoint.Win.Spread
 
@@ -7,30 +6,6 @@ Imports FarPoint.Win.Spread
 ' ycode K15Y001) in storage S0001.
 <Collection("Program")>
 Public Class StockTests
-
-    ' Raises a grid event as a click on the cell would.
-    Friend Shared Sub Fire(Spread As FpSpread, EventName As String, Args As EventArgs)
-        Dim D As [Delegate] = GetType(FpSpread).GetField(EventName & "Event", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Spread)
-        D?.DynamicInvoke(Spread, Args)
-    End Sub
-
-    Friend Shared Function Click(Spread As FpSpread, Row As Integer, Col As Integer, Optional Button As MouseButtons = MouseButtons.Left) As CellClickEventArgs
-        Spread.ActiveSheet.SetActiveCell(Row, Col)
-        Return New CellClickEventArgs(Spread, Row, Col, 0, 0, Button, False, False)
-    End Function
-
-    ' Raises a key press of Enter on the box, as typing it would.
-    Friend Shared Sub PressEnter(Box As Control)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Box, {New KeyEventArgs(Keys.Enter)})
-    End Sub
-
-    ' The first row whose column holds the text, or -1.
-    Friend Shared Function FindRow(Sheet As SheetView, Col As Integer, Text As String) As Integer
-        For r As Integer = 0 To Sheet.RowCount - 1
-            If Trim(Sheet.Cells(r, Col).Text) = Text Then Return r
-        Next
-        Return -1
-    End Function
 
     Friend Shared Function Num(Sheet As SheetView, Row As Integer, Col As Object) As Decimal
         Return CDec(Val(Sheet.Cells(Row, If(TypeOf Col Is String, Sheet.Columns(Col).Index, Col)).Value & ""))
@@ -43,8 +18,7 @@ Public Class StockTests
     ' A purchase of Pieces of the zolpidem lot from the wholesaler, reported to NIMS through the
     ' purchase window.
     Friend Shared Sub Purchase(Lot As String, Pieces As Integer)
-        Ui.Expect("frmBuyBogo", Sub(b)
-                                     Dim Buy As frmBuyBogo = b
+        Ui.Inside(Of frmBuyBogo)(Sub(Buy)
                                      Buy.cmbOpDrugNo.Text = "W00000001"
                                      Buy.txtOpDrugCompany.Text = "샘플약품도매"
                                      Buy.txtProductCode.Text = "8806521001201"
@@ -55,7 +29,6 @@ Public Class StockTests
                                      Buy.chkSendNims.Checked = False
                                      Buy.btnListAdd.PerformClick()
                                      Buy.btnOK.PerformClick()
-                                     Buy.Close()
                                  End Sub)
         Ui.Run(Sub() clsDrugManagement.BuyBogoLoad(ProgramFixture.Login(), "0"))
     End Sub
@@ -79,7 +52,7 @@ Public Class StockTests
                    f.txtJejono.Text = "K15LOT-N"
                    f.btnSearch.PerformClick()
                End Sub)
-        Dim r As Integer = FindRow(Sheet, Sheet.Columns("제조번호").Index, "K15LOT-N")
+        Dim r As Integer = Grid.RowOf(Sheet, "제조번호", "K15LOT-N")
         Assert.True(r >= 0, String.Join(" / ", Ui.Shown))
         Assert.Equal(5D, Num(Sheet, r, "Nims재고량"))
         Assert.Equal(Ledger("K15LOT-N"), Num(Sheet, r, "재고량"))
@@ -89,7 +62,7 @@ Public Class StockTests
                    f.txtJejono.Text = "K15LOT-A"
                    f.btnSearch.PerformClick()
                End Sub)
-        r = FindRow(Sheet, Sheet.Columns("제조번호").Index, "K15LOT-A")
+        r = Grid.RowOf(Sheet, "제조번호", "K15LOT-A")
         Assert.True(r >= 0)
         Assert.Equal(Ledger("K15LOT-A"), Num(Sheet, r, "재고량"))
         Ui.Run(Sub() f.Close())
@@ -106,16 +79,14 @@ Public Class StockTests
                    f.txtJejono.Text = "K15LOT-B"
                    f.btnSearch.PerformClick()
                End Sub)
-        Dim r As Integer = FindRow(Sheet, Sheet.Columns("제조번호").Index, "K15LOT-B")
-        Ui.Expect("frmBuyBogo", Sub(b)
-                                     Dim Buy As frmBuyBogo = b
+        Dim r As Integer = Grid.RowOf(Sheet, "제조번호", "K15LOT-B")
+        Ui.Inside(Of frmBuyBogo)(Sub(Buy)
                                      Buy.txtNSu.Text = "3"
                                      Buy.btnListAdd.PerformClick()
                                      Buy.btnOK.PerformClick()
-                                     Buy.Close()
                                  End Sub)
         Ui.Run(Sub()
-                   Fire(f.sprList, "CellClick", Click(f.sprList, r, 1, MouseButtons.Right))
+                   Grid.Click(f.sprList, r, 1, Button:=MouseButtons.Right)
                    f.ctms.Close()
                    f.재고변경.PerformClick()
                End Sub)
@@ -134,7 +105,7 @@ Public Class StockTests
                    f.txtYcode1.Text = "K15Y001"
                    f.btnSearch.PerformClick()
                End Sub)
-        Dim r As Integer = FindRow(Sheet, 0, "K15Y001")
+        Dim r As Integer = Grid.RowOf(Sheet, 0, "K15Y001")
         Assert.True(r >= 0, String.Join(" / ", Ui.Shown))
         Dim Stock As Decimal = CDec(ProgramFixture.Scalar("SELECT SUM(dpl_inamount) FROM drugproductlist WHERE dpl_saup = '01' AND dpl_code = '8806521001201' AND dpl_dc <> '1'"))
         Assert.Equal(3D, Num(Sheet, r, 4))
@@ -143,7 +114,7 @@ Public Class StockTests
         ' A row leads to the patients of the expected use.
         Dim Before As Integer = Ui.Shown.Count
         Ui.Run(Sub()
-                   Fire(f.sprListToBe, "CellDoubleClick", Click(f.sprListToBe, r, 0))
+                   Grid.Click(f.sprListToBe, r, 0, True)
                    f.Close()
                End Sub)
         Assert.Contains("frmToyakExpected", Ui.Shown.Skip(Before))
@@ -171,13 +142,11 @@ Public Class StockTests
     ' double-click, goes back to the caller.
     <Fact>
     Public Sub StockPickerReturnsTheChosenLot()
-        Ui.Expect("frmStock", Sub(s)
-                                   Dim x As frmStock = s
+        Ui.Inside(Of frmStock)(Sub(x)
                                    x.txtProductName.Text = "졸피뎀"
                                    x.btnSearch.PerformClick()
-                                   Dim r As Integer = FindRow(x.sprStock.Sheets(0), 3, "K15LOT-A")
-                                   If r >= 0 Then Fire(x.sprStock, "CellDoubleClick", Click(x.sprStock, r, 1))
-                                   If x.Visible Then x.Close()
+                                   Dim r As Integer = Grid.RowOf(x.sprStock, 3, "K15LOT-A")
+                                   If r >= 0 Then Grid.Click(x.sprStock, r, 1, True)
                                End Sub)
         Dim Picked As DrugProductListRecord = Ui.Run(Function()
                                                          Dim dplR As New DrugProductListRecord
@@ -196,8 +165,7 @@ Public Class StockTests
         Dim f As frmSearchStock = OpenSearchStock()
         Dim Sheet As SheetView = f.sprList.Sheets(0)
         Dim Rows As New List(Of String)
-        Ui.Expect("frmStockList", Sub(s)
-                                       Dim x As frmStockList = s
+        Ui.Inside(Of frmStockList)(Sub(x)
                                        x.dtiSymd.Value = New Date(2024, 3, 1)
                                        x.btnSearch.PerformClick()
                                        With x.sprList.Sheets(0)
@@ -205,14 +173,13 @@ Public Class StockTests
                                                Rows.Add(.Cells(i, 3).Text & "|" & .Cells(i, 4).Text & "|" & Val(.Cells(i, 8).Value & ""))
                                            Next
                                        End With
-                                       x.Close()
                                    End Sub)
         Ui.Run(Sub()
                    f.chkPastYmd.Checked = True
                    f.txtJejono.Text = "K15LOT-A"
                    f.btnSearch.PerformClick()
-                   Dim r As Integer = FindRow(Sheet, Sheet.Columns("제조번호").Index, "K15LOT-A")
-                   Fire(f.sprList, "CellDoubleClick", Click(f.sprList, r, 1))
+                   Dim r As Integer = Grid.RowOf(Sheet, "제조번호", "K15LOT-A")
+                   Grid.Click(f.sprList, r, 1, True)
                    f.Close()
                End Sub)
         Assert.Equal({"15000001|재고환자|2", "||2"}, Rows.ToArray())
@@ -230,7 +197,7 @@ Public Class StockTests
                                             For i As Integer = 0 To .RowCount - 1
                                                 If Trim(.Cells(i, .Columns("제조번호").Index).Text) Like "K15LOT-*" Then Lots.Add(.Cells(i, .Columns("제조번호").Index).Text)
                                             Next
-                                            Fire(x.sprList, "CellClick", Click(x.sprList, FindRow(x.sprList.Sheets(0), .Columns("제조번호").Index, "K15LOT-B"), 0))
+                                            Grid.Click(x.sprList, Grid.RowOf(x.sprList, "제조번호", "K15LOT-B"), 0)
                                         End With
                                         x.btnChoice.PerformClick()
                                     End Sub)

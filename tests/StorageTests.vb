@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports DrugManagementVB
 
 ' Storage moves (issue 14): frmStorage lists them, frmStorageBogo files a new one or a change,
@@ -9,17 +8,17 @@ Public Class StorageTests
     ' Opens the move list as the main window's menu does and files a move of one box of the lot from
     ' the basic storage into the safe through its new-report button; Change alters the filled form.
     Private Shared Function NewMove(LogR As LoginRecord, Lot As String, Optional Change As Action(Of frmStorageBogo) = Nothing) As frmStorage
-        StorYang.Fill(Of frmStorageBogo)(Sub(b)
-                                             b.cmbOpStorage.SelectedIndex = b.cmbOpStorage.Items.IndexOf("마약류금고 / S0002")
-                                             StorYang.Fire(b.cmbOutStorage, "OnEnter", EventArgs.Empty)
-                                             b.cmbOutStorage.SelectedIndex = b.cmbOutStorage.Items.IndexOf("기본저장소 / S0001")
-                                             Grid.Click(b.sprStorage, Grid.RowOf(b.sprStorage, 3, Lot), 0, True)
-                                             b.txtUSu.Text = "1"
-                                             b.txtName.Text = "14b-storyang"
-                                             b.btnListAdd.PerformClick()
-                                             Change?.Invoke(b)
-                                             b.btnOK.PerformClick()
-                                         End Sub)
+        Ui.Inside(Of frmStorageBogo)(Sub(b)
+                                         b.cmbOpStorage.SelectedIndex = b.cmbOpStorage.Items.IndexOf("마약류금고 / S0002")
+                                         Grid.RaiseOn(b.cmbOutStorage, "OnEnter", EventArgs.Empty)
+                                         b.cmbOutStorage.SelectedIndex = b.cmbOutStorage.Items.IndexOf("기본저장소 / S0001")
+                                         Grid.Click(b.sprStorage, Grid.RowOf(b.sprStorage, 3, Lot), 0, True)
+                                         b.txtUSu.Text = "1"
+                                         b.txtName.Text = "14b-storyang"
+                                         b.btnListAdd.PerformClick()
+                                         Change?.Invoke(b)
+                                         b.btnOK.PerformClick()
+                                     End Sub)
         Return Ui.Run(Function()
                           StorYang.Buy(LogR, Lot, 3)
                           clsDrugManagement.StorageBogoLoad(LogR, "99")
@@ -47,20 +46,20 @@ Public Class StorageTests
         Dim LogR As LoginRecord = ProgramFixture.Login()
         Dim L As frmStorage = NewMove(LogR, "14B-S2")
         Dim First As String = StorYang.ReportOf("14B-S2")
-        StorYang.Fill(Of frmStorageBogo)(Sub(b)
-                                             Grid.Click(b.sprList, 0, 0)
-                                             b.txtUSu.Text = "2"
-                                             b.btnReplace.PerformClick()
-                                             b.txtBigo.Text = "수량 정정"
-                                             b.btnOK.PerformClick()
-                                         End Sub)
+        Ui.Inside(Of frmStorageBogo)(Sub(b)
+                                         Grid.Click(b.sprList, 0, 0)
+                                         b.txtUSu.Text = "2"
+                                         b.btnReplace.PerformClick()
+                                         b.txtBigo.Text = "수량 정정"
+                                         b.btnOK.PerformClick()
+                                     End Sub)
         Ui.Run(Sub() Grid.Click(L.sprList, Grid.RowOf(L.sprList, 11, First), 10))
         Dim Changed As String = StorYang.ReportOf("14B-S2")
-        StorYang.Fill(Of frmStorageCancel)(Sub(c)
-                                               c.txtBigo.Text = "잘못 보고"
-                                               Ui.ExpectMessage(DialogResult.Yes)
-                                               c.btnCancelBogo.PerformClick()
-                                           End Sub)
+        Ui.Inside(Of frmStorageCancel)(Sub(c)
+                                           c.txtBigo.Text = "잘못 보고"
+                                           Ui.ExpectMessage(DialogResult.Yes)
+                                           c.btnCancelBogo.PerformClick()
+                                       End Sub)
         Ui.Run(Sub()
                    L.btnSearch.PerformClick()
                    Grid.Click(L.sprList, Grid.RowOf(L.sprList, 11, Changed), 9)
@@ -81,13 +80,13 @@ Public Class StorageTests
         Assert.Null(StorYang.AtNims(LogR, "SMM", No))
 
         Dim Before As Integer = Ui.Shown.Count
-        StorYang.Fill(Of frmStorageCancel)(Sub(c)
-                                               Assert.True(c.chkSendNims.Checked)
-                                               c.chkSendNims.Checked = False
-                                               c.txtBigo.Text = "잘못 보고"
-                                               Ui.ExpectMessage(DialogResult.Yes)
-                                               c.btnCancelBogo.PerformClick()
-                                           End Sub)
+        Ui.Inside(Of frmStorageCancel)(Sub(c)
+                                           Assert.True(c.chkSendNims.Checked)
+                                           c.chkSendNims.Checked = False
+                                           c.txtBigo.Text = "잘못 보고"
+                                           Ui.ExpectMessage(DialogResult.Yes)
+                                           c.btnCancelBogo.PerformClick()
+                                       End Sub)
         Ui.Run(Sub() Grid.Click(L.sprList, Grid.RowOf(L.sprList, 11, No), 9))
         Assert.Contains(Ui.Shown.Skip(Before), Function(s) s.Contains("보고 실패") AndAlso s.Contains("E600"))
         Assert.Equal("0 0 ", StorYang.Report(No))
@@ -108,16 +107,6 @@ End Class
 
 ' Helpers of the storage, transfer and original report tests.
 Friend Module StorYang
-    ' The next window of type T is filled by Act from its own message loop, then closed if Act left it open.
-    Friend Sub Fill(Of T As Form)(Act As Action(Of T))
-        Grid.Later(GetType(T).Name, Sub(f) Act(CType(f, T)))
-    End Sub
-
-    ' Raises a control's event through its On... method, as the control itself does.
-    Friend Sub Fire(Ctl As Control, OnMethod As String, Args As EventArgs)
-        Ctl.GetType().GetMethod(OnMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ctl, {Args})
-    End Sub
-
     ' The newest report (other than the purchase) with a line of the lot; "" when there is none.
     Friend Function ReportOf(Lot As String) As String
         Return ProgramFixture.Scalar("SELECT MAX(dp_userno) FROM drugproduct WHERE dp_jejono = '" & Lot & "' AND dp_mtcode <> '0201'") & ""

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports DrugManagementVB
 Imports FarPoint.Win.Spread
 
@@ -41,33 +40,6 @@ Public Class ToyakListTests
         Bought = True
     End Sub
 
-    ' Raises a control's event as the control itself does (a grid click, a text box button).
-    Private Shared Sub Raise(Ctl As Object, EventName As String, Args As EventArgs)
-        Dim Handlers = CType(Ctl.GetType().GetField(EventName & "Event", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Ctl), [Delegate])
-        Handlers?.DynamicInvoke(Ctl, Args)
-    End Sub
-
-    Private Shared Sub ClickCell(Spr As FpSpread, Row As Integer, Col As Integer, Optional EventName As String = "CellClick")
-        Raise(Spr, EventName, New CellClickEventArgs(Spr, Row, Col, 0, 0, MouseButtons.Left, False, False))
-    End Sub
-
-    ' The first row whose cell in the column with this tag holds the text, or -1.
-    Private Shared Function RowOf(Sheet As SheetView, Col As String, Text As String) As Integer
-        Return Enumerable.Range(0, Sheet.RowCount).Concat({-1}).First(Function(r) r = -1 OrElse CStr(Sheet.Cells(r, Sheet.Columns(Col).Index).Value) = Text)
-    End Function
-
-    ' Runs the action in the next dialog of this type (from its own message loop, so that the
-    ' message boxes it opens get answered too), then closes the dialog if it is still open.
-    Private Shared Sub Inside(Of T As Form)(Act As Action(Of T))
-        Ui.Expect(GetType(T).Name, Sub(f)
-                                       Try
-                                           Act(CType(f, T))
-                                       Finally
-                                           If Not f.IsDisposed Then f.Close()
-                                       End Try
-                                   End Sub)
-    End Sub
-
     ' The list of 2026-11-10 (on the UI thread), outpatients unless said, searched for the chart.
     Private Shared Function OpenList(Optional Chart As String = "", Optional Inpatient As Boolean = False) As frmToyakList
         Dim f As New frmToyakList With {.LogR = ProgramFixture.Login()}
@@ -84,25 +56,25 @@ Public Class ToyakListTests
     ' In frmToyakBogo: picks the prescribed ampoules (T13001), ticks the lot (which fills in the
     ' amounts) and adds it to the report.
     Private Shared Sub AddLot(b As frmToyakBogo, Lot As String)
-        ClickCell(b.sprYsList, Enumerable.Range(0, b.sprYsList.Sheets(0).RowCount).First(Function(i) CStr(b.sprYsList.Sheets(0).Cells(i, 0).Value) = "T13001"), 0)
+        Grid.Click(b.sprYsList, Grid.RowOf(b.sprYsList, 0, "T13001"), 0)
         Dim Sheet = b.sprYsListSub.Sheets(0)
-        Dim r = RowOf(Sheet, "제조번호", Lot)
+        Dim r = Grid.RowOf(Sheet, "제조번호", Lot)
         Sheet.Cells(r, 0).Value = True
-        Raise(b.sprYsListSub, "ButtonClicked", New EditorNotifyEventArgs(b.sprYsListSub, Nothing, r, 0))
+        Grid.Raise(b.sprYsListSub, "ButtonClicked", New EditorNotifyEventArgs(b.sprYsListSub, Nothing, r, 0))
         b.btnLineAdd.PerformClick()
     End Sub
 
     ' Reports the chart's prescription by hand: its 신규 button on the list opens frmToyakBogo.
     Private Shared Sub ReportByHand(Chart As String, Lot As String, Optional BeforeOK As Action(Of frmToyakBogo) = Nothing)
         Buy()
-        Inside(Of frmToyakBogo)(Sub(b)
-                                    AddLot(b, Lot)
-                                    BeforeOK?.Invoke(b)
-                                    b.btnOK.PerformClick()
-                                End Sub)
+        Ui.Inside(Of frmToyakBogo)(Sub(b)
+                                       AddLot(b, Lot)
+                                       BeforeOK?.Invoke(b)
+                                       b.btnOK.PerformClick()
+                                   End Sub)
         Ui.Run(Sub()
                    Dim f = OpenList(Chart)
-                   ClickCell(f.sprList, 0, f.sprList.ActiveSheet.Columns("신규").Index)
+                   Grid.Click(f.sprList, 0, f.sprList.ActiveSheet.Columns("신규").Index)
                    f.Close()
                End Sub)
     End Sub
@@ -111,10 +83,10 @@ Public Class ToyakListTests
     ' and reports them at once from the safe S0002.
     Private Shared Sub ReportBatch(ParamArray Charts() As String)
         Buy()
-        Inside(Of frmToyakListAmount)(Sub(a)
-                                          a.cmbStorage.SelectedIndex = a.cmbStorage.FindString("마약류금고")
-                                          a.btnOK.PerformClick()
-                                      End Sub)
+        Ui.Inside(Of frmToyakListAmount)(Sub(a)
+                                             a.cmbStorage.SelectedIndex = a.cmbStorage.FindString("마약류금고")
+                                             a.btnOK.PerformClick()
+                                         End Sub)
         Ui.Run(Sub()
                    Dim f = OpenList()
                    With f.sprList.Sheets("미처리")
@@ -149,13 +121,13 @@ Public Class ToyakListTests
                    Dim f = OpenList()
                    Dim Sheet = f.sprList.ActiveSheet
                    Assert.Equal("미처리", Sheet.SheetName)
-                   Dim r = RowOf(Sheet, "차트번호", "13000003")
+                   Dim r = Grid.RowOf(Sheet, "차트번호", "13000003")
                    Assert.Equal("투약수동", Sheet.Cells(r, 3).Value)
                    Assert.Equal("20261110-00003", Sheet.Cells(r, 6).Value)
                    Assert.Equal("T13Y002", Sheet.Cells(r, 9).Value)
                    Assert.Equal("OK", Sheet.Cells(r, 11).Value)
-                   Assert.Equal("NO", Sheet.Cells(RowOf(Sheet, "차트번호", "13000004"), 11).Value)
-                   Assert.Equal(-1, RowOf(Sheet, "차트번호", "13000009"))
+                   Assert.Equal("NO", Sheet.Cells(Grid.RowOf(Sheet, "차트번호", "13000004"), 11).Value)
+                   Assert.Equal(-1, Grid.RowOf(Sheet, "차트번호", "13000009"))
 
                    ' Inpatients of the ward T13 only.
                    f.optIb.Checked = True
@@ -211,10 +183,10 @@ Public Class ToyakListTests
     <Fact>
     Public Sub AnExpiredLotIsShownBeforeTheReportAndCancellingSavesNothing()
         Dim Count = Ui.Shown.Count
-        Inside(Of frmEdChk)(Sub(e)
-                                Assert.Equal("2026-01-01", e.sprED.Sheets(0).Cells(0, e.sprED.Sheets(0).Columns("유통기한").Index).Value)
-                                e.btnCancel.PerformClick()
-                            End Sub)
+        Ui.Inside(Of frmEdChk)(Sub(e)
+                                   Assert.Equal("2026-01-01", e.sprED.Sheets(0).Cells(0, e.sprED.Sheets(0).Columns("유통기한").Index).Value)
+                                   e.btnCancel.PerformClick()
+                               End Sub)
         ReportByHand("13000008", "T13LOT-OLD")
         Assert.Contains("frmEdChk", ShownSince(Count))
         Assert.Equal(0, Reports("13000008").Rows.Count)
@@ -270,10 +242,10 @@ Public Class ToyakListTests
                                 Return dm.UserNo
                             End Function)
         Dim Count = Ui.Shown.Count
-        Inside(Of frmToyakCheck)(Sub(c)
-                                     Assert.Equal(UserNo, c.sprList.Sheets(0).Cells(0, 9).Value)
-                                     ClickCell(c.sprList, 0, 11)
-                                 End Sub)
+        Ui.Inside(Of frmToyakCheck)(Sub(c)
+                                        Assert.Equal(UserNo, c.sprList.Sheets(0).Cells(0, 9).Value)
+                                        Grid.Click(c.sprList, 0, 11)
+                                    End Sub)
         ReportByHand("13000013", "T13LOT-A")
         Assert.Contains("frmToyakCheck", ShownSince(Count))
         Assert.Equal("1", ProgramFixture.Scalar("SELECT dm_dc FROM drugmanagementcheck WHERE dm_userno = '" & UserNo & "'"))
@@ -306,28 +278,28 @@ Public Class ToyakListTests
         ReportBatch("13000005")
         Dim First = CStr(Reports("13000005").Rows(0)("dm_userno"))
         Dim Count = Ui.Shown.Count
-        Inside(Of frmValidityChoice)(Sub(v)
-                                         v.lstValidity.SelectedIndex = v.VList.IndexOf("20981231")
-                                         v.btnOK.PerformClick()
-                                     End Sub)
-        Inside(Of frmToyakChangeBogo)(Sub(c)
-                                          Dim Sheet = c.sprUpdate.Sheets(0)
-                                          Sheet.Cells(0, Sheet.Columns("제조번호").Index).Value = "T13LOT-C"
-                                          Sheet.Cells(0, Sheet.Columns("일련번호").Index).Value = "T13SEQ1"
-                                          Raise(c.sprUpdate, "EditChange", New EditorNotifyEventArgs(c.sprUpdate, Nothing, 0, Sheet.Columns("일련번호").Index))
-                                          Assert.Equal("2098-12-31", Sheet.Cells(0, Sheet.Columns("유효기간").Index).Value)
-                                          c.btnChangeBogo.PerformClick()
-                                          c.txtBigo.Text = "제품 변경"
-                                          c.btnChangeBogo.PerformClick()
-                                      End Sub)
+        Ui.Inside(Of frmValidityChoice)(Sub(v)
+                                            v.lstValidity.SelectedIndex = v.VList.IndexOf("20981231")
+                                            v.btnOK.PerformClick()
+                                        End Sub)
+        Ui.Inside(Of frmToyakChangeBogo)(Sub(c)
+                                             Dim Sheet = c.sprUpdate.Sheets(0)
+                                             Sheet.Cells(0, Sheet.Columns("제조번호").Index).Value = "T13LOT-C"
+                                             Sheet.Cells(0, Sheet.Columns("일련번호").Index).Value = "T13SEQ1"
+                                             Grid.Raise(c.sprUpdate, "EditChange", New EditorNotifyEventArgs(c.sprUpdate, Nothing, 0, Sheet.Columns("일련번호").Index))
+                                             Assert.Equal("2098-12-31", Sheet.Cells(0, Sheet.Columns("유효기간").Index).Value)
+                                             c.btnChangeBogo.PerformClick()
+                                             c.txtBigo.Text = "제품 변경"
+                                             c.btnChangeBogo.PerformClick()
+                                         End Sub)
         Ui.Run(Sub()
                    Dim f = OpenList()
                    f.optOK.Checked = True
                    f.btnSearch.PerformClick()
                    Dim Sheet = f.sprList.ActiveSheet
                    Assert.Equal("완료", Sheet.SheetName)
-                   ClickCell(f.sprList, RowOf(Sheet, "차트번호", "13000005"), Sheet.Columns("변경").Index)
-                   Assert.Equal("T13LOT-C", Sheet.Cells(RowOf(Sheet, "차트번호", "13000005"), Sheet.Columns("제조번호").Index).Value)
+                   Grid.Click(f.sprList, Grid.RowOf(Sheet, "차트번호", "13000005"), Sheet.Columns("변경").Index)
+                   Assert.Equal("T13LOT-C", Sheet.Cells(Grid.RowOf(Sheet, "차트번호", "13000005"), Sheet.Columns("제조번호").Index).Value)
                    f.Close()
                End Sub)
         Assert.Contains("변경사유를 입력해주세요.", ShownSince(Count))
@@ -345,18 +317,18 @@ Public Class ToyakListTests
         Dim Stock = NimsStock("T13Y001")
         ReportBatch("13000006")
         Dim Count = Ui.Shown.Count
-        Inside(Of frmToyakCancel)(Sub(c)
-                                      c.btnCancelBogo.PerformClick()
-                                      c.txtBigo.Text = "처방 취소"
-                                      c.btnCancelBogo.PerformClick()
-                                  End Sub)
+        Ui.Inside(Of frmToyakCancel)(Sub(c)
+                                         c.btnCancelBogo.PerformClick()
+                                         c.txtBigo.Text = "처방 취소"
+                                         c.btnCancelBogo.PerformClick()
+                                     End Sub)
         Ui.Run(Sub()
                    Dim f = OpenList()
                    f.optOK.Checked = True
                    f.btnSearch.PerformClick()
                    Dim Sheet = f.sprList.ActiveSheet
-                   ClickCell(f.sprList, RowOf(Sheet, "차트번호", "13000006"), Sheet.Columns("취소").Index)
-                   Assert.Equal(-1, RowOf(Sheet, "차트번호", "13000006"))
+                   Grid.Click(f.sprList, Grid.RowOf(Sheet, "차트번호", "13000006"), Sheet.Columns("취소").Index)
+                   Assert.Equal(-1, Grid.RowOf(Sheet, "차트번호", "13000006"))
                    f.Close()
                End Sub)
         Assert.Contains("취소사유를 입력해주세요.", ShownSince(Count))
@@ -392,11 +364,11 @@ Public Class ToyakListTests
     <Fact>
     Public Sub ExpectedUseListsTheComingDosesOfTheDrug()
         Dim Rows As String = ""
-        Inside(Of frmToyakExpected)(Sub(x)
-                                        Dim Sheet = x.sprList.Sheets(0)
-                                        Dim r = RowOf(Sheet, "차트번호", "13000010")
-                                        Rows = Sheet.Cells(r, Sheet.Columns("수진자명").Index).Value & " " & Sheet.Cells(r, Sheet.Columns("투여량").Index).Value
-                                    End Sub)
+        Ui.Inside(Of frmToyakExpected)(Sub(x)
+                                           Dim Sheet = x.sprList.Sheets(0)
+                                           Dim r = Grid.RowOf(Sheet, "차트번호", "13000010")
+                                           Rows = Sheet.Cells(r, Sheet.Columns("수진자명").Index).Value & " " & Sheet.Cells(r, Sheet.Columns("투여량").Index).Value
+                                       End Sub)
         Ui.Run(Sub()
                    Dim Opener As New clsDrugManagement
                    Opener.ToyakExpectedLoad(ProgramFixture.Login(), "T13Y001")
@@ -406,14 +378,14 @@ Public Class ToyakListTests
 
     <Fact>
     Public Sub PatientLookUpPutsTheChosenPatientInTheChartBox()
-        Inside(Of frmInjukSearch)(Sub(s)
-                                      s.txtSeek.Text = "투약미매칭"
-                                      s.txtSeek.GetType().GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(s.txtSeek, {New KeyEventArgs(Keys.Enter)})
-                                      ClickCell(s.sprWj, 0, 0, "CellDoubleClick")
-                                  End Sub)
+        Ui.Inside(Of frmInjukSearch)(Sub(s)
+                                         s.txtSeek.Text = "투약미매칭"
+                                         Grid.Key(s.txtSeek, Keys.Enter)
+                                         Grid.Click(s.sprWj, 0, 0, True)
+                                     End Sub)
         Dim Found = Ui.Run(Function()
                                Dim f = OpenList()
-                               Raise(f.txtChart, "ButtonCustom2Click", EventArgs.Empty)
+                               Grid.Raise(f.txtChart, "ButtonCustom2Click", EventArgs.Empty)
                                f.btnSearch.PerformClick()
                                Dim Text = f.txtChart.Text & " " & f.sprList.Sheets(0).RowCount & " " & CStr(f.sprList.Sheets(0).Cells(0, 2).Value)
                                f.Close()
@@ -424,10 +396,10 @@ Public Class ToyakListTests
 
     <Fact>
     Public Sub DrugCodeLookUpPutsTheChosenCodeInTheBoxAndTheListSumsItsDoses()
-        Inside(Of frmSearchYs)(Sub(s) ClickCell(s.sprProduct, RowOf(s.sprProduct.Sheets(0), "전산코드", "T13Y004"), 0, "CellDoubleClick"))
+        Ui.Inside(Of frmSearchYs)(Sub(s) Grid.Click(s.sprProduct, Grid.RowOf(s.sprProduct, "전산코드", "T13Y004"), 0, True))
         Dim Found = Ui.Run(Function()
                                Dim f = OpenList()
-                               Raise(f.txtYCode, "ButtonCustomClick", EventArgs.Empty)
+                               Grid.Raise(f.txtYCode, "ButtonCustomClick", EventArgs.Empty)
                                f.btnSearch.PerformClick()
                                Dim Sheet = f.sprList.Sheets(0)
                                Dim Text = f.txtYCode.Text & " " & Sheet.RowCount & " " & CStr(Sheet.Cells(0, 2).Value) & " " & CStr(Sheet.Cells(1, 0).Value)

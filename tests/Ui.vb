@@ -48,6 +48,17 @@ Friend Module Ui
         Expect("MessageBoxForm", Sub(f) f.DialogResult = Result)
     End Sub
 
+    ' The next window of type T gets the answer Act, then is closed if Act left it open.
+    Friend Sub Inside(Of T As Form)(Act As Action(Of T))
+        Expect(GetType(T).Name, Sub(f)
+                                    Try
+                                        Act(CType(f, T))
+                                    Finally
+                                        If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                                    End Try
+                                End Sub)
+    End Sub
+
     Friend Function MessageText(f As Form) As String
         Dim Field As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         Return If(Field Is Nothing, f.Text, CStr(Field.GetValue(f)))

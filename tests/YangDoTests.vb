@@ -8,7 +8,7 @@ Public Class YangDoTests
     ' Opens the transfer list as the main window's menu does and files a new report, filled by Fill,
     ' from its button.
     Private Shared Function NewReport(Of T As Form)(LogR As LoginRecord, Out As Boolean, Fill As Action(Of T)) As frmYangDo
-        StorYang.Fill(Fill)
+        Ui.Inside(Fill)
         Return Ui.Run(Function()
                           clsDrugManagement.YangDoBogoLoad(LogR, Out, "99")
                           Dim L As frmYangDo = Application.OpenForms.OfType(Of frmYangDo).Last()
@@ -21,17 +21,17 @@ Public Class YangDoTests
     ' A transfer of one box of the lot to the pharmacy H00000002, picked as a user does: the partner
     ' from the frequent partners after a NIMS business search, the lot from our stock.
     Private Shared Sub FillOut(b As frmYangDoBogo, Lot As String)
-        StorYang.Fill(Of frmMatchingCompany)(Sub(m)
-                                                 StorYang.Fill(Of frmSearchCompany)(Sub(s)
-                                                                                        s.txtDrugNo.Text = "H00000002"
-                                                                                        s.btnSearch.PerformClick()
-                                                                                        Grid.Click(s.sprCompany, 0, 0, True)
-                                                                                    End Sub)
-                                                 m.btnSearchCompany.PerformClick()
-                                                 Grid.Click(m.sprCompany, Grid.RowOf(m.sprCompany, 0, "H00000002"), 0, True)
-                                             End Sub)
+        Ui.Inside(Of frmMatchingCompany)(Sub(m)
+                                             Ui.Inside(Of frmSearchCompany)(Sub(s)
+                                                                                s.txtDrugNo.Text = "H00000002"
+                                                                                s.btnSearch.PerformClick()
+                                                                                Grid.Click(s.sprCompany, 0, 0, True)
+                                                                            End Sub)
+                                             m.btnSearchCompany.PerformClick()
+                                             Grid.Click(m.sprCompany, Grid.RowOf(m.sprCompany, 0, "H00000002"), 0, True)
+                                         End Sub)
         b.btnSearchCompany.PerformClick()
-        StorYang.Fill(Of frmStock)(Sub(s) Grid.Click(s.sprStock, Grid.RowOf(s.sprStock, 3, Lot), 0, True))
+        Ui.Inside(Of frmStock)(Sub(s) Grid.Click(s.sprStock, Grid.RowOf(s.sprStock, 3, Lot), 0, True))
         b.btnSearchProduct.PerformClick()
         b.cmbYangdoGubun.SelectedIndex = 0
         b.txtUSu.Text = "1"
@@ -42,12 +42,12 @@ Public Class YangDoTests
     ' Takes in the lot H00000002 transferred to us DaysAgo, picked from the incoming list at NIMS;
     ' Status gets the list's report state of that line.
     Private Shared Sub FillIn(b As frmYangSuBogo, DaysAgo As Integer, Optional Status As Action(Of String) = Nothing)
-        StorYang.Fill(Of frmSearchPurchase)(Sub(s)
-                                                s.btnSearch.PerformClick()
-                                                Grid.Click(s.sprGroup, Grid.RowOf(s.sprGroup, 0, Format(Now.AddDays(-DaysAgo), "yyyy년 MM월 dd일")), 0)
-                                                Status?.Invoke(CStr(s.sprList.Sheets(0).Cells(0, 8).Value))
-                                                Grid.Click(s.sprList, 0, 0, True)
-                                            End Sub)
+        Ui.Inside(Of frmSearchPurchase)(Sub(s)
+                                            s.btnSearch.PerformClick()
+                                            Grid.Click(s.sprGroup, Grid.RowOf(s.sprGroup, 0, Format(Now.AddDays(-DaysAgo), "yyyy년 MM월 dd일")), 0)
+                                            Status?.Invoke(CStr(s.sprList.Sheets(0).Cells(0, 8).Value))
+                                            Grid.Click(s.sprList, 0, 0, True)
+                                        End Sub)
         b.btnAcceptinfo.PerformClick()
         b.cmbYangdoGubun.SelectedIndex = 0
         b.txtName.Text = "14b-storyang"
@@ -79,20 +79,20 @@ Public Class YangDoTests
                                                                          b.btnOK.PerformClick()
                                                                      End Sub)
         Dim First As String = StorYang.ReportOf("14B-T2")
-        StorYang.Fill(Of frmYangDoBogo)(Sub(b)
-                                            Grid.Click(b.sprList, 0, 0)
-                                            b.txtUSu.Text = "2"
-                                            b.btnReplace.PerformClick()
-                                            b.txtBigo.Text = "수량 정정"
-                                            b.btnOK.PerformClick()
-                                        End Sub)
+        Ui.Inside(Of frmYangDoBogo)(Sub(b)
+                                        Grid.Click(b.sprList, 0, 0)
+                                        b.txtUSu.Text = "2"
+                                        b.btnReplace.PerformClick()
+                                        b.txtBigo.Text = "수량 정정"
+                                        b.btnOK.PerformClick()
+                                    End Sub)
         Ui.Run(Sub() Grid.Click(L.sprList, Grid.RowOf(L.sprList, 13, First), 12))
         Dim Changed As String = StorYang.ReportOf("14B-T2")
-        StorYang.Fill(Of frmYangDoCancel)(Sub(c)
-                                              c.txtBigo.Text = "잘못 보고"
-                                              Ui.ExpectMessage(DialogResult.Yes)
-                                              c.btnCancelBogo.PerformClick()
-                                          End Sub)
+        Ui.Inside(Of frmYangDoCancel)(Sub(c)
+                                          c.txtBigo.Text = "잘못 보고"
+                                          Ui.ExpectMessage(DialogResult.Yes)
+                                          c.btnCancelBogo.PerformClick()
+                                      End Sub)
         Ui.Run(Sub() Grid.Click(L.sprList, Grid.RowOf(L.sprList, 13, Changed), 11))
         Assert.Equal("-20.0000", CStr(ProgramFixture.Scalar("SELECT dpl_inamount FROM drugproductlist WHERE dpl_userno = '" & Changed & "'")))
         Dim Cancel As String = CStr(ProgramFixture.Scalar("SELECT dm_userno FROM drugmanagement WHERE dm_refuserno = '" & Changed & "'"))
@@ -141,13 +141,13 @@ Public Class YangDoTests
                                                                           b.btnOK.PerformClick()
                                                                       End Sub)
         Dim First As String = StorYang.ReportOf("14B-T5")
-        StorYang.Fill(Of frmYangSuBogo)(Sub(b)
-                                            Grid.Click(b.sprList, 0, 0)
-                                            b.txtUSu.Text = "1"
-                                            b.btnReplace.PerformClick()
-                                            b.txtBigo.Text = "수량 정정"
-                                            b.btnOK.PerformClick()
-                                        End Sub)
+        Ui.Inside(Of frmYangSuBogo)(Sub(b)
+                                        Grid.Click(b.sprList, 0, 0)
+                                        b.txtUSu.Text = "1"
+                                        b.btnReplace.PerformClick()
+                                        b.txtBigo.Text = "수량 정정"
+                                        b.btnOK.PerformClick()
+                                    End Sub)
         Ui.Run(Sub() Grid.Click(L.sprList, Grid.RowOf(L.sprList, 13, First), 12))
         Dim Changed As String = StorYang.ReportOf("14B-T5")
         Assert.Equal({"0 2 ", "2 0 " & First}, {First, Changed}.Select(Function(n) StorYang.Report(n)))
@@ -165,11 +165,11 @@ Public Class YangDoTests
                                                                           b.btnOK.PerformClick()
                                                                       End Sub)
         Dim Before As Integer = Ui.Shown.Count, Status As String = "", Rows As Integer = -1
-        StorYang.Fill(Of frmYangSuBogo)(Sub(b)
-                                            Ui.ExpectMessage(DialogResult.No)
-                                            FillIn(b, 3, Sub(s) Status = s)
-                                            Rows = b.sprList.Sheets(0).RowCount
-                                        End Sub)
+        Ui.Inside(Of frmYangSuBogo)(Sub(b)
+                                        Ui.ExpectMessage(DialogResult.No)
+                                        FillIn(b, 3, Sub(s) Status = s)
+                                        Rows = b.sprList.Sheets(0).RowCount
+                                    End Sub)
         Ui.Run(Sub() L.btnNewBogo.PerformClick())
         Assert.Equal("완료", Status)
         Assert.Contains(Ui.Shown.Skip(Before), Function(s) s.StartsWith("해당 제품은 보고가 되었던 동일 제품이 존재합니다."))

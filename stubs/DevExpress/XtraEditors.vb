@@ -126,6 +126,16 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property Appearance As EditorAppearance
         Public ReadOnly Property ImageOptions As ButtonImageOptions
+
+        ' Mono's button draws no text that its padded box can't hold (a 19-pixel button); such a
+        ' text is drawn across the whole button.
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If Image Is Nothing AndAlso TextRenderer.MeasureText(Text, Font).Height > ClientSize.Height - 8 Then
+                TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText),
+                                      TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+            End If
+        End Sub
     End Class
 
     Public Class LabelControl
@@ -285,16 +295,6 @@ Namespace DevExpress.XtraEditors.Controls
     Public Enum BorderStyles
         [Default]
         NoBorder
-    End Enum
-
-End Namespace
-
-Namespace DevExpress.Export
-
-    ' frmReportDtl imports this namespace but calls nothing in it (its grid goes out through the
-    ' Spread grid's SaveExcel); this one type lets that import resolve.
-    Public Enum ExportType
-        [Default]
     End Enum
 
 End Namespace

@@ -170,9 +170,6 @@ Namespace FarPoint.Win.Spread
 
     ''' <summary>The built-in skins a designer names.</summary>
     Public NotInheritable Class DefaultSpreadSkins
-        Public Shared ReadOnly Property [Default] As New SpreadSkin With {.Name = "Default"}
-        Public Shared ReadOnly Property Classic As New SpreadSkin With {.Name = "Classic"}
-        Public Shared ReadOnly Property Office As New SpreadSkin With {.Name = "Office"}
         Public Shared ReadOnly Property Office2016White As New SpreadSkin With {.Name = "Office2016White"}
         Public Shared ReadOnly Property Office2016Colorful As New SpreadSkin With {.Name = "Office2016Colorful"}
     End Class

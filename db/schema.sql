@@ -117,62 +117,17 @@ CREATE TABLE IF NOT EXISTS drugmanagement (
   KEY (dm_saup, dm_gubun, dm_ymd)
 );
 
--- Medication reports waiting for their check (Insert_DrugManagement with CheckIndex 1);
--- a new row is unchecked (dm_check 'N') and not deleted (dm_dc '0').
-CREATE TABLE IF NOT EXISTS drugmanagementcheck (
-  dm_saup VARCHAR(2) NOT NULL DEFAULT '',
-  dm_key VARCHAR(255) NOT NULL DEFAULT '',
-  dm_userno VARCHAR(50) NOT NULL DEFAULT '',
-  dm_ymd VARCHAR(8) NOT NULL DEFAULT '',
-  dm_bogoymd VARCHAR(8) NOT NULL DEFAULT '',
-  dm_drugno VARCHAR(20) NOT NULL DEFAULT '',
-  dm_gubun VARCHAR(3) NOT NULL DEFAULT '',
-  dm_refuserno VARCHAR(50) NOT NULL DEFAULT '',
-  dm_bogocode VARCHAR(1) NOT NULL DEFAULT '',
-  dm_bogostate VARCHAR(1) NOT NULL DEFAULT '0',
-  dm_bigo VARCHAR(1000) NOT NULL DEFAULT '',
-  dm_subulbigo VARCHAR(1000) NOT NULL DEFAULT '',
-  dm_bogoname VARCHAR(50) NOT NULL DEFAULT '',
-  dm_bogocompany VARCHAR(100) NOT NULL DEFAULT '',
-  dm_name VARCHAR(50) NOT NULL DEFAULT '',
-  dm_tel VARCHAR(20) NOT NULL DEFAULT '',
-  dm_hptel VARCHAR(20) NOT NULL DEFAULT '',
-  dm_rnd INT NOT NULL DEFAULT 0,
-  dm_opdrugcompany VARCHAR(100) NOT NULL DEFAULT '',
-  dm_opdrugno VARCHAR(20) NOT NULL DEFAULT '',
-  dm_opstorage VARCHAR(20) NOT NULL DEFAULT '',
-  dm_toyakgubun VARCHAR(2) NOT NULL DEFAULT '',
-  dm_toyakyuhyung VARCHAR(2) NOT NULL DEFAULT '',
-  dm_toyakyuhyungvalue VARCHAR(255) NOT NULL DEFAULT '',
-  dm_toyakuserno VARCHAR(20) NOT NULL DEFAULT '',
-  dm_toyaksuname VARCHAR(100) NOT NULL DEFAULT '',
-  dm_toyakyoyangkiho VARCHAR(20) NOT NULL DEFAULT '',
-  dm_toyakhospital VARCHAR(100) NOT NULL DEFAULT '',
-  dm_toyakjongbl VARCHAR(10) NOT NULL DEFAULT '',
-  dm_toyakmeonheo VARCHAR(20) NOT NULL DEFAULT '',
-  dm_toyakdoctor VARCHAR(50) NOT NULL DEFAULT '',
-  dm_toyakgyobu VARCHAR(50) NOT NULL DEFAULT '',
-  dm_toyakskcode VARCHAR(1000) NOT NULL DEFAULT '',
-  dm_dsgubun VARCHAR(2) NOT NULL DEFAULT '',
-  dm_dssayu VARCHAR(255) NOT NULL DEFAULT '',
-  dm_dsway VARCHAR(2) NOT NULL DEFAULT '',
-  dm_dsplace VARCHAR(255) NOT NULL DEFAULT '',
-  dm_dsymd VARCHAR(8) NOT NULL DEFAULT '',
-  dm_dsoffice VARCHAR(255) NOT NULL DEFAULT '',
-  dm_transfer VARCHAR(2) NOT NULL DEFAULT '',
-  dm_filecnt INT NOT NULL DEFAULT 0,
-  dm_nimsid VARCHAR(50) NOT NULL DEFAULT '',
-  dm_inuser VARCHAR(20) NOT NULL DEFAULT '',
-  dm_indate VARCHAR(14) NOT NULL DEFAULT '',
-  dm_send VARCHAR(1) NOT NULL DEFAULT '',
-  dm_chart VARCHAR(20) NOT NULL DEFAULT '',
-  dm_weibgu VARCHAR(1) NOT NULL DEFAULT '',
-  dm_yuhyung VARCHAR(2) NOT NULL DEFAULT '',
-  dm_jinchal VARCHAR(10) NOT NULL DEFAULT '',
-  dm_check VARCHAR(1) NOT NULL DEFAULT 'N',
-  dm_dc VARCHAR(1) NOT NULL DEFAULT '0',
-  KEY (dm_userno)
-);
+-- Medication reports waiting for their check (Insert_DrugManagement with CheckIndex 1): the
+-- columns of drugmanagement and the patient's; a new row is unchecked (dm_check 'N') and not
+-- deleted (dm_dc '0').
+CREATE TABLE IF NOT EXISTS drugmanagementcheck LIKE drugmanagement;
+ALTER TABLE drugmanagementcheck
+  ADD COLUMN IF NOT EXISTS dm_chart VARCHAR(20) NOT NULL DEFAULT '',
+  ADD COLUMN IF NOT EXISTS dm_weibgu VARCHAR(1) NOT NULL DEFAULT '',
+  ADD COLUMN IF NOT EXISTS dm_yuhyung VARCHAR(2) NOT NULL DEFAULT '',
+  ADD COLUMN IF NOT EXISTS dm_jinchal VARCHAR(10) NOT NULL DEFAULT '',
+  ADD COLUMN IF NOT EXISTS dm_check VARCHAR(1) NOT NULL DEFAULT 'N',
+  ADD COLUMN IF NOT EXISTS dm_dc VARCHAR(1) NOT NULL DEFAULT '0';
 
 -- The product lines of a report (Insert_DrugProduct).
 CREATE TABLE IF NOT EXISTS drugproduct (

@@ -65,11 +65,7 @@ Partial Public Class frmToyakList
 
     Private Sub btnStock_Click(sender As Object, e As EventArgs) Handles btnStock.Click
         ' An open stock search window is restored and reused instead of a second one being opened.
-        Dim x As Form = Application.OpenForms("frmSearchStock")
-        If x IsNot Nothing Then
-            x.WindowState = FormWindowState.Normal
-            x.Activate()
-        Else
+        If FormActing("frmSearchStock") = False Then
             Dim newForm As New frmSearchStock With {.LogR = LogR}
             newForm.FormShowEvent(False)
         End If

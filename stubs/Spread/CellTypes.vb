@@ -469,19 +469,8 @@ Namespace GrapeCity.Win.Spread.InputMan.CellType
         End Function
     End Class
 
+    ''' <summary>The InputMan text box cell: a text cell.</summary>
     Public Class GcTextBoxCellType
-        Inherits FarPoint.Win.Spread.CellType.BaseCellType
-        Public Property [ReadOnly] As Boolean
-        Public Property Multiline As Boolean
-        Friend Overrides ReadOnly Property IsReadOnly As Boolean
-            Get
-                Return [ReadOnly]
-            End Get
-        End Property
-        Friend Overrides ReadOnly Property WrapsText As Boolean
-            Get
-                Return Multiline
-            End Get
-        End Property
+        Inherits FarPoint.Win.Spread.CellType.TextCellType
     End Class
 End Namespace

@@ -361,30 +361,23 @@ Namespace FarPoint.Win.Spread
             Dim sheet = ActiveSheet
             If sheet Is Nothing Then Return
             DoLayout()
-            Dim o = _rowsAx.Ordinal(sheet.ActiveRowIndex)
-            If o < _rowsAx.Start Then
-                ScrollTo(_rowsAx, o, True)
-            ElseIf o < _rowsAx.Idx.Count Then
-                Dim bottom = _rowsAx.Pos(sheet.ActiveRowIndex) + _rowsAx.Sizes(o)
-                If bottom > _data.Bottom Then
-                    Dim s = _rowsAx.Start, excess = bottom - _data.Bottom
+            ScrollInto(_rowsAx, sheet.ActiveRowIndex, _data.Bottom, True)
+            ScrollInto(_colsAx, sheet.ActiveColumnIndex, _data.Right, False)
+        End Sub
+
+        ' Scrolls the axis so that the row or column at index lies between its start and the limit.
+        Private Sub ScrollInto(ax As Axis, index As Integer, limit As Integer, rows As Boolean)
+            Dim o = ax.Ordinal(index)
+            If o < ax.Start Then
+                ScrollTo(ax, o, rows)
+            ElseIf o < ax.Idx.Count Then
+                Dim far = ax.Pos(index) + ax.Sizes(o)
+                If far > limit Then
+                    Dim s = ax.Start, excess = far - limit
                     While excess > 0 AndAlso s < o
-                        excess -= _rowsAx.Sizes(s) : s += 1
+                        excess -= ax.Sizes(s) : s += 1
                     End While
-                    ScrollTo(_rowsAx, s, True)
-                End If
-            End If
-            Dim co = _colsAx.Ordinal(sheet.ActiveColumnIndex)
-            If co < _colsAx.Start Then
-                ScrollTo(_colsAx, co, False)
-            ElseIf co < _colsAx.Idx.Count Then
-                Dim right = _colsAx.Pos(sheet.ActiveColumnIndex) + _colsAx.Sizes(co)
-                If right > _data.Right Then
-                    Dim s = _colsAx.Start, excess = right - _data.Right
-                    While excess > 0 AndAlso s < co
-                        excess -= _colsAx.Sizes(s) : s += 1
-                    End While
-                    ScrollTo(_colsAx, s, False)
+                    ScrollTo(ax, s, rows)
                 End If
             End If
         End Sub

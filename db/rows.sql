@@ -9,6 +9,7 @@ INSERT IGNORE INTO setup (su_kwamok, su_no, su_value) VALUES
   ('00', '171', 'N'),        -- Setup237: Y decrypts wj_jumin/wj_etc22 in SQL (AES), else plain
   ('00', '198', '0'),        -- 1 (with SuClient.ini 05 = 4): frmJoje_Main, else frmToyakList
   ('01', '001', '12345678'), -- business 01: institution number (Yoyangno)
+  ('01', '003', '샘플의원'),  -- business 01: institution name (SaupDataSeek: HospitalName)
   ('01', '031', '0 N');      -- business 01: 1st char M or 3rd char Y filters durlist by doctor
 
 -- A user who may use the program: part 9 (administrator), not locked, never suspended

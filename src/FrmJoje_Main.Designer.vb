@@ -90,6 +90,7 @@ Partial Class frmJoje_Main
         Me.btnDC = New DevComponents.DotNetBar.ButtonX()
         Me.btnCompare = New DevComponents.DotNetBar.ButtonX()
         Me.btnDaysCompare = New DevComponents.DotNetBar.ButtonItem()
+        Me.btnBatchBogo = New DevComponents.DotNetBar.ButtonItem()
         Me.sprBogoList = New FarPoint.Win.Spread.FpSpread()
         Me.sprBogoList_Sheet1 = New FarPoint.Win.Spread.SheetView()
         Me.LabelX8 = New DevComponents.DotNetBar.LabelX()

@@ -593,7 +593,7 @@ Partial Class frmJoje_Main
         Me.btnCompare.Name = "btnCompare"
         Me.btnCompare.Size = New System.Drawing.Size(213, 20)
         Me.btnCompare.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled
-        Me.btnCompare.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnDaysCompare})
+        Me.btnCompare.SubItems.AddRange(New DevComponents.DotNetBar.BaseItem() {Me.btnDaysCompare, Me.btnBatchBogo})
         Me.btnCompare.SubItemsExpandWidth = 30
         Me.btnCompare.TabIndex = 289
         Me.btnCompare.Text = "조제/보고내역 사용량 비교하기"
@@ -604,6 +604,12 @@ Partial Class frmJoje_Main
         Me.btnDaysCompare.GlobalItem = False
         Me.btnDaysCompare.Name = "btnDaysCompare"
         Me.btnDaysCompare.Text = "일자별 조제/보고내역 사용량 비교"
+        '
+        'btnBatchBogo
+        '
+        Me.btnBatchBogo.GlobalItem = False
+        Me.btnBatchBogo.Name = "btnBatchBogo"
+        Me.btnBatchBogo.Text = "조제 일자별 일괄보고"
         '
         'sprBogoList
         '

@@ -641,4 +641,10 @@ Partial Public Class frmJoje_Main
 
         newForm.Show()
     End Sub
+
+    Private Sub btnBatchBogo_Click(sender As Object, e As EventArgs) Handles btnBatchBogo.Click
+        Dim newForm As New frmJoje_BatchBogo
+
+        newForm.Show()
+    End Sub
 End Class

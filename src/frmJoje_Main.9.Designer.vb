@@ -20,6 +20,7 @@ Partial Class frmJoje_Main
     Friend WithEvents btnReportDtl As DevComponents.DotNetBar.ButtonX
     Friend WithEvents btnMatchingYs As DevComponents.DotNetBar.ButtonX
     Friend WithEvents btnDaysCompare As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnBatchBogo As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents btnStockIoInfo_ft As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents ctmsJojelist As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents 체크해제 As System.Windows.Forms.ToolStripMenuItem

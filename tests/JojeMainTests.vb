@@ -518,6 +518,31 @@ Public Class JojeMainTests
     End Sub
 
     <Fact>
+    Public Sub TheDaysBatchListShowsEachPrescriptionsLinesUnderItsNumber()
+        Dim f = Open()
+        Dim Before = Ui.Shown.Count
+        Ui.ExpectMessage(DialogResult.No)
+        Ui.Run(Sub()
+                   f.btnBatchBogo.PerformClick()
+                   Dim b = Application.OpenForms.OfType(Of frmJoje_BatchBogo).First()
+                   Dim Column = Function(Name As String) Enumerable.Range(0, b.sprJojeList.Sheets(0).RowCount).Select(Function(r) Cell(b.sprJojeList, r, Name) & "").ToList()
+                   b.dtpYmd.Value = New Date(2024, 6, 11)
+                   b.btnSearch.PerformClick()
+                   Assert.Equal({"2024061112101", "", "2024061112102"}, Column("처방전발급번호"))
+                   Assert.Equal({"12000015", "", "12000016"}, Column("차트번호"))
+                   Assert.Equal({"일괄두약", "", "일괄한약"}, Column("수진자명"))
+                   Assert.Equal({"J12001", "J12003"}, Column("코드").Take(2).OrderBy(Function(x) x))
+                   Assert.Equal("J12Y001", Cell(b.sprJojeList, 2, "전산코드"))
+                   b.btnPrint.PerformClick()
+                   b.dtpYmd.Value = New Date(2024, 6, 12)
+                   b.btnSearch.PerformClick()
+                   Assert.Equal(0, b.sprJojeList.Sheets(0).RowCount)
+                   b.Close()
+               End Sub)
+        Assert.Contains("출력하시겠습니까?", ShownSince(Before))
+    End Sub
+
+    <Fact>
     Public Sub TheButtonsOpenTheirWindows()
         Dim f = Open()
         Dim Expected = {"btnBuy frmBuy", "btnNewBogo frmBuyBogo", "btnOriginal frmOriginalBogo", "btnDis frmDisposal", "btnDsNewBogo frmDisposalBogo",

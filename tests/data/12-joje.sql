@@ -4,8 +4,8 @@
 DELETE FROM drugproductlist WHERE dpl_jejono LIKE 'J12%';
 DELETE FROM drugproduct WHERE dp_jejono LIKE 'J12%';
 DELETE FROM drugmanagement WHERE dm_toyakgyobu LIKE '2024061012%' OR dm_userno LIKE 'PCM20000101J12%' OR dm_userno LIKE 'PMM20240610_J12%';
-DELETE FROM drugjojeout WHERE djo_djlauto IN (SELECT djl_auto FROM drugjojelist WHERE djl_jojeymd = '20240610' AND djl_jojeno LIKE '12%');
-DELETE FROM drugjojelist WHERE djl_jojeymd = '20240610' AND djl_jojeno LIKE '12%';
+DELETE FROM drugjojeout WHERE djo_djlauto IN (SELECT djl_auto FROM drugjojelist WHERE djl_jojeymd IN ('20240610', '20240611') AND djl_jojeno LIKE '12%');
+DELETE FROM drugjojelist WHERE djl_jojeymd IN ('20240610', '20240611') AND djl_jojeno LIKE '12%';
 DELETE FROM wj WHERE wj_chart BETWEEN '12000001' AND '12000099';
 DELETE FROM doctor WHERE doctor_code = 'J12';
 DELETE FROM ys WHERE ys_code LIKE 'J12%';
@@ -79,6 +79,12 @@ INSERT INTO drugjojelist (djl_gubun, djl_jojeymd, djl_jojeno, djl_saup, djl_ymd,
   ('A', '20240610', '12012', '01', '20240610', '12000012', '보고완료', '1', 'J12', '2', 'J12001', '제이알프라졸람정', 1, 1, 3, '1', '0', '0', ''),
   ('A', '20240610', '12013', '01', '20240610', '12000013', '전송안함', '1', 'J12', '2', 'J12001', '제이알프라졸람정', 1, 1, 1, '0', '0', '0', ''),
   ('A', '20240610', '12014', '01', '20240610', '12000014', '앰플환자', '1', 'J12', '2', 'J12002', '제이알프라졸람주', 0.5, 1, 2, '0', '0', '0', '');
+-- 2024-06-11, for the day's batch list: 12101 of two drugs, 12102 of one.
+INSERT INTO drugjojelist (djl_gubun, djl_jojeymd, djl_jojeno, djl_saup, djl_ymd, djl_chart, djl_suname, djl_yuhyung, djl_jinchal, djl_weibgu,
+  djl_yscode, djl_myung, djl_ilto, djl_haesu, djl_chongto, djl_chk, djl_dc, djl_dcchk, djl_dcgubun) VALUES
+  ('A', '20240611', '12101', '01', '20240611', '12000015', '일괄두약', '1', 'J12', '2', 'J12001', '제이알프라졸람정', 1, 1, 3, '0', '0', '0', ''),
+  ('A', '20240611', '12101', '01', '20240611', '12000015', '일괄두약', '1', 'J12', '2', 'J12003', '제이미다졸람주', 1, 1, 1, '0', '0', '0', ''),
+  ('A', '20240611', '12102', '01', '20240611', '12000016', '일괄한약', '1', 'J12', '2', 'J12001', '제이알프라졸람정', 2, 1, 2, '0', '0', '0', '');
 UPDATE drugjojelist SET djl_userno = 'PMM20240610_J12Z0000' WHERE djl_jojeymd = '20240610' AND djl_jojeno = '12012';
 INSERT INTO drugjojeout (djo_djlauto, djo_ilto, djo_haesu, djo_chongto, djo_chk)
   SELECT djl_auto, 0, 0, 1, '1' FROM drugjojelist WHERE djl_jojeymd = '20240610' AND djl_jojeno = '12002';

@@ -320,8 +320,11 @@ Public Class ToyakListTests
         Dim Stock = NimsStock("T13Y001")
         ReportBatch("13000006")
         Dim Count = Ui.Shown.Count
+        Dim Typing As Boolean
         Ui.Inside(Of frmToyakCancel)(Sub(c)
                                          c.btnCancelBogo.PerformClick()
+                                         ' After the refusal the keyboard is back in the reason box.
+                                         Typing = c.txtBigo.Focused
                                          c.txtBigo.Text = "처방 취소"
                                          c.btnCancelBogo.PerformClick()
                                      End Sub)
@@ -335,6 +338,7 @@ Public Class ToyakListTests
                    f.Close()
                End Sub)
         Assert.Contains("취소사유를 입력해주세요.", ShownSince(Count))
+        Assert.True(Typing)
         Dim dm = Reports("13000006")
         Assert.Equal("1", dm.Rows(0)("dm_bogostate"))
         Assert.Equal("1 처방 취소", dm.Rows(1)("dm_bogocode") & " " & dm.Rows(1)("dm_bigo"))

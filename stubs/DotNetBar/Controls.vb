@@ -22,11 +22,18 @@ Namespace DevComponents.DotNetBar
         Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon,
                                     Optional defaultButton As MessageBoxDefaultButton = MessageBoxDefaultButton.Button1) As DialogResult
             Dim Typing As New NoTyping
+            ' Mono leaves no control focused when the box closes, and without a window manager no
+            ' window is activated again: the control that had the focus gets it back, as on Windows.
+            Dim Focused As Control = Application.OpenForms.Cast(Of Control).FirstOrDefault(Function(f) f.ContainsFocus)
+            While Focused IsNot Nothing AndAlso Not Focused.Focused
+                Focused = Focused.Controls.Cast(Of Control).FirstOrDefault(Function(c) c.ContainsFocus)
+            End While
             Application.AddMessageFilter(Typing)
             Try
                 Return MessageBox.Show(Form.ActiveForm, text, caption, buttons, icon, defaultButton)
             Finally
                 Application.RemoveMessageFilter(Typing)
+                If Focused IsNot Nothing AndAlso Not Focused.IsDisposed Then Focused.Focus()
             End Try
         End Function
 

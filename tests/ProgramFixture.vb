@@ -10,6 +10,8 @@ Public Class ProgramFixture
     ' tests at once. (Mono reads no settings from tests/app.config in the test host: its settings
     ' look for the entry assembly's config, and there is none, so the fixture sets every address.)
     Friend Shared ReadOnly NimsPort As Integer = CInt(If(Environ("NIMS_TEST_PORT"), "18089"))
+    ' Where the stand-in keeps the reports it accepted.
+    Friend Shared ReadOnly NimsReports As String = IO.Path.Combine(IO.Path.GetTempPath(), "nims-reports-" & Process.GetCurrentProcess().Id)
     Private ReadOnly Nims As Process
     Private ReadOnly IniCopy As String
 
@@ -19,8 +21,7 @@ Public Class ProgramFixture
         IniCopy = IO.Path.Combine(Application.StartupPath, "SuClient.ini")
         If IO.File.Exists(IniCopy) Then IniCopy = Nothing Else IO.File.Copy(IO.Path.Combine(Bin, "SuClient.ini"), IniCopy)
 
-        Dim Reports As String = IO.Path.Combine(IO.Path.GetTempPath(), "nims-reports-" & Process.GetCurrentProcess().Id)
-        Nims = Process.Start(New ProcessStartInfo("mono", String.Format("NimsService.exe {0} NimsData.xml ""{1}""", NimsPort, Reports)) With {.UseShellExecute = False, .WorkingDirectory = Bin})
+        Nims = Process.Start(New ProcessStartInfo("mono", String.Format("NimsService.exe {0} NimsData.xml ""{1}""", NimsPort, NimsReports)) With {.UseShellExecute = False, .WorkingDirectory = Bin})
         For i As Integer = 1 To 100
             Try
                 Using c As New Net.Sockets.TcpClient("127.0.0.1", NimsPort)

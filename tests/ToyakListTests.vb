@@ -165,7 +165,7 @@ Public Class ToyakListTests
         Assert.Equal("1", Reported(1300001))
         Assert.Equal(Stock - 1, NimsStock("T13Y001"))
         ' The report as the NIMS stand-in keeps it names the institution (setup 01/003).
-        Dim Sent = IO.Directory.GetFiles(IO.Path.Combine(IO.Path.GetTempPath(), "nims-reports-" & Process.GetCurrentProcess().Id)).Select(Function(x) IO.File.ReadAllText(x)).Single(Function(x) x.Contains(CStr(dm.Rows(0)("dm_userno"))))
+        Dim Sent = IO.Directory.GetFiles(ProgramFixture.NimsReports).Select(Function(x) IO.File.ReadAllText(x)).Single(Function(x) x.Contains(CStr(dm.Rows(0)("dm_userno"))))
         Assert.Contains("<MDC_INSTT_NM><![CDATA[샘플의원]]></MDC_INSTT_NM>", Sent)
         Assert.Equal(0, Ui.Run(Function()
                                    Dim f = OpenList("13000001")

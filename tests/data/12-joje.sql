@@ -60,7 +60,8 @@ INSERT INTO jinryo01.js202406 (js_saup, js_weibgu, js_chart, js_yuhyung, js_dd, 
 -- in one go (12006 holds a product under focused control), 12007 without illness code, 12008 two
 -- drugs of which the ampoule was discontinued (DC 2, to dispose of), 12009 from the expired lot,
 -- 12010 a foreigner, 12011 with a DC line to mark done, 12012 reported before (2 of the 3 used),
--- 12013 kept from NIMS, 12014 an ampoule.
+-- 12013 kept from NIMS, 12014 an ampoule. On 2024-06-11, for the day's batch list: 12101 of two
+-- drugs, 12102 of one.
 INSERT INTO drugjojelist (djl_gubun, djl_jojeymd, djl_jojeno, djl_saup, djl_ymd, djl_chart, djl_suname, djl_yuhyung, djl_jinchal, djl_weibgu,
   djl_yscode, djl_myung, djl_ilto, djl_haesu, djl_chongto, djl_chk, djl_dc, djl_dcchk, djl_dcgubun) VALUES
   ('A', '20240610', '12001', '01', '20240610', '12000001', '조제수기', '1', 'J12', '2', 'J12001', '제이알프라졸람정', 1, 1, 3, '0', '0', '0', ''),
@@ -78,10 +79,7 @@ INSERT INTO drugjojelist (djl_gubun, djl_jojeymd, djl_jojeno, djl_saup, djl_ymd,
   ('A', '20240610', '12011', '01', '20240610', '12000011', '디씨처리', '1', 'J12', '2', 'J12002', '제이알프라졸람주', 0.5, 1, 2, '0', '2', '0', '폐기'),
   ('A', '20240610', '12012', '01', '20240610', '12000012', '보고완료', '1', 'J12', '2', 'J12001', '제이알프라졸람정', 1, 1, 3, '1', '0', '0', ''),
   ('A', '20240610', '12013', '01', '20240610', '12000013', '전송안함', '1', 'J12', '2', 'J12001', '제이알프라졸람정', 1, 1, 1, '0', '0', '0', ''),
-  ('A', '20240610', '12014', '01', '20240610', '12000014', '앰플환자', '1', 'J12', '2', 'J12002', '제이알프라졸람주', 0.5, 1, 2, '0', '0', '0', '');
--- 2024-06-11, for the day's batch list: 12101 of two drugs, 12102 of one.
-INSERT INTO drugjojelist (djl_gubun, djl_jojeymd, djl_jojeno, djl_saup, djl_ymd, djl_chart, djl_suname, djl_yuhyung, djl_jinchal, djl_weibgu,
-  djl_yscode, djl_myung, djl_ilto, djl_haesu, djl_chongto, djl_chk, djl_dc, djl_dcchk, djl_dcgubun) VALUES
+  ('A', '20240610', '12014', '01', '20240610', '12000014', '앰플환자', '1', 'J12', '2', 'J12002', '제이알프라졸람주', 0.5, 1, 2, '0', '0', '0', ''),
   ('A', '20240611', '12101', '01', '20240611', '12000015', '일괄두약', '1', 'J12', '2', 'J12001', '제이알프라졸람정', 1, 1, 3, '0', '0', '0', ''),
   ('A', '20240611', '12101', '01', '20240611', '12000015', '일괄두약', '1', 'J12', '2', 'J12003', '제이미다졸람주', 1, 1, 1, '0', '0', '0', ''),
   ('A', '20240611', '12102', '01', '20240611', '12000016', '일괄한약', '1', 'J12', '2', 'J12001', '제이알프라졸람정', 2, 1, 2, '0', '0', '0', '');

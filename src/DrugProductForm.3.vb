@@ -15,16 +15,16 @@ Partial Public Class DrugProductForm
         ' with no product lines, not showing the previous record's rows.
         sprList2.Sheets(0).RowCount = 0
 
-        ' Single quotes are doubled because both values are pasted into the SQL as string
-        ' literals.
+        ' Backslashes and single quotes are doubled because both values are pasted into the SQL
+        ' as string literals.
         sql = " SELECT dp_code, dp_myung, dp_storage, dp_jejono, dp_ilno, dp_nsu, 
  dp_htoyak, dp_haesu, dp_chongto, dp_totalact, dp_dsamount, dpl_yscode 
  FROM drugproduct 
  INNER JOIN drugproductlist 
  ON dp_userno = dpl_userno 
  AND dp_userlineno = dpl_userlineno 
- WHERE dp_saup = '" & Replace(LogR.Saup, "'", "''") & "' 
- AND dp_userno = '" & Replace(dmR.UserNo, "'", "''") & "' 
+ WHERE dp_saup = '" & SqlText(LogR.Saup) & "' 
+ AND dp_userno = '" & SqlText(dmR.UserNo) & "' 
  ORDER BY dp_userlineno "
         Dim DataTable13 As DataTable = My_SELECT(Connection, sql, WSREC.DBDir)
         If DataTable13.Rows.Count = 0 Then

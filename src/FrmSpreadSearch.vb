@@ -26,7 +26,9 @@ Public Class FrmSpreadSearch
     End Sub
 
     Private Sub Form1_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
-        e.Graphics.DrawRectangle(New Pen(Brushes.DeepSkyBlue, 2), 1, 1, Me.Width - 2, Me.Height - 2)
+        Using p As New Pen(Brushes.DeepSkyBlue, 2)
+            e.Graphics.DrawRectangle(p, 1, 1, Me.Width - 2, Me.Height - 2)
+        End Using
     End Sub
 
     Private Sub txtSearch_KeyDown(sender As Object, e As KeyEventArgs) Handles txtSearch.KeyDown

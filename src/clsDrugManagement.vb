@@ -25,7 +25,7 @@ Public Class clsDrugManagement
         End With
     End Sub
     Friend Sub ToyakExpectedLoad(LogR As LoginRecord, yCode As String)
-        Dim FormName As New frmToyakExpected
+        Using FormName As New frmToyakExpected
         With FormName
             .LogR = LogR
             .txtYCode.Text = yCode
@@ -48,6 +48,7 @@ Public Class clsDrugManagement
             .ListLoad(.dtpSymd.Value, .dtpEymd.Value)
             .ShowDialog()
         End With
+        End Using
     End Sub
 
     ''' <summary>

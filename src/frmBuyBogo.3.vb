@@ -173,6 +173,7 @@ Partial Public Class frmBuyBogo
                 If TypeOf (.Cells(.ActiveRowIndex, 0).Tag) Is DrugProductRecord Then dpR = CType(.Cells(.ActiveRowIndex, 0).Tag, DrugProductRecord)
                 BuyInfoSetting(dpR)
                 btnReplace.Text = .ActiveRowIndex + 1 & "번째 줄 수정"
+                btnReplace.Enabled = True
             End If
         End With
     End Sub

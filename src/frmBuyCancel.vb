@@ -60,6 +60,10 @@ Public Class frmBuyCancel
 
     Private Sub btnCancelBogo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCancelBogo.Click
         Dim dmR As DrugManagementRecord
+        If Not FormLoadChk Then
+            Msg("데이터가 존재하지 않습니다.", MessageBoxButtons.OK, 1, "")
+            Exit Sub
+        End If
         If Msg("취소하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = Windows.Forms.DialogResult.No Then Exit Sub
         dmR = tdmR
         ' Apostrophes become backticks before the blank check.

@@ -84,7 +84,7 @@ Partial Public Class frmDisposalBogo
         If dmR.DsOffice <> "" Then
             Dim dt As DataTable = Get_OfficeInfo(LogR.NimsKey, "1", "", dmR.DsOffice, "")
             ' Only the first returned row is used for the office name.
-            If dt IsNot Nothing Then txtOffice.Text = Trim(dt.Rows(0)("OF_NM") & "")
+            If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then txtOffice.Text = Trim(dt.Rows(0)("OF_NM") & "")
         End If
         ' When the original report's Send value is "0", the not-send option is forced on and
         ' cannot be changed.
@@ -154,8 +154,9 @@ Partial Public Class frmDisposalBogo
         If sf.toiR.Code <> "" Then
             txtOfficeCode.Text = sf.toiR.Code
             txtOffice.Text = sf.toiR.Name
-            sf = Nothing
         End If
+        sf.Dispose()
+        sf = Nothing
     End Sub
 
     Private Sub UserSeqClear()

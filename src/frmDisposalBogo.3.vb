@@ -192,14 +192,16 @@ Partial Public Class frmDisposalBogo
                 Dim CutMyung As String = TotDic.Keys(ii)
                 Dim TMyung As String = ""
 
+                Using fnt As New Font("굴림", 9)
                 For jj As Integer = 0 To CutMyung.Length - 1
-                    If TextRenderer.MeasureText(TMyung & CutMyung(jj), New Font("굴림", 9)).Width > 400 Then
+                    If TextRenderer.MeasureText(TMyung & CutMyung(jj), fnt).Width > 400 Then
                         TMyung += "."
-                        If TextRenderer.MeasureText(TMyung, New Font("굴림", 9)).Width > 400 Then Exit For
+                        If TextRenderer.MeasureText(TMyung, fnt).Width > 400 Then Exit For
                     Else
                         TMyung += CutMyung(jj)
                     End If
                 Next
+                End Using
 
                 LinkedMessage += IIf(ii = 0, "", vbLf) & "[폐기," & dmR.UserNo & "] " & TMyung & ".. * 수량: " & TotDic(TotDic.Keys(ii))
             Next

@@ -1,6 +1,7 @@
 Public Class frmJoje_Compare
     Dim Symd As String = ""
     Dim Eymd As String = ""
+    Dim BoldFont As Font
 
     Public Sub New()
         InitializeComponent()
@@ -11,7 +12,16 @@ Public Class frmJoje_Compare
         ' The designer leaves one row, so it is cleared before the first search.
         sprCompare.Sheets(0).RowCount = 0
 
+        BoldFont = New Font(sprCompare.Font, FontStyle.Bold)
+
         Call SelectAllnCursor(Me)
+    End Sub
+
+    Private Sub frmJoje_Compare_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If BoldFont IsNot Nothing Then
+            BoldFont.Dispose()
+            BoldFont = Nothing
+        End If
     End Sub
 
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
@@ -197,8 +207,8 @@ Public Class frmJoje_Compare
                             .Cells(sprListRowIdx, .Columns("조제사용량").Index).Value = JojeAmt_val
                             .Cells(sprListRowIdx, .Columns("보고사용량").Index).Value = JojeAmt2_val
 
-                            .Cells(sprListRowIdx, .Columns("조제사용량").Index).Font = New Font(sprCompare.Font, FontStyle.Bold)
-                            .Cells(sprListRowIdx, .Columns("보고사용량").Index).Font = New Font(sprCompare.Font, FontStyle.Bold)
+                            .Cells(sprListRowIdx, .Columns("조제사용량").Index).Font = BoldFont
+                            .Cells(sprListRowIdx, .Columns("보고사용량").Index).Font = BoldFont
 
                             ' This is an exact Decimal comparison with no tolerance.
                             If JojeAmt_val = JojeAmt2_val Then
@@ -208,7 +218,7 @@ Public Class frmJoje_Compare
                                 .Cells(sprListRowIdx, .Columns("일치여부").Index).Value = "X"
                                 .Cells(sprListRowIdx, .Columns("일치여부").Index).ForeColor = Color.Red
                             End If
-                            .Cells(sprListRowIdx, .Columns("일치여부").Index).Font = New Font(sprCompare.Font, FontStyle.Bold)
+                            .Cells(sprListRowIdx, .Columns("일치여부").Index).Font = BoldFont
 
                             sprListRowIdx += 1
                         Next

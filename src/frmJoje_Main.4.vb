@@ -113,7 +113,7 @@ Partial Public Class frmJoje_Main
             ' The decrypted value is kept in the sheet's Tag, not in a cell.
             Me.sprInfo.Tag = DecryptValue(Trim(dt.Rows(0).Item("wjjumin") & ""), "")
 
-            Dim string1 As String = dt.Rows(0).Item("wj_etc15")
+            Dim string1 As String = dt.Rows(0).Item("wj_etc15") & ""
             Dim string2 As String = DecryptValue(Trim(dt.Rows(0).Item("wjetc22") & ""), Trim(dt.Rows(0).Item("wj_enctype") & ""))
 
             ' Only types 02 to 08 keep the decrypted ID. An empty or any other value falls back to
@@ -287,8 +287,8 @@ Partial Public Class frmJoje_Main
             End If
 
             With Me.sprJegoList.Sheets(0)
-                ' The sheet is sized for every row, but only rows with positive stock are filled.
-                ' The trim at the end removes the rest.
+                ' The sheet is sized for every row here and resized to the final list before it is
+                ' filled. The trim at the end removes any empty rows.
                 .RowCount = drugListTable.Rows.Count
 
                 Dim drlist As New List(Of DrugProductRecord)
@@ -359,6 +359,8 @@ Partial Public Class frmJoje_Main
 
                 drlist.Clear()
                 drlist = Nothing
+
+                .RowCount = newdrlist.Count
 
                 For ii As Integer = 0 To newdrlist.Count - 1
                     Dim dpR As DrugProductRecord = newdrlist(ii)

@@ -83,7 +83,7 @@ Partial Public Class frmJoje_Main
                 sprd.Cells(e.Row, sprd.Columns("잔여재고량").Index).Value = Jego - (UseD + DC)
         End Select
         ' The add button follows the row edited last, not every row.
-        If Jego < UseD Then
+        If Jego < UseD + DC Then
             btnLineAdd.Enabled = False
         Else
             btnLineAdd.Enabled = True

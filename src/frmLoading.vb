@@ -42,7 +42,9 @@ Public Class frmLoading
 
     Private Sub frmUploadAndResult_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
         ' This draws the only border, because the form has none.
-        e.Graphics.DrawRectangle(New System.Drawing.Pen(System.Drawing.Brushes.DeepSkyBlue, 2), 1, 1, Me.Width - 2, Me.Height - 2)
+        Using borderPen As New System.Drawing.Pen(System.Drawing.Brushes.DeepSkyBlue, 2)
+            e.Graphics.DrawRectangle(borderPen, 1, 1, Me.Width - 2, Me.Height - 2)
+        End Using
     End Sub
 
 

@@ -77,6 +77,9 @@ Public Class frmOriginalBogoChange
                 DrugMSave(tdmR) '저장 24/04/2017
                 Msg("변경이 완료되었습니다", MessageBoxButtons.OK, 1, "")
                 Close()
+            Else
+                ' The next try refers to the original report again, not to this failed one.
+                .UserNo = .RefUserNo
             End If
         End With
     End Sub

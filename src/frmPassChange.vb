@@ -60,7 +60,7 @@ Public Class frmPassChange
             Msg("비밀번호 확인을 입력하세요.!!", MessageBoxButtons.OK, 1, "")
             Exit Sub
         End If
-        If UCase(pNewPass) <> UCase(p2PNewPass) Then
+        If pNewPass <> p2PNewPass Then
             Msg("비밀번호와 비밀번호확인이 서로 다릅니다. 다시 입력하세요.!!", MessageBoxButtons.OK, 1, "")
             Exit Sub
         End If

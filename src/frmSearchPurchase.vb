@@ -54,6 +54,7 @@ Public Class frmSearchPurchase
         sprGroup.Tag = Nothing
         sprGroup.Sheets(0).RowCount = 0
         sprList.Sheets(0).RowCount = 0
+        lblListConut.Text = "[ 총 건수 : 0]"
         Dim drugName As String = Trim(txtName.Text)
         Dim drugNo As String = Trim(txtDrugNo.Text)
         Dim strBarcode As String = Trim(txtBarcode.Text)

@@ -158,6 +158,7 @@ Partial Public Class frmSearchStock
                       ' Nothing is written for an empty code. This is always the case on the first
                       ' change of group, so no subtotal comes before the first row.
                       If sumYcode = "" Then Return
+                      Me.sprList.Sheets(0).RowCount += 1
                       Dim r As Integer
                       With Me.sprList.Sheets(0).Columns
                           ' Walks the columns by index from 제품코드 to 재고량. 재고량 must stay to the
@@ -192,6 +193,7 @@ Partial Public Class frmSearchStock
                           .Cells(n, .Columns("입고일자").Index + 1, n, .ColumnCount - 1).BackColor = Color.Silver
 
                       End With
+                      n += 1
 
                   End Sub
 
@@ -246,7 +248,7 @@ Partial Public Class frmSearchStock
                         ' Only the local quantity is accumulated in this mode; seoulamount stays
                         ' 0.
                         If beforeYcode <> dpR.yCode Then
-                            tot(amount, seoulamount, beforeYcode)
+                            tot(seoulamount, amount, beforeYcode)
                             amount = 0
                         End If
 
@@ -279,7 +281,7 @@ Partial Public Class frmSearchStock
                         n += 1
                     Next R
 
-                    tot(amount, seoulamount, beforeYcode)
+                    tot(seoulamount, amount, beforeYcode)
 
                 End If
 
@@ -426,7 +428,7 @@ Partial Public Class frmSearchStock
                                     If Trim(dplR.Storage) = "" OrElse Trim(dplR.Storage) = tdpR.Storage Then
                                         If Trim(dplR.Myung) = "" OrElse tdpR.Myung.IndexOf(dplR.Myung) <> -1 Then
                                             ' 바 설정
-                                            Bar.Value = Int((i + 1) / OrderRowsCount * 100)
+                                            Bar.Value = Int((i + 1) / sortList.Count * 100)
                                             Bar.Text = "제품 검색 중.. (" & tdpR.Myung & ") " & Bar.Value & "%"
                                             inamount = Get_JegoSum(LogR.Saup, tdpR.Code, tdpR.JejoNo, tdpR.ilNo, tdpR.Storage)
                                             '' 전체재고가 0 이면 목록에 출력하지 않도록(단, 체크박스 클릭시 전체재고가  0 이라도 출력)

@@ -128,6 +128,7 @@ Public Class frmSearchYs
         With sprProduct.Sheets(0)
             ' On an empty grid tdpR stays a blank record and the form stays open.
             If .RowCount = 0 Then Exit Sub
+            If e.ColumnHeader Then Exit Sub
 
             ' The caller reads tdpR after closing. The Tag holds the record built in ListLoad.
             tdpR = .Cells(e.Row, 0).Tag

@@ -106,8 +106,9 @@ Public Class frmSetting
         If sh.toiR.Code <> "" Then
             txtOfficeCode.Text = sh.toiR.Code
             txtOffice.Text = sh.toiR.Name
-            sh = Nothing
         End If
+        sh.Dispose()
+        sh = Nothing
     End Sub
 
     Private Sub btnTewon_Click(sender As Object, e As EventArgs) Handles btnTewon.Click

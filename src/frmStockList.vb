@@ -84,10 +84,12 @@ Public Class frmStockList
 
         DT = My_SELECT(modCommon.Connection, SS, WSREC.DBDir)
 
-        ' With no matching group, txtinamount keeps the text from the previous search.
+        ' With no matching group, txtinamount shows 0.
         If DT.Rows.Count > 0 Then
             ' Appending "" turns a NULL sum into "", which Val reads as 0.
             txtinamount.Text = Val(DT.Rows(0)(0) & "")
+        Else
+            txtinamount.Text = 0
         End If
 
         SS = " SELECT dpl_indate, dpl_userno, dpl_chart, dpl_ymd, dm_toyaksuname, dpl_weibgu, " & vbCrLf

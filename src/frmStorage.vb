@@ -76,7 +76,7 @@ Public Class frmStorage
               " dm_name, dm_rnd, dm_bogocode, dm_bogostate, dm_bogocode, " & vbCrLf &
               " dm_bogostate, dm_send, dm_bogoname, dm_tel, dm_hptel FROM drugmanagement " & vbCrLf &
               " LEFT JOIN drugproduct " & vbCrLf &
-              " ON dm_userno = dp_userno " & vbCrLf &
+              " ON dm_userno = dp_userno AND dm_saup = dp_saup " & vbCrLf &
               " WHERE dm_saup = '" & SqlText(LogR.Saup) & "' " & vbCrLf &
               " AND dm_gubun = 'SMM' " & vbCrLf &
               " AND " & logic & " >= '" & Format(Me.dtpSymd.Value, "yyyyMMdd") & "' " & vbCrLf &

@@ -95,6 +95,10 @@ Public Class frmStorageCancel
 
         '취소보고전송
         Dim dmR As DrugManagementRecord
+        If Not FormLoadChk Then
+            Msg("데이터가 존재하지 않습니다.", MessageBoxButtons.OK, 1, "")
+            Exit Sub
+        End If
         If Msg("취소하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then Exit Sub
 
         dmR = tdmR

@@ -78,9 +78,9 @@ Partial Public Class frmToyakBogo
         txtSuname.Text = JyR.JrSuname
         txtSuname.Tag = JyR.WjJumin
         tstr = Mid(JyR.WjJumin, 7, 1)
-        ' The century comes from the 7th registration digit: a digit above 2 gives "20", otherwise
+        ' The century comes from the 7th registration digit: 3, 4, 7 or 8 gives "20", otherwise
         ' "19". For example, "050315" with digit 3 becomes 2005-03-15.
-        txtBirth.Text = IIf(Val(tstr) > 2, "20", "19") & Mid(JyR.WjJumin, 1, 2) & "-" & Mid(JyR.WjJumin, 3, 2) & "-" & Mid(JyR.WjJumin, 5, 2)
+        txtBirth.Text = IIf(tstr = "3" Or tstr = "4" Or tstr = "7" Or tstr = "8", "20", "19") & Mid(JyR.WjJumin, 1, 2) & "-" & Mid(JyR.WjJumin, 3, 2) & "-" & Mid(JyR.WjJumin, 5, 2)
         ' An odd 7th digit means male; every other value, including empty, falls to female.
         If tstr = "1" Or tstr = "3" Or tstr = "5" Or tstr = "7" Or tstr = "9" Then
             txtSex.Text = "남자"

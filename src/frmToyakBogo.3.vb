@@ -159,7 +159,7 @@ Partial Public Class frmToyakBogo
 
             LabelSet()
 
-            If rAmt < uAmt Then
+            If rAmt < uAmt + dAmt Then
                 btnLineAdd.Enabled = False
             Else
                 btnLineAdd.Enabled = True
@@ -216,7 +216,8 @@ Partial Public Class frmToyakBogo
 
                 Dim ysCode As String = jyR.ysCode  '마약제품 약품코드
                 Dim ampYN As String = AmpSeek(ysCode) '앰플여부
-                Dim QtyAmt As Decimal = Get_inAmount() '수량
+                Dim QtyAmt As Decimal = 0 '수량
+                Get_inAmount(QtyAmt)
                 Dim jjAmt As Decimal = Val(.Cells(e.Row, .Columns("재고량").Index).Value) '재고량
                 Dim remAmt As Decimal = RoundD(TotalAmount - QtyAmt, 4, False, "")  '잔여량
                 Dim remAmt2 As Decimal = RoundD(jjAmt, 4, False, "") '잔여량

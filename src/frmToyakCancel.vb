@@ -142,6 +142,11 @@ Public Class frmToyakCancel
     End Sub
 
     Private Sub btnCancelBogo_Click(sender As Object, e As EventArgs) Handles btnCancelBogo.Click
+        If Not FormLoadChk Then
+            Call Msg("데이터가 존재하지 않습니다.", MessageBoxButtons.OK, 1, "")
+            Exit Sub
+        End If
+
         Dim dmR As DrugManagementRecord = tdmR
 
         With dmR

@@ -91,6 +91,10 @@ Public Class frmToyakChangeBogo
                 dpR.TotalAct = dpR.NSu
                 dpR.ilto = .Cells(i, .Columns("일투").Index).Value
                 dpR.haesu = .Cells(i, .Columns("D").Index).Value
+                If dpR.haesu = 0 Then
+                    Msg("D는 0보다 커야합니다.", MessageBoxButtons.OK, 1, "")
+                    Exit Sub
+                End If
                 ' Per-dose amount is the daily amount divided by doses per day, e.g. 3 / 2 = 1.5.
                 dpR.hToyak = dpR.ilto / dpR.haesu
                 dpR.Chongto = .Cells(i, .Columns("총투").Index).Value

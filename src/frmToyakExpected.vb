@@ -314,10 +314,10 @@ Public Class frmToyakExpected
                 End If
 
             Catch ex As Exception
-
+                Msg(tmpYmd & " 자료를 읽지 못했습니다. 합계에 이 달이 빠질 수 있습니다." & vbCrLf & ex.Message, MessageBoxButtons.OK, 1, "")
             End Try
-            ' This is also reached after a month fails, since the Catch is empty. The remaining
-            ' months are still read.
+            ' This is also reached after a month fails, once the error has been shown. The
+            ' remaining months are still read.
             tmpDt1 = tmpDt1.AddMonths(1)
         Loop
 

@@ -205,22 +205,26 @@ Partial Public Class frmToyakList
                                 If minus < 0 Then Return False
 
 
-                                ' Takes from a lot no more than the lot holds and no more than is
-                                ' still needed.
-                                .OutAmount = IIf(PrdAmount >= minus, minus, PrdAmount)
+                                ' The parts are joined without a separator.
+                                Dim key As String = .Code + .JejoNo + .ilNo + .Storage
+                                Dim Avail As Decimal = PrdAmount
+                                If Dictionary.ContainsKey(key) Then Avail -= Dictionary(key)
+                                If Avail <= 0 Then Continue For
+
+                                ' Takes from a lot no more than the lot still holds after earlier
+                                ' lines and no more than is still needed.
+                                .OutAmount = IIf(Avail >= minus, minus, Avail)
                                 .DsAmount = 0
                                 .NSu = .OutAmount + .DsAmount
 
-                                ' The parts are joined without a separator.
-                                Dim key As String = .Code + .JejoNo + .ilNo + .Storage
                                 If modDrugManagement.ProductCount_Dictionary(Dictionary, key, .NSu) = False Then
                                     Return False
                                 End If
 
                                 ' The dictionary total for a lot keeps growing across
                                 ' prescriptions. If earlier lines already took part of this lot,
-                                ' the row is skipped and Sum stays the same, so the next lot in
-                                ' order must cover the rest.
+                                ' only the rest of it is used, and the next lot in order covers
+                                ' what is still needed.
                                 If PrdAmount >= Dictionary(key) Then
                                     Sum += .NSu
                                     .JyR = JyR
@@ -242,6 +246,8 @@ Partial Public Class frmToyakList
                 Next
 
             End If
+
+            If Sum < JyR.TotalAmount Then Return False
 
         Next
 

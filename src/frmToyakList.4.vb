@@ -155,13 +155,18 @@ Partial Public Class frmToyakList
             S += " GROUP BY jy_auto "
             S += " ORDER BY jy_ymd, jy_chart, jy_jrauto "
 
-            ' A month whose query fails adds nothing, and the loop moves on to the next month.
+            ' A month without its monthly table adds nothing, and the loop moves on to the next month.
+            ' Any other query error is shown and ends the search.
             Try
                 dt = My_SELECT(Connection, S, WSREC.DBDir)
                 ' MissingSchemaAction.Add lets the first merge bring in the columns, so later
                 ' months append to the same schema.
                 dtWork.Merge(dt, True, MissingSchemaAction.Add)
-            Catch
+            Catch When Not (TableCheck(WSREC.JinryoDir & LogR.Saup, "jy" & jyMonth) AndAlso TableCheck(WSREC.JinryoDir & LogR.Saup, "jr" & jyMonth))
+            Catch ex As Exception
+                sprList.Sheets(0).RowCount = 0
+                Msg(Format(dLoopymd, "yyyy년 MM월 데이터 조회 중 오류가 발생했습니다.") & vbCrLf & ex.Message, MessageBoxButtons.OK, 1, "")
+                GoTo SearchEnd
             End Try
 
             ' 여기서 JY_YMD 로 데이트 리스트 만큼 돌려서 테이블이 생성되어있는지 확인 후 있으면 쿼리 실행후 머지, 없으면 패스

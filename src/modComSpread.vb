@@ -14,7 +14,14 @@ Module modComSpread
             Dim Pattern As String = seekCode
             ' seekCode is used as a regular expression, so characters such as ".", "(" or "*" act
             ' as pattern syntax rather than literal text.
-            Dim RegTest As Func(Of String, Boolean) = Function(Value) CBool(Regex.IsMatch(Value, Pattern, RegexOptions.IgnoreCase))
+            ' A code that is not a valid pattern is matched as literal text instead.
+            Dim RegPattern As String = seekCode
+            Try
+                Regex.IsMatch("", RegPattern)
+            Catch ex As ArgumentException
+                RegPattern = Regex.Escape(seekCode)
+            End Try
+            Dim RegTest As Func(Of String, Boolean) = Function(Value) CBool(Regex.IsMatch(Value, RegPattern, RegexOptions.IgnoreCase))
 
             If NotSort Then
                 ' Searching starts just below the active row. A failed pass wraps to row 0 and

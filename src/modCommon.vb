@@ -31,7 +31,7 @@ Module modCommon
         Dim buff As New System.Text.StringBuilder(80)
         ' The default is a single space, so a missing key trims to an empty string. Values longer
         ' than the 80-character buffer, which includes the terminator, are cut to 79 characters.
-        GetPrivateProfileString("0002", KeyName, " ", buff, buff.Capacity, Windows.Forms.Application.StartupPath & "\SuClient.ini")
+        GetPrivateProfileString("0002", KeyName, " ", buff, buff.Capacity, iniPath)
 
         ' GetStr also drops the buffer's null characters and turns ' into `.
         SuClientReadToString = RTrim(GetStr(buff.ToString))
@@ -48,9 +48,9 @@ Module modCommon
         If GetInputState() <> 0 Then System.Windows.Forms.Application.DoEvents() : Exit Sub
 
         Count = Count + 1
-        ' Count is shared by every caller and resets only on an exact match, so it carries over
-        ' from one loop to the next.
-        If EndLoopCount = Count Then System.Windows.Forms.Application.DoEvents() : Count = 0
+        ' Count is shared by every caller and resets once it reaches EndLoopCount, so it carries
+        ' over from one loop to the next.
+        If Count >= EndLoopCount Then System.Windows.Forms.Application.DoEvents() : Count = 0
 
     End Sub
 
@@ -776,6 +776,7 @@ Module modCommon
 
             Catch ex As Exception
                 '//테이블명 틀렸을때 무시
+                If TableExists(tmpDBnm, JsYm) Then Throw
             End Try
 
             tmpYmd = tmpYmd.AddMonths(1)

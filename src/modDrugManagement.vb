@@ -941,12 +941,12 @@ Module modDrugManagement
 
         Sql += " ) VALUES(" & NewLine _
             & " '" & dmR.Saup & "', '" & dmR.Key & "', '" & dmR.UserNo & "', '" & dmR.Ymd & "', '" & Left(dmR.InDate, 8) & "', '" & dmR.DrugNo & "', " & NewLine _
-            & " '" & dmR.Gubun & "', '" & dmR.RefUserNo & "', '" & dmR.BogoCode & "', '0', '" & dmR.Bigo & "', '" & dmR.SubulBigo & "', '" & dmR.BogoName & "', " & NewLine _
-            & " '" & dmR.BogoCompany & "', '" & dmR.Name & "', '" & dmR.Tel & "', '" & dmR.HpTel & "', " & dmR.RND & ", '" & dmR.OpDrugCompany & "', " & NewLine _
+            & " '" & dmR.Gubun & "', '" & dmR.RefUserNo & "', '" & dmR.BogoCode & "', '0', '" & SqlStr(dmR.Bigo) & "', '" & SqlStr(dmR.SubulBigo) & "', '" & SqlStr(dmR.BogoName) & "', " & NewLine _
+            & " '" & SqlStr(dmR.BogoCompany) & "', '" & SqlStr(dmR.Name) & "', '" & SqlStr(dmR.Tel) & "', '" & SqlStr(dmR.HpTel) & "', " & dmR.RND & ", '" & SqlStr(dmR.OpDrugCompany) & "', " & NewLine _
             & " '" & dmR.OpDrugNo & "', '" & dmR.OpStorage & "', " & NewLine _
-            & " '" & dmR.ToyakGubun & "', '" & dmR.ToyakYuhyung & "', " & ValueStr & ", '" & dmR.ToyakChart & "', '" & dmR.ToyakSuName & "', '" & dmR.ToyakYoyangKiho & "', '" & dmR.ToyakHospital & "', " & NewLine _
-            & " '" & dmR.ToyakJongbl & "', '" & dmR.ToyakMeonheo & "', '" & dmR.ToyakDoctor & "', '" & dmR.ToyakGyobu & "', '" & dmR.ToyakSkCode & "', " & NewLine _
-            & " '" & dmR.DsGubun & "', '" & dmR.DsSayu & "', '" & dmR.DsWay & "', '" & dmR.DsPlace & "', '" & dmR.DsYmd & "', '" & dmR.DsOffice & "', " & NewLine _
+            & " '" & dmR.ToyakGubun & "', '" & dmR.ToyakYuhyung & "', " & ValueStr & ", '" & dmR.ToyakChart & "', '" & SqlStr(dmR.ToyakSuName) & "', '" & dmR.ToyakYoyangKiho & "', '" & SqlStr(dmR.ToyakHospital) & "', " & NewLine _
+            & " '" & dmR.ToyakJongbl & "', '" & dmR.ToyakMeonheo & "', '" & SqlStr(dmR.ToyakDoctor) & "', '" & dmR.ToyakGyobu & "', '" & dmR.ToyakSkCode & "', " & NewLine _
+            & " '" & dmR.DsGubun & "', '" & dmR.DsSayu & "', '" & dmR.DsWay & "', '" & SqlStr(dmR.DsPlace) & "', '" & dmR.DsYmd & "', '" & SqlStr(dmR.DsOffice) & "', " & NewLine _
             & " '" & dmR.Transfer & "', " & dmR.FileCnt & ", '" & dmR.NimsID & "', '" & dmUsrR.ID & "', '" & dmR.InDate & "', '" & dmR.Send & "' " & NewLine
 
         If CheckIndex = 1 Then
@@ -969,11 +969,11 @@ Module modDrugManagement
             & " dp_validity, dp_special, dp_indate, dp_dc, dp_htoyak, dp_ilto, " & NewLine _
             & " dp_haesu, dp_chongto, dp_totalact, dp_outamount, dp_dsamount, dp_dsdanwi " & NewLine _
             & " ) VALUES(" & NewLine _
-            & " '" & dmR.Saup & "', '" & dmR.UserNo & "', '" & dpR.UserLineNo & "', '" & dpR.Storage & "', '" & dpR.mtCode & "', '" & dpR.Code & "', " & NewLine _
-            & " '" & dpR.JejoNo & "', '" & dpR.ilNo & "', '" & dpR.USu & "', '" & dpR.PrdUDanwi & "', '" & dpR.NSu & "', " & NewLine _
-            & " '" & dpR.PrdNDanwi & "', '" & dpR.Myung & "', '" & dpR.Barcode & "', '" & dpR.PrdUSu & "', '" & dpR.PrdNSu & "', " & NewLine _
+            & " '" & dmR.Saup & "', '" & dmR.UserNo & "', '" & dpR.UserLineNo & "', '" & dpR.Storage & "', '" & dpR.mtCode & "', '" & SqlStr(dpR.Code) & "', " & NewLine _
+            & " '" & SqlStr(dpR.JejoNo) & "', '" & SqlStr(dpR.ilNo) & "', '" & dpR.USu & "', '" & SqlStr(dpR.PrdUDanwi) & "', '" & dpR.NSu & "', " & NewLine _
+            & " '" & SqlStr(dpR.PrdNDanwi) & "', '" & SqlStr(dpR.Myung) & "', '" & SqlStr(dpR.Barcode) & "', '" & dpR.PrdUSu & "', '" & dpR.PrdNSu & "', " & NewLine _
             & " '" & dpR.Validity & "', '" & dpR.Special & "', '" & dmR.InDate & "', '0', " & dpR.hToyak & ", " & dpR.ilto & ", " & NewLine _
-            & "  " & dpR.haesu & ", " & dpR.Chongto & ", " & dpR.TotalAct & ", " & dpR.OutAmount & ", " & dpR.DsAmount & ", '" & dpR.PrdNDanwi & "' " & NewLine _
+            & "  " & dpR.haesu & ", " & dpR.Chongto & ", " & dpR.TotalAct & ", " & dpR.OutAmount & ", " & dpR.DsAmount & ", '" & SqlStr(dpR.PrdNDanwi) & "' " & NewLine _
             & " ) "
 
         My_EXECUTE(Connection, Sql, WSREC.DBDir)
@@ -994,9 +994,9 @@ Module modDrugManagement
                     & " dpl_barcode, dpl_validity, dpl_prdnsu, dpl_prdndanwi, dpl_prdusu, dpl_prdudanwi, " & NewLine _
                     & " dpl_inamount, dpl_outamount, dpl_dsamount, dpl_inout, dpl_inuser, dpl_inusername, dpl_indate " & NewLine _
                     & " ) VALUES ( " & NewLine _
-                    & " '" & dmR.Saup & "', '" & dmR.UserNo & "', '" & dpR.UserLineNo & "', '" & dpR.Code & "', '" & dpR.Myung & "', " & NewLine _
-                    & " '" & dpR.JejoNo & "', '" & dpR.ilNo & "', '" & dpR.Storage & "', '', '" & dpR.yCode & "', '" & dpR.Special & "', " & NewLine _
-                    & " '" & dpR.Barcode & "', '" & dpR.Validity & "', " & dpR.PrdNSu & ", '" & dpR.PrdNDanwi & "', " & dpR.PrdUSu & ", '" & dpR.PrdUDanwi & "', " & NewLine _
+                    & " '" & dmR.Saup & "', '" & dmR.UserNo & "', '" & dpR.UserLineNo & "', '" & SqlStr(dpR.Code) & "', '" & SqlStr(dpR.Myung) & "', " & NewLine _
+                    & " '" & SqlStr(dpR.JejoNo) & "', '" & SqlStr(dpR.ilNo) & "', '" & dpR.Storage & "', '', '" & dpR.yCode & "', '" & dpR.Special & "', " & NewLine _
+                    & " '" & SqlStr(dpR.Barcode) & "', '" & dpR.Validity & "', " & dpR.PrdNSu & ", '" & SqlStr(dpR.PrdNDanwi) & "', " & dpR.PrdUSu & ", '" & SqlStr(dpR.PrdUDanwi) & "', " & NewLine _
                     & "  " & inAmount & ", 0, 0, '0', '" & dmUsrR.ID & "', '" & dmUsrR.Name & "', '" & dmR.InDate & "' " & NewLine _
                     & " )"
                 My_EXECUTE(Connection, Sql, WSREC.DBDir)
@@ -1010,9 +1010,9 @@ Module modDrugManagement
                     & " dpl_inuser, dpl_inusername, dpl_indate, " & NewLine _
                     & " dpl_jyauto, dpl_chart, dpl_weibgu, dpl_ymd, dpl_yuhyung, dpl_jinchal " & NewLine _
                     & " ) VALUES ( " & NewLine _
-                    & " '" & dmR.Saup & "', '" & dpR.UserNo & "', '" & dpR.UserLineNo & "', '" & dpR.Code & "', '" & dpR.Myung & "', " & NewLine _
-                    & " '" & dpR.JejoNo & "', '" & dpR.ilNo & "', '" & dpR.Storage & "', '" & dpR.ysCode & "', '" & dpR.yCode & "', '" & dpR.Special & "', " & NewLine _
-                    & " '" & dpR.Barcode & "', '" & dpR.Validity & "', " & dpR.PrdNSu & ", '" & dpR.PrdNDanwi & "', " & dpR.PrdUSu & ", '" & dpR.PrdUDanwi & "', " & NewLine _
+                    & " '" & dmR.Saup & "', '" & dpR.UserNo & "', '" & dpR.UserLineNo & "', '" & SqlStr(dpR.Code) & "', '" & SqlStr(dpR.Myung) & "', " & NewLine _
+                    & " '" & SqlStr(dpR.JejoNo) & "', '" & SqlStr(dpR.ilNo) & "', '" & dpR.Storage & "', '" & dpR.ysCode & "', '" & dpR.yCode & "', '" & dpR.Special & "', " & NewLine _
+                    & " '" & SqlStr(dpR.Barcode) & "', '" & dpR.Validity & "', " & dpR.PrdNSu & ", '" & SqlStr(dpR.PrdNDanwi) & "', " & dpR.PrdUSu & ", '" & SqlStr(dpR.PrdUDanwi) & "', " & NewLine _
                     & "  " & dpR.NSu * -1 & ", " & dpR.NSu - dpR.DsAmount & ", " & dpR.DsAmount & ", '1', " & NewLine _
                     & " '" & dmUsrR.ID & "', '" & dmUsrR.Name & "', '" & dmR.InDate & "', " & NewLine _
                     & "  " & dpR.JyR.Auto & ", '" & dpR.JyR.Chart & "', '" & dpR.JyR.Weibgu & "', '" & dpR.JyR.Ymd & "', '" & dpR.JyR.Yuhyung & "', '" & dpR.JyR.Jinchal & "' " & NewLine _
@@ -1036,9 +1036,9 @@ Module modDrugManagement
                     & " dpl_inamount, dpl_outamount, dpl_dsamount, dpl_inout, dpl_inuser, dpl_inusername, " & NewLine _
                     & " dpl_indate, dpl_dc " & NewLine _
                     & " ) VALUES ( " & NewLine _
-                    & " '" & dmR.Saup & "', '" & dmR.UserNo & "', '" & dpR.UserLineNo & "', '" & dpR.Code & "', '" & dpR.Myung & "', " & NewLine _
-                    & " '" & dpR.JejoNo & "', '" & dpR.ilNo & "', '" & dpR.Storage & "', '', '" & dpR.yCode & "', '" & dpR.Special & "', " & NewLine _
-                    & " '" & dpR.Barcode & "', '" & dpR.Validity & "', " & dpR.PrdNSu & ", '" & dpR.PrdNDanwi & "', " & dpR.PrdUSu & ", '" & dpR.PrdUDanwi & "', " & NewLine _
+                    & " '" & dmR.Saup & "', '" & dmR.UserNo & "', '" & dpR.UserLineNo & "', '" & SqlStr(dpR.Code) & "', '" & SqlStr(dpR.Myung) & "', " & NewLine _
+                    & " '" & SqlStr(dpR.JejoNo) & "', '" & SqlStr(dpR.ilNo) & "', '" & dpR.Storage & "', '', '" & dpR.yCode & "', '" & dpR.Special & "', " & NewLine _
+                    & " '" & SqlStr(dpR.Barcode) & "', '" & dpR.Validity & "', " & dpR.PrdNSu & ", '" & SqlStr(dpR.PrdNDanwi) & "', " & dpR.PrdUSu & ", '" & SqlStr(dpR.PrdUDanwi) & "', " & NewLine _
                     & "  " & AarInAmount & ", 0, " & inAmount & ", '2', '" & dmUsrR.ID & "', '" & dmUsrR.Name & "', " & NewLine _
                     & " '" & dmR.InDate & "', '0' " & NewLine _
                     & " )"
@@ -1060,9 +1060,9 @@ Module modDrugManagement
                     & " dpl_barcode, dpl_validity, dpl_prdnsu, dpl_prdndanwi, dpl_prdusu, dpl_prdudanwi, " & NewLine _
                     & " dpl_inamount, dpl_inout, dpl_inuser, dpl_inusername, dpl_indate " & NewLine _
                     & " ) VALUES ( " & NewLine _
-                    & " '" & dmR.Saup & "', '" & dmR.UserNo & "', '" & dpR.UserLineNo & "', '" & dpR.Code & "', '" & dpR.Myung & "', " & NewLine _
-                    & " '" & dpR.JejoNo & "', '" & dpR.ilNo & "', '" & dpR.Storage & "', '', '" & dpR.yCode & "', '" & dpR.Special & "', " & NewLine _
-                    & " '" & dpR.Barcode & "', '" & dpR.Validity & "', " & dpR.PrdNSu & ", '" & dpR.PrdNDanwi & "', " & dpR.PrdUSu & ", '" & dpR.PrdUDanwi & "', " & NewLine _
+                    & " '" & dmR.Saup & "', '" & dmR.UserNo & "', '" & dpR.UserLineNo & "', '" & SqlStr(dpR.Code) & "', '" & SqlStr(dpR.Myung) & "', " & NewLine _
+                    & " '" & SqlStr(dpR.JejoNo) & "', '" & SqlStr(dpR.ilNo) & "', '" & dpR.Storage & "', '', '" & dpR.yCode & "', '" & dpR.Special & "', " & NewLine _
+                    & " '" & SqlStr(dpR.Barcode) & "', '" & dpR.Validity & "', " & dpR.PrdNSu & ", '" & SqlStr(dpR.PrdNDanwi) & "', " & dpR.PrdUSu & ", '" & SqlStr(dpR.PrdUDanwi) & "', " & NewLine _
                     & "  " & inAmount & ", '" & ysInoutCode & "', '" & dmUsrR.ID & "', '" & dmUsrR.Name & "', '" & dmR.InDate & "' " & NewLine _
                     & " )"
                 My_EXECUTE(Connection, Sql, WSREC.DBDir)
@@ -1075,9 +1075,9 @@ Module modDrugManagement
                     & " dpl_barcode, dpl_validity, dpl_prdnsu, dpl_prdndanwi, dpl_prdusu, dpl_prdudanwi, " & NewLine _
                     & " dpl_inamount, dpl_inout, dpl_inuser, dpl_inusername, dpl_indate " & NewLine _
                     & " ) VALUES ( " & NewLine _
-                    & " '" & dmR.Saup & "', '" & dmR.UserNo & "', '" & dpR.UserLineNo & "', '" & dpR.Code & "', '" & dpR.Myung & "', " & NewLine _
-                    & " '" & dpR.JejoNo & "', '" & dpR.ilNo & "', '" & dpR.Storage & "', '', '" & dpR.yCode & "', '" & dpR.Special & "', " & NewLine _
-                    & " '" & dpR.Barcode & "', '" & dpR.Validity & "', " & dpR.PrdNSu & ", '" & dpR.PrdNDanwi & "', " & dpR.PrdUSu & ", '" & dpR.PrdUDanwi & "', " & NewLine _
+                    & " '" & dmR.Saup & "', '" & dmR.UserNo & "', '" & dpR.UserLineNo & "', '" & SqlStr(dpR.Code) & "', '" & SqlStr(dpR.Myung) & "', " & NewLine _
+                    & " '" & SqlStr(dpR.JejoNo) & "', '" & SqlStr(dpR.ilNo) & "', '" & dpR.Storage & "', '', '" & dpR.yCode & "', '" & dpR.Special & "', " & NewLine _
+                    & " '" & SqlStr(dpR.Barcode) & "', '" & dpR.Validity & "', " & dpR.PrdNSu & ", '" & SqlStr(dpR.PrdNDanwi) & "', " & dpR.PrdUSu & ", '" & SqlStr(dpR.PrdUDanwi) & "', " & NewLine _
                     & "  " & inAmount * -1 & ", '5', '" & dmUsrR.ID & "', '" & dmUsrR.Name & "', '" & dmR.InDate & "' " & NewLine _
                     & " )"
                 My_EXECUTE(Connection, Sql, WSREC.DBDir)
@@ -1090,9 +1090,9 @@ Module modDrugManagement
                     & " dpl_barcode, dpl_validity, dpl_prdnsu, dpl_prdndanwi, dpl_prdusu, dpl_prdudanwi, " & NewLine _
                     & " dpl_inamount, dpl_inout, dpl_inuser, dpl_inusername, dpl_indate " & NewLine _
                     & " ) VALUES ( " & NewLine _
-                    & " '" & dmR.Saup & "', '" & dmR.UserNo & "', '" & dpR.UserLineNo & "', '" & dpR.Code & "', '" & dpR.Myung & "', " & NewLine _
-                    & " '" & dpR.JejoNo & "', '" & dpR.ilNo & "', '" & dpR.Storage & "', '', '" & dpR.yCode & "', '" & dpR.Special & "', " & NewLine _
-                    & " '" & dpR.Barcode & "', '" & dpR.Validity & "', " & dpR.PrdNSu & ", '" & dpR.PrdNDanwi & "', " & dpR.PrdUSu & ", '" & dpR.PrdUDanwi & "', " & NewLine _
+                    & " '" & dmR.Saup & "', '" & dmR.UserNo & "', '" & dpR.UserLineNo & "', '" & SqlStr(dpR.Code) & "', '" & SqlStr(dpR.Myung) & "', " & NewLine _
+                    & " '" & SqlStr(dpR.JejoNo) & "', '" & SqlStr(dpR.ilNo) & "', '" & dpR.Storage & "', '', '" & dpR.yCode & "', '" & dpR.Special & "', " & NewLine _
+                    & " '" & SqlStr(dpR.Barcode) & "', '" & dpR.Validity & "', " & dpR.PrdNSu & ", '" & SqlStr(dpR.PrdNDanwi) & "', " & dpR.PrdUSu & ", '" & SqlStr(dpR.PrdUDanwi) & "', " & NewLine _
                     & "  " & inAmount & ", '6', '" & dmUsrR.ID & "', '" & dmUsrR.Name & "', '" & dmR.InDate & "' " & NewLine _
                     & " )"
                 My_EXECUTE(Connection, Sql, WSREC.DBDir)
@@ -1422,7 +1422,7 @@ Module modDrugManagement
 
         Try
             For Each Dat As Char In RFID_HexString
-                If IsNumeric(Dat) = True Then
+                If Uri.IsHexDigit(Dat) = True Then
                     Bin16.Append(Convert.ToString(Convert.ToInt64(Dat, 16), 2).PadLeft(4, "0"))
                 End If
             Next
@@ -2031,16 +2031,17 @@ Module modDrugManagement
 
 
     Friend Function SearchYs(OriginIndex As Integer, ByRef dpR As DrugProductRecord) As Boolean
-        Dim frm As New frmSearchYs
-        frm.OriginalIndex = OriginIndex
-        frm.ShowDialog()
+        Using frm As New frmSearchYs
+            frm.OriginalIndex = OriginIndex
+            frm.ShowDialog()
 
-        If Trim(frm.tdpR.Code) = "" Then
-            Return False
-        Else
-            dpR = frm.tdpR
-            Return True
-        End If
+            If Trim(frm.tdpR.Code) = "" Then
+                Return False
+            Else
+                dpR = frm.tdpR
+                Return True
+            End If
+        End Using
     End Function
 
     Friend Function DisposalText(GubunStr As String, IndexStr As String) As String
@@ -2447,7 +2448,7 @@ GROUP BY dpc_code "
     Friend Function NimsJegoChk(NimsKey As String, dplCode As String) As Decimal
 
         Dim stQuery As String = ""
-        Dim nCnt As Integer = 0
+        Dim nCnt As Decimal = 0
         Dim jegoReturn As Decimal
 
         If dplCode <> "" Then
@@ -2462,7 +2463,7 @@ GROUP BY dpc_code "
             Catch ex As Exception
             End Try
 
-            If drgInfo1.Rows.Count > 0 Then
+            If drgInfo1 IsNot Nothing AndAlso drgInfo1.Rows.Count > 0 Then
                 Dim DrRows() As DataRow = drgInfo1.Select(stQuery, "PRDUCT_CD, MNF_NO, MNF_SEQ, STORGE_NO, DDLN_YM")
                 nCnt = 0
                 For i As Integer = 0 To DrRows.Count - 1

@@ -18,7 +18,7 @@ Module modLogin
         End If
 
         '사용중지 날자 확인
-        If IsNothing(tuserR.Jungji) = False Then
+        If Trim(tuserR.Jungji & "") <> "" Then
             If Trim(yyyymmdd) >= Trim(tuserR.Jungji) Then
                 MsgBox(sFormat(tuserR.Jungji, "0000년 00월 00일") & "에 사용중지된 사용자입니다.!!")
                 User_Confirm = False
@@ -118,7 +118,10 @@ Module modLogin
     Friend Function passwordChange(uID As String, uPass As String) As Boolean
         Dim tfrmPassChange As New frmPassChange()
 
-        If FormActing("frmPassChange", True) Then tfrmPassChange.Dispose()
+        If FormActing("frmPassChange", True) Then
+            tfrmPassChange.Dispose()
+            Return False
+        End If
         tfrmPassChange.uID = uID
         tfrmPassChange.uPass = uPass
         tfrmPassChange.uChange = False
@@ -127,6 +130,7 @@ Module modLogin
             .firstSetting()
             .ShowDialog()
             passwordChange = .uChange
+            .Dispose()
         End With
     End Function
 
@@ -201,7 +205,7 @@ Module modLogin
 
         If userPasswordCheck("SHA256", User, Passwd) Then Return True
         If userPasswordCheck("MD5", User, Passwd) Then Return True      '이전버전 MD5
-        If userPasswordCheck("", User, Passwd) Then Return True        '마지막버전 설치 최초사용 패스워드
+        If Not isHashText(Passwd) AndAlso userPasswordCheck("", User, Passwd) Then Return True        '마지막버전 설치 최초사용 패스워드
 
         Return False
     End Function
@@ -222,6 +226,11 @@ Module modLogin
 
     Private Function SqlText(value As String) As String
         Return Replace(Replace(value, "\", "\\"), "'", "''")
+    End Function
+
+    Private Function isHashText(value As String) As Boolean
+        If value Is Nothing Then Return False
+        Return (value.Length = 32 OrElse value.Length = 64) AndAlso Array.TrueForAll(value.ToCharArray(), AddressOf Uri.IsHexDigit)
     End Function
 
     Friend Function passwordEncryption(encType As String, srcPass As String) As String

@@ -29,9 +29,9 @@ Module modOpenAPI
 	''' </summary>
 	Function OpenAPI_ReturnJSON(ByVal URL As String, ByVal Body As String) As String
 		Dim httpReq As System.Net.WebRequest
-		Dim httpResp As System.Net.WebResponse
-		Dim httpIS As System.IO.Stream
-		Dim httpReadJson As System.IO.StreamReader
+		Dim httpResp As System.Net.WebResponse = Nothing
+		Dim httpIS As System.IO.Stream = Nothing
+		Dim httpReadJson As System.IO.StreamReader = Nothing
 
 		Dim sReadData As String
 		Dim bytDat() As Byte
@@ -59,8 +59,15 @@ Module modOpenAPI
 			httpIS.Close()
 			httpResp.Close()
 		Catch ex As Exception
+			If TypeOf ex Is System.Net.WebException AndAlso CType(ex, System.Net.WebException).Response IsNot Nothing Then
+				CType(ex, System.Net.WebException).Response.Close()
+			End If
 			Msg("Nims OPEN API SERVER에 연결하지 못했습니다. 다시 시도해주세요.", MessageBoxButtons.OK, 1, "")
 			Return ""
+		Finally
+			If httpReadJson IsNot Nothing Then httpReadJson.Close()
+			If httpIS IsNot Nothing Then httpIS.Close()
+			If httpResp IsNot Nothing Then httpResp.Close()
 		End Try
 
 		Return sReadData
@@ -236,12 +243,12 @@ Module modOpenAPI
 	End Function
 
 	Friend Function Get_BsshInfo_st(ByVal NimsKey As String, ByVal fg As String, Optional ByVal bi As String = "", Optional ByVal hp As String = "", Optional ByVal bn As String = "", Optional ByVal bc As String = "", Optional ByVal Ymd As String = "")
-		Dim RequestStr As String = "k=" & NimsKey & "&fg=" & fg & "&bi=" & bi & "&hp=" & hp & "&bn=" & bn & "&bc=" & bc & "&ymd=" & Ymd
+		Dim RequestStr As String = "k=" & NimsKey & "&fg=" & fg & "&bi=" & bi & "&hp=" & hp & "&bn=" & Uri.EscapeDataString(bn & "") & "&bc=" & bc & "&ymd=" & Ymd
 		Return Set_DataTable_List(URIR.BsshInfo_st, RequestStr, True, "TEL_NO", "BSSH_CD", "BSSH_NM", "INDUTY_NM", "HDNT_CD", "HDNT_NM", "BIZRNO", "RPRSNTV_NM", "CHRG_NM", "HPTL_NO", "BSSH_STTUS_NM", "PRMISN_NO")
 	End Function
 
 	Friend Function Get_PurchaseInfo_pd_v1(ByVal NimsKey As String, ByVal Idx As String, Optional ByVal OpDrugNo As String = "", Optional ByVal OpDrugCompany As String = "", Optional ByVal BarCode As String = "", Optional ByVal Ymd As String = "")
-		Dim RequestStr As String = "k=" & NimsKey & "&fg=" & Idx & "&ymd=" & Ymd & "&bn=" & OpDrugCompany & "&bc=" & OpDrugNo & "&sgtin=" & BarCode
+		Dim RequestStr As String = "k=" & NimsKey & "&fg=" & Idx & "&ymd=" & Ymd & "&bn=" & Uri.EscapeDataString(OpDrugCompany & "") & "&bc=" & OpDrugNo & "&sgtin=" & BarCode
 		Return Set_DataTable_List(URIR.PurchaseInfo_pd_v1, RequestStr, True, "HDR_DE", "BSSH_CD", "RPTR_ENTRPS_NM", "PRDUCT_CD", "PRDUCT_NM", "MNF_NO", "MNF_SEQ", "MIN_DISTB_QY", "PRD_MIN_DISTB_UNIT", "PRD_MIN_DISTB_QY", "PCE_QY", "PRD_TOT_PCE_QY", "PRD_PCE_UNIT", "STORGE_NO", "STORGE_NM", "BIZRNO", "PRD_SGTIN", "PRD_VALID_DE", "PCM_RPT_AT", "USR_RPT_ID_NO", "CHRG_NM", "CHRG_TEL_NO", "REF_USR_RPT_ID_NO", "PRTM_SE_NM", "RPT_DE", "RPT_TY_NM", "INDUTY_CD_NM", "ROW_NUM")
 	End Function
 
@@ -256,7 +263,7 @@ Module modOpenAPI
 	End Function
 
 	Friend Function Get_Productinfo_kd(ByVal NimsKey As String, ByVal fg As String, Optional ByVal Ymd As String = "", Optional ByVal fg2 As String = "", Optional ByVal p As String = "", Optional ByVal pn As String = "")
-		Dim RequestStr As String = "k=" & NimsKey & "&fg=" & fg & "&ymd=" & Ymd & "&fg2=" & fg2 & "&p=" & p & "&pn=" & pn
+		Dim RequestStr As String = "k=" & NimsKey & "&fg=" & fg & "&ymd=" & Ymd & "&fg2=" & fg2 & "&p=" & p & "&pn=" & Uri.EscapeDataString(pn & "")
 		Return Set_DataTable_List(URIR.ProductInfo_kd, RequestStr, True, "PRDUCT_CD", "PRDUCT_NM", "NRCD_SE_NM", "PRTM_SE_NM", "PRD_MIN_DISTB_QY", "STD_PACKNG_STLE_NM", "PRD_TOT_PCE_QY", "PCE_CO_UNIT_NM", "RGS_DT", "UPD_DT", "ROW_NUM")
 	End Function
 
@@ -265,8 +272,8 @@ Module modOpenAPI
 								    Optional ByVal OfficeCode As String = "",
 								    Optional ByVal Address As String = "") As DataTable
 
-		Dim RequestStr As String = "k=" & NimsKey & "&fg=" & Idx & "&onm=" & OfficeName & _
-			"&ocd=" & OfficeCode & "&adr=" & Address
+		Dim RequestStr As String = "k=" & NimsKey & "&fg=" & Idx & "&onm=" & Uri.EscapeDataString(OfficeName & "") & _
+			"&ocd=" & Uri.EscapeDataString(OfficeCode & "") & "&adr=" & Uri.EscapeDataString(Address & "")
 
 		Return Set_DataTable_List(URIR.OfficeInfo, RequestStr, True, "OF_CD", "OF_NM", _
 								     "UP_OF_NM", "TOP_OF_NM", "BASS_ADRES", "BASS_DTL_ADRES")
@@ -277,7 +284,7 @@ Module modOpenAPI
 									Optional ByVal Company As String = "",
 									Optional ByVal BarCode As String = "", Optional ByVal Ymd As String = "") As DataTable
 
-		Dim RequestStr As String = "k=" & NimsKey & "&fg=" & Idx & "&bn=" & CompanyName & _
+		Dim RequestStr As String = "k=" & NimsKey & "&fg=" & Idx & "&bn=" & Uri.EscapeDataString(CompanyName & "") & _
 			 "&bc=" & Company & "&sgtin=" & BarCode & "&ymd=" & Ymd
 
 		Return Set_DataTable_List(URIR.acceptinfo_pd_v1, RequestStr, True, "HDR_DE", "BSSH_CD", "RPTR_ENTRPS_NM", _

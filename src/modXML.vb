@@ -60,8 +60,9 @@ Friend Module modXML
         Using xml = New XmlTextReader(FilePath)
             xml.WhitespaceHandling = WhitespaceHandling.None
             Do While Not xml.EOF
-                xml.Read()
-                If xml.Name = ReadString Then
+                If xml.NodeType <> XmlNodeType.Element OrElse xml.Name <> ReadString Then
+                    xml.Read()
+                Else
                     If OneLine Then
 
                         ReadItem.Append(xml.ReadElementString(ReadString))
@@ -236,6 +237,7 @@ Friend Module modXML
             Dim FullPath As String = OutPath & "\" & FileName
 
             Dim writer As New XmlTextWriter(FullPath, Encoding.UTF8)
+            Try
 
 
             ' Lines are adjusted only when they will be written, which matches the LineXml
@@ -276,6 +278,11 @@ Friend Module modXML
 
             writer.WriteEndDocument()
             writer.Close()
+            Catch
+                writer.BaseStream.Close()
+                IO.File.Delete(FullPath)
+                Throw
+            End Try
 
             ' Only the file name is passed. The upload takes the file from OutPath under this
             ' name.

@@ -126,9 +126,9 @@ Public Class frmMatchingCompany
     End Sub
 
     Private Function SqlText(ByVal value As String) As String
-        ' Doubles each single quote so the value stays inside its quoted SQL literal, e.g. O'Neil
-        ' becomes O''Neil. Appending "" turns Nothing into an empty string.
-        Return Replace(value & "", "'", "''")
+        ' Doubles each backslash and single quote so the value stays inside its quoted SQL literal,
+        ' e.g. O'Neil becomes O''Neil. Appending "" turns Nothing into an empty string.
+        Return Replace(Replace(value & "", "\", "\\"), "'", "''")
     End Function
 
     Private Sub Delete()

@@ -393,11 +393,11 @@ END_PROC:
     End Sub
 
     ''' <summary>
-    ''' Doubles single quotes so an apostrophe typed by the user stays inside the quoted SQL
-    ''' literal.
+    ''' Doubles backslashes and single quotes so an apostrophe typed by the user stays inside the
+    ''' quoted SQL literal.
     ''' </summary>
     Private Function SqlText(ByVal value As String) As String
-        Return Replace(value, "'", "''")
+        Return Replace(Replace(value, "\", "\\"), "'", "''")
     End Function
 
 End Class

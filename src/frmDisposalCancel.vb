@@ -79,6 +79,10 @@ Public Class frmDisposalCancel
 
     Private tdmR As DrugManagementRecord
     Private Sub btnCancelBogo_Click(sender As Object, e As EventArgs) Handles btnCancelBogo.Click
+        If Not FormLoadChk Then
+            Msg("데이터가 존재하지 않습니다.", MessageBoxButtons.OK, 1, "")
+            Exit Sub
+        End If
         If Msg("취소하시겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.No Then
             Exit Sub
         End If

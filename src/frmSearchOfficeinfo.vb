@@ -149,6 +149,7 @@ Public Class frmSearchOfficeinfo
         With sprOffice.Sheets(0)
 
             If .RowCount = 0 Then Exit Sub
+            If e.ColumnHeader Then Exit Sub
 
             Dim oiR As New OfficeInfoRecord
 

@@ -535,6 +535,7 @@ Partial Public Class frmSearchStock
 
         With Me.sprList.Sheets(0)
             If .RowCount = 0 Then Exit Sub
+            If e.ColumnHeader Then Exit Sub
 
             If TypeOf .Cells(e.Row, 0).Tag Is DrugProductRecord Then
                 dpR = CType(.Cells(e.Row, 0).Tag, DrugProductRecord)

@@ -236,6 +236,7 @@ TheEnd:
     End Function
 
     Private Sub sprListToBe_CellDoubleClick(sender As Object, e As FarPoint.Win.Spread.CellClickEventArgs) Handles sprListToBe.CellDoubleClick
+        If e.ColumnHeader Then Exit Sub
         Dim yCode As String = sprListToBe.Sheets(0).Cells(e.Row, 0).Value
         Dim CDM As New clsDrugManagement
         CDM.ToyakExpectedLoad(LogR, yCode)

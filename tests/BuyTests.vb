@@ -250,4 +250,21 @@ Public Class BuyTests
         Assert.Equal({"1", Change, "1"}, {Field(Cancel, "dm_bogocode"), Field(Cancel, "dm_refuserno"), Field(Change, "dm_bogostate")})
         Assert.Equal("1", AtNims(LogR, Change))
     End Sub
+
+    ' The cancel window of a report that is not there says so, and its cancel button refuses
+    ' instead of saving a cancel report built from nothing.
+    <Fact>
+    Public Sub CancellingAReportThatIsNotThereIsRefused()
+        Dim Before As Integer = Ui.Shown.Count
+        Dim Reports As Object = ProgramFixture.Scalar("SELECT COUNT(*) FROM drugmanagement")
+        Ui.Run(Sub()
+                   Using c As New frmBuyCancel With {.LogR = ProgramFixture.Login(), .UserNO = "PCM20990101_01999990000"}
+                       c.Show()
+                       c.txtBigo.Text = "반품"
+                       c.btnCancelBogo.PerformClick()
+                   End Using
+               End Sub)
+        Assert.Equal(2, Ui.Shown.Skip(Before).Count(Function(s) s.Contains("데이터가 존재하지 않습니다")))
+        Assert.Equal(Reports, ProgramFixture.Scalar("SELECT COUNT(*) FROM drugmanagement"))
+    End Sub
 End Class

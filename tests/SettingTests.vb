@@ -97,7 +97,8 @@ Public Class SettingTests
         Dim Cases As String()() = {
             New String() {"Wrong15pass!", "New15pass!x", "New15pass!x", "이전 비밀번호가 틀립니다"},
             New String() {"Old15pass!", "", "", "새로운 비밀번호를 입력하세요"},
-            New String() {"Old15pass!", "New15pass!x", "New15pass!y", "비밀번호와 비밀번호확인이 서로 다릅니다"}}
+            New String() {"Old15pass!", "New15pass!x", "New15pass!y", "비밀번호와 비밀번호확인이 서로 다릅니다"},
+            New String() {"Old15pass!", "New15pass!x", "NEW15PASS!X", "비밀번호와 비밀번호확인이 서로 다릅니다"}}
         For Each c As String() In Cases
             Dim Before As Integer = Ui.Shown.Count
             Assert.False(Change(c(0), c(1), c(2)))

@@ -65,6 +65,26 @@ Public Class StockTests
         r = Grid.RowOf(Sheet, "제조번호", "K15LOT-A")
         Assert.True(r >= 0)
         Assert.Equal(Ledger("K15LOT-A"), Num(Sheet, r, "재고량"))
+
+        ' With no filter, each run of rows of one 전산코드 ends in its own subtotal row (제품코드
+        ' "-"), which sums the run's 재고량.
+        Ui.Run(Sub()
+                   f.txtJejono.Text = ""
+                   f.btnSearch.PerformClick()
+               End Sub)
+        Dim Sum As Decimal = 0, Prev As String = "", Runs As Integer = 0, Subtotals As Integer = 0
+        For i = 0 To Sheet.RowCount - 1
+            Dim Code As String = Sheet.Cells(i, Sheet.Columns("전산코드").Index).Value & ""
+            If CStr(Sheet.Cells(i, Sheet.Columns("제품코드").Index).Value) = "-" Then
+                Assert.Equal(Sum, Num(Sheet, i, "재고량"))
+                Subtotals += 1
+            Else
+                If Code <> Prev Then Sum = 0 : Runs += If(Code = "", 0, 1)
+                Sum += Num(Sheet, i, "재고량") : Prev = Code
+            End If
+        Next
+        Assert.True(Runs > 1)
+        Assert.Equal(Runs, Subtotals)
         Ui.Run(Sub() f.Close())
     End Sub
 

@@ -1,6 +1,6 @@
 Imports DrugManagementVB
 
-' The original (opening stock) report (issue 14): frmOriginalBogo lists the representative product
+' The original (opening stock) report: frmOriginalBogo lists the representative product
 ' codes and reports each entered quantity as a purchase of lot 9999; frmOriginalBogoChange changes one
 ' and frmBuyCancel cancels one.
 <Collection("Program")>

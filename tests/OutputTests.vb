@@ -1,4 +1,4 @@
-' Printing and Excel export of a list (issue 11): frmJoje_DaysDCList's print and Excel buttons on a
+' Printing and Excel export of a list: frmJoje_DaysDCList's print and Excel buttons on a
 ' filled list, through modDrugManagement.SpreadPrint (to the machine's PDF printer) and
 ' modComSpread.SaveExcel.
 Imports System.Reflection

@@ -1,6 +1,6 @@
 Imports DrugManagementVB
 
-' Storage moves (issue 14): frmStorage lists them, frmStorageBogo files a new one or a change,
+' Storage moves: frmStorage lists them, frmStorageBogo files a new one or a change,
 ' frmStorageCancel a cancel. Each test buys its own lot first (the NIMS stand-in starts empty).
 <Collection("Program")>
 Public Class StorageTests

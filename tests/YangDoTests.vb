@@ -1,6 +1,6 @@
 Imports DrugManagementVB
 
-' Transfers out (TNT) and in (TNI) (issue 14): frmYangDo lists them, frmYangDoBogo and frmYangSuBogo
+' Transfers out (TNT) and in (TNI): frmYangDo lists them, frmYangDoBogo and frmYangSuBogo
 ' file a new one or a change, frmYangDoCancel a cancel.
 <Collection("Program")>
 Public Class YangDoTests

@@ -1,4 +1,4 @@
--- Test data of JojeMainTests (issue 12): the pharmacy's dispensing list that frmJoje_Main reads,
+-- Test data of JojeMainTests: the pharmacy's dispensing list that frmJoje_Main reads,
 -- charts 12000001-12000099, hospital drug codes J12*, dispensing numbers 12001-12099 of 2024-06-10,
 -- lots J12LOT-*, and the reports an earlier run made of them.
 DELETE FROM drugproductlist WHERE dpl_jejono LIKE 'J12%';

@@ -1,4 +1,4 @@
--- Test data of ToyakListTests (issue 13): the medication list frmToyakList reads. Charts
+-- Test data of ToyakListTests: the medication list frmToyakList reads. Charts
 -- 13000001-13000099, hospital drug codes T13*, doctor T13, ward station T13 (rooms 913...),
 -- jy_auto / jr_auto from 1300000, lots T13LOT-* (bought by the tests through the report path).
 -- Every report an earlier run made of these is removed first.

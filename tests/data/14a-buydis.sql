@@ -1,4 +1,4 @@
--- Test data of BuyTests and DisposalTests (issue 14): the hospital code B14009 matched to a product
+-- Test data of BuyTests and DisposalTests: the hospital code B14009 matched to a product
 -- the NIMS stand-in does not know, and no reports left from an earlier run (their contact is
 -- 14a-buydis). B14001/B14002 are matched by BuyTests itself, only where no other test's data
 -- matches the product.

@@ -1,4 +1,4 @@
--- Test data of StorageTests, YangDoTests and OriginalTests (issue 14): the hospital codes S14* matched to
+-- Test data of StorageTests, YangDoTests and OriginalTests: the hospital codes S14* matched to
 -- the fentanyl product of the NIMS stand-in (S14002 is its representative code, which the original
 -- report lists), and no reports left from an earlier run: those whose contact is 14b-storyang, whose
 -- lots start with 14B, and the original reports (lot 9999) of that product.

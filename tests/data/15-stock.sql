@@ -1,4 +1,4 @@
--- test data of the stock, matching, look-up and password tests (issue 15): hospital drug codes
+-- test data of the stock, matching, look-up and password tests: hospital drug codes
 -- K15..., charts 15000001-15000099, lots K15..., report numbers ...K15..., user pw15.
 DELETE FROM member WHERE user_id = 'pw15';
 -- Password Old15pass!, stored as db/rows.sql stores admin's.

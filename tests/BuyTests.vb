@@ -5,7 +5,7 @@ Imports DrugManagementVB
 <Collection("Program")>
 Public Class BuyTests
 
-    ' Every report these tests make has this contact; tests/data/14a-buydis.sql removes them.
+    ' Every report these tests make has this contact; tests/data/buy-disposal.sql removes them.
     Friend Const Contact As String = "14a-buydis"
 
     ' The two products of the supplier's sale get a hospital code unless another test's data

@@ -3,7 +3,7 @@ Imports DrugManagementVB
 Imports FarPoint.Win.Spread
 
 ' The dispensing window (frmJoje_Main) and its dialogs on the dispensings of 2024-06-10 in
-' tests/data/12-joje.sql, reported to the NIMS stand-in.
+' tests/data/joje.sql, reported to the NIMS stand-in.
 <Collection("Program")>
 Public Class JojeMainTests
 
@@ -11,7 +11,7 @@ Public Class JojeMainTests
     ' Opens the window as the start does (after closing one a test left open) on 2024-06-10.
     Private Shared Function Open() As frmJoje_Main
         ' frmMatchingYs, matching a product by its code, unmatches every other code of that product.
-        Dim Data As String = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "12-joje.sql"))
+        Dim Data As String = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "joje.sql"))
         Dim At As Integer = Data.IndexOf("REPLACE INTO drugproductcode")
         My_EXECUTE(Connection, Data.Substring(At, Data.IndexOf(";", At) - At))
         Return Ui.Run(Function()

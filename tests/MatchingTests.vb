@@ -1,7 +1,7 @@
 Imports DrugManagementVB
 Imports FarPoint.Win.Spread
 
-' Drug matching and product windows on the rows of tests/data/15-stock.sql: drug code K15001
+' Drug matching and product windows on the rows of tests/data/stock.sql: drug code K15001
 ' (ycode K15Y001) is matched to 8806521001201, K15002 (K15Y002) is not matched.
 <Collection("Program")>
 Public Class MatchingTests

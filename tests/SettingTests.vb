@@ -1,7 +1,7 @@
 Imports DrugManagementVB
 
 ' The report settings (frmSetting, kept in the user's settings file) and the password change
-' (frmPassChange) of user pw15 from tests/data/15-stock.sql.
+' (frmPassChange) of user pw15 from tests/data/stock.sql.
 <Collection("Program")>
 Public Class SettingTests
 

@@ -1,7 +1,7 @@
 Imports DrugManagementVB
 Imports FarPoint.Win.Spread
 
-' Stock windows on the rows of tests/data/15-stock.sql: lots K15LOT-A (10 in, 2 out to chart
+' Stock windows on the rows of tests/data/stock.sql: lots K15LOT-A (10 in, 2 out to chart
 ' 15000001) and K15LOT-B (4 in, expired 2025-12-31) of product 8806521001201 (drug code K15001,
 ' ycode K15Y001) in storage S0001.
 <Collection("Program")>

@@ -2,7 +2,7 @@ Imports DrugManagementVB
 Imports FarPoint.Win.Spread
 
 ' The medication list (frmToyakList) and its dialogs, on the prescriptions of 2026-11-10 in
-' tests/data/13-toyak.sql.
+' tests/data/toyak.sql.
 <Collection("Program")>
 Public Class ToyakListTests
 

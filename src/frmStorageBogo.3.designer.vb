@@ -1,4 +1,0 @@
-Partial Class frmStorageBogo
-    Inherits DevComponents.DotNetBar.OfficeForm
-
-End Class

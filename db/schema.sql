@@ -270,7 +270,7 @@ CREATE TABLE IF NOT EXISTS drugjojelist (
   KEY (djl_jojeymd, djl_jojeno)
 );
 
--- Amounts given out per dispensing line (frmJoje_Main.7).
+-- Amounts given out per dispensing line (frmJoje_Main.AmountController).
 CREATE TABLE IF NOT EXISTS drugjojeout (
   djo_auto INT NOT NULL AUTO_INCREMENT,
   djo_djlauto INT NOT NULL DEFAULT 0,

@@ -26,8 +26,8 @@ Public Class FrmSpreadSearch
     End Sub
 
     Private Sub Form1_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
-        Using p As New Pen(Brushes.DeepSkyBlue, 2)
-            e.Graphics.DrawRectangle(p, 1, 1, Me.Width - 2, Me.Height - 2)
+        Using borderPen As New Pen(Brushes.DeepSkyBlue, 2)
+            e.Graphics.DrawRectangle(borderPen, 1, 1, Me.Width - 2, Me.Height - 2)
         End Using
     End Sub
 

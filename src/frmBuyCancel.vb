@@ -28,8 +28,8 @@ Public Class frmBuyCancel
         If Trim(UserNO) <> "" Then
             txtUserSeq.Text = Val(Mid(Get_UserNo("PCM", LogR.Saup), 15, 5))
             SQL = "SELECT * FROM drugmanagement " & vbCrLf & _
-           " WHERE dm_saup = '" & Replace(Replace(LogR.Saup, "\", "\\"), "'", "''") & "' " & vbCrLf & _
-           " AND dm_userno = '" & Replace(Replace(UserNO, "\", "\\"), "'", "''") & "' "
+           " WHERE dm_saup = '" & SqlStr(LogR.Saup) & "' " & vbCrLf & _
+           " AND dm_userno = '" & SqlStr(UserNO) & "' "
             DT = My_SELECT(Connection, SQL, WSREC.DBDir)
             If DT.Rows.Count = 0 Then
                 DT = Nothing

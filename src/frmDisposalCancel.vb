@@ -28,8 +28,8 @@ Public Class frmDisposalCancel
             txtUserSeq.Text = Val(Mid(Get_UserNo("AAR", LogR.Saup), 15, 5))
 
             SQL = "SELECT * FROM drugmanagement " & vbCrLf &
-                  " WHERE dm_saup = '" & Replace(Replace(LogR.Saup, "\", "\\"), "'", "''") & "' " & vbCrLf &
-                  " AND dm_userno = '" & Replace(Replace(UserNO, "\", "\\"), "'", "''") & "' "
+                  " WHERE dm_saup = '" & SqlStr(LogR.Saup) & "' " & vbCrLf &
+                  " AND dm_userno = '" & SqlStr(UserNO) & "' "
             tmpRec = My_SELECT(Connection, SQL, WSREC.DBDir)
             If tmpRec.Rows.Count = 0 Then
                 tmpRec = Nothing

@@ -148,8 +148,8 @@ Public Class frmOriginalBogo
 		' are left untouched.
 		SqlQuery = " SELECT SUM(ROUND(dpl_inamount, 4)) buyamount, dm_userno, dm_send, dm_opdrugcompany FROM drugproductlist " & vbCrLf
 		SqlQuery = SqlQuery & " INNER JOIN drugmanagement ON dpl_userno = dm_userno " & vbCrLf
-		SqlQuery = SqlQuery & " WHERE dpl_saup = '" & Replace(Replace(LogR.Saup, "\", "\\"), "'", "''") & "' " & vbCrLf
-		SqlQuery = SqlQuery & " AND dpl_code = '" & Replace(Replace(PCode, "\", "\\"), "'", "''") & "' " & vbCrLf
+		SqlQuery = SqlQuery & " WHERE dpl_saup = '" & SqlStr(LogR.Saup) & "' " & vbCrLf
+		SqlQuery = SqlQuery & " AND dpl_code = '" & SqlStr(PCode) & "' " & vbCrLf
 		SqlQuery = SqlQuery & " AND dpl_jejono = '9999' " & vbCrLf
 		SqlQuery = SqlQuery & " AND dpl_ilno = '9999' " & vbCrLf
 		SqlQuery = SqlQuery & " AND dpl_dc <> '1' " & vbCrLf
@@ -335,8 +335,8 @@ Public Class frmOriginalBogo
 
 				dmR = New DrugManagementRecord
 				SqlQuery = "SELECT *, " & DecSql("dm_toyakyuhyungvalue", "toyakyuhyungvalue") & " FROM drugmanagement " & vbCrLf
-				SqlQuery = SqlQuery & " WHERE dm_saup = '" & Replace(Replace(LogR.Saup, "\", "\\"), "'", "''") & "' " & vbCrLf
-				SqlQuery = SqlQuery & " AND dm_userno = '" & Replace(Replace(UserNo, "\", "\\"), "'", "''") & "' "
+				SqlQuery = SqlQuery & " WHERE dm_saup = '" & SqlStr(LogR.Saup) & "' " & vbCrLf
+				SqlQuery = SqlQuery & " AND dm_userno = '" & SqlStr(UserNo) & "' "
 				dt = My_SELECT(Connection, SqlQuery, WSREC.DBDir)
 				If dt.Rows.Count = 0 Then
 					dt = Nothing
@@ -348,8 +348,8 @@ Public Class frmOriginalBogo
 				dmReadFromDT(dt.Rows(0), dmR)
 
 				SqlQuery = " SELECT * FROM drugproduct " & vbCrLf
-				SqlQuery = SqlQuery & " WHERE dp_saup = '" & Replace(Replace(LogR.Saup, "\", "\\"), "'", "''") & "' " & vbCrLf
-				SqlQuery = SqlQuery & " AND dp_userno = '" & Replace(Replace(UserNo, "\", "\\"), "'", "''") & "' "
+				SqlQuery = SqlQuery & " WHERE dp_saup = '" & SqlStr(LogR.Saup) & "' " & vbCrLf
+				SqlQuery = SqlQuery & " AND dp_userno = '" & SqlStr(UserNo) & "' "
 				dt = My_SELECT(Connection, SqlQuery, WSREC.DBDir)
 				If dt.Rows.Count = 0 Then
 					dt = Nothing

@@ -29,8 +29,8 @@ Public Class frmYangDoCancel
             txtUserSeq.Text = Val(Mid(Get_UserNo("TNT", LogR.Saup), 15, 5))
 
             sqlstr = "SELECT * FROM drugmanagement " + vbNewLine +
-                " WHERE dm_saup = '" + Replace(Replace(LogR.Saup, "\", "\\"), "'", "''") + "' " + vbNewLine +
-                " AND dm_userno = '" + Replace(Replace(Me.UserNO, "\", "\\"), "'", "''") + "' "
+                " WHERE dm_saup = '" + modDrugManagement.SqlStr(LogR.Saup) + "' " + vbNewLine +
+                " AND dm_userno = '" + modDrugManagement.SqlStr(Me.UserNO) + "' "
 
             dt = My_SELECT(Connection, sqlstr, WSREC.DBDir)
 

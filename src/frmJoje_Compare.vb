@@ -18,10 +18,7 @@ Public Class frmJoje_Compare
     End Sub
 
     Private Sub frmJoje_Compare_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
-        If BoldFont IsNot Nothing Then
-            BoldFont.Dispose()
-            BoldFont = Nothing
-        End If
+        BoldFont.Dispose()
     End Sub
 
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click

@@ -125,7 +125,7 @@ Public Class frmYangSuBogo
                 cmbOpDrugNo.SelectedIndex = -1
                 Exit Sub
             End If
-            Comboset_StorageByOPENAPI(LogR.NimsKey, cmbOpStorage, Trim(cmbOpDrugNo.Text), True, False, "")
+            Comboset_StorageByOPENAPI(LogR.NimsKey, cmbOpStorage, Trim(OpDrugNo), True, False, "")
         End If
 
     End Sub

@@ -71,7 +71,7 @@ Module modDrugManagement
          "GrapeCity.Win.PluginInputMan.dll",
          "GrapeCity.Spreadsheet.Win.dll"}
 
-        Const strBottomUrl As String = "http://download.example/EMR/InstallProgram/spread_dll_15.0.20221.0"
+        Const strBottomUrl As String = "https://download.example/EMR/InstallProgram/spread_dll_15.0.20221.0"
 
         For Each rVal As String In arr
 
